@@ -1,0 +1,51 @@
+Partial Class Form2_批量导入客户
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox1第一行为标题 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents ListBox1单位 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox1规格 As System.Windows.Forms.ListBox
+    Friend WithEvents Button1重新读取 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox1表名 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1雷达效果 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel2EXCEL文件批量导入 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox1判断重复条件 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox1批量导入判断_电话 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1批量导入判断_联系人 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1批量导入判断_客户名称 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label25导入状态 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox自定义6 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox自定义5 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox自定义4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox自定义3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox自定义2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox自定义1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox注册资金 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox网站 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox地址 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox电话 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox银行帐号 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ComboBox手机 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox传真 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxEmail As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox开户名称 As System.Windows.Forms.ComboBox
+End Class

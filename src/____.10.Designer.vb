@@ -1,0 +1,4 @@
+Partial Class 客户管理
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,62 @@
+Partial Public Class 打印单据
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Applies the settings file to the note: shows or hides each field panel and sets the remark
+    ''' captions, then calls 大小改变() to redo the layout. Any exception skips all later lines,
+    ''' including 大小改变().
+    ''' </summary>
+    Sub 控件显示隐藏()
+        Try
+
+            ' Every panel reads the same "Label"/"显示" key, so all panels get one shared
+            ' visibility. A blank or missing value leaves the designer setting in place. A
+            ' non-blank value converts to Boolean: "True"/"False" in any case, or a number where
+            ' non-zero means shown. Any other text throws and stops the method here. Each line
+            ' reads the file twice, once for the check and once for the value.
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1客户ID.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1客户编码.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1客户名称.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1联系人.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1手机.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1电话.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1传真.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1送货地址.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1业务员.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1合同编号.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1结账方式.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1送货车.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1单号.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1送货日期.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1备注.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1备注1.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1备注2.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1备注3.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1备注4.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1备注5.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1备注6.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1制表日期.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1制表人.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1状态.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1数量.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1总额.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1运费.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Panel1优惠.Visible = 读取Ini文件("Label", "显示", "", Ini文件路径).ToString()
+            ' Captions are guarded by "显示" but take their text from "内容", so a non-blank "显示" sets
+            ' every remark caption to "内容", even when "内容" is blank. The captions change only when
+            ' "显示" is non-blank.
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Label备注.Text = 读取Ini文件("Label", "内容", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Label1备注1.Text = 读取Ini文件("Label", "内容", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Label1备注2.Text = 读取Ini文件("Label", "内容", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Label1备注3.Text = 读取Ini文件("Label", "内容", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Label1备注4.Text = 读取Ini文件("Label", "内容", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Label1备注5.Text = 读取Ini文件("Label", "内容", "", Ini文件路径).ToString()
+            If 读取Ini文件("Label", "显示", "", Ini文件路径).ToString() <> "" Then Label1备注6.Text = 读取Ini文件("Label", "内容", "", Ini文件路径).ToString()
+            大小改变()
+        Catch ex As Exception
+            异常处理(ex)
+        End Try
+    End Sub
+
+
+End Class

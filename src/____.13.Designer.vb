@@ -1,0 +1,49 @@
+Partial Class 打印单据
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox1备注6 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1备注 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1备注1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1备注2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1送货车 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1备注6 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1备注5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1备注4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1备注3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1结账方式 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1单号 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1业务员 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1合同编号 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1送货日期 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1客户名称 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1联系人 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1手机 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1电话 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1传真 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1送货地址 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1客户ID As System.Windows.Forms.Panel
+    Friend WithEvents Panel1客户编码 As System.Windows.Forms.Panel
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents Button1版面控件设置 As System.Windows.Forms.Button
+    Friend WithEvents Panel1制表日期 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1制表人 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1状态 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1数量 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1总额 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1运费 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1优惠 As System.Windows.Forms.Panel
+    Friend WithEvents Button1送货车管理 As System.Windows.Forms.Button
+    Friend WithEvents Button1结账方式管理 As System.Windows.Forms.Button
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox1计算公式 As System.Windows.Forms.ComboBox
+    Friend WithEvents Column1序号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1编号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1产品名称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1数量 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1单位 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1单价 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1重量 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1金额 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1规格 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1型号 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

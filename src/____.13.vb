@@ -1,0 +1,372 @@
+Imports System.Text.RegularExpressions
+
+Partial Public Class 打印单据
+    Inherits Form
+
+    Private Sub 打印单据_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+
+            Me.Enabled = False
+            Call 英文帮助._设置窗体标题(Me.Handle, Me.Text)
+
+            Try
+                ' Renaming runs first because the template header overrides and the visibility
+                ' loop below both key on header text. A failure here is ignored and loading goes
+                ' on.
+                Call 重命名列()
+            Catch ex As Exception
+
+            End Try
+
+            Button1向下滚动.Visible = True
+            Button1向下滚动.Tag = ("恢复默认")
+            Button1向下滚动.Location = New Point(GroupBox1自定义字段.Location.X + (GroupBox1自定义字段.Width / 2), GroupBox1自定义字段.Location.Y + 8)
+            Button1向下滚动.Size = New Size(106, 10)
+            Button1向下滚动.Anchor = AnchorStyles.Top
+            Button1向下滚动.Image = My.Resources.向下滚动_Down_18px_16px_535054_easyicon_net
+            Button1向下滚动.FlatStyle = FlatStyle.Popup
+            AddHandler Button1向下滚动.Click, AddressOf onhover
+            Panel2自定义字段.Controls.Add(Button1向下滚动)
+            ' Index 0 puts the button at the front of the panel's z-order, so other children of
+            ' the panel do not cover it.
+            Panel2自定义字段.Controls.SetChildIndex(Button1向下滚动, 0)
+
+            自定义字段开始滚动 = True
+            Call 显示隐藏自定义字段()
+            Try
+                Call 控件显示隐藏()
+            Catch ex As Exception
+
+            End Try
+            If 英文帮助.fw("计算方式", "计算公式", "", 软件目录与文件).ToString <> "" Then
+                ' The saved value is a string turned into an index. A non-numeric or out-of-range
+                ' value throws, and the outer handler then skips the rest of the load.
+                ComboBox1计算公式.SelectedIndex = 英文帮助.fw("计算方式", "计算公式", "", 软件目录与文件).ToString
+            Else
+                ComboBox1计算公式.SelectedIndex = 0
+            End If
+            If 英文帮助.fw("打印尺寸", "宽", "", 软件目录与文件).ToString <> "" Then TextBox1打印尺寸宽.Text = 英文帮助.fw("打印尺寸", "宽", "", 软件目录与文件).ToString
+            If 英文帮助.fw("打印尺寸", "高", "", 软件目录与文件).ToString <> "" Then TextBox1打印尺寸高.Text = 英文帮助.fw("打印尺寸", "高", "", 软件目录与文件).ToString
+            If 英文帮助.fw("打印尺寸", "左移", "", 软件目录与文件).ToString <> "" Then TextBox1左移.Text = 英文帮助.fw("打印尺寸", "左移", "", 软件目录与文件).ToString
+            If 英文帮助.fw("打印尺寸", "上移", "", 软件目录与文件).ToString <> "" Then TextBox1上移.Text = 英文帮助.fw("打印尺寸", "上移", "", 软件目录与文件).ToString
+            If 英文帮助.fw("打印尺寸", "Excel模板产品名称宽度", "", 软件目录与文件).ToString <> "" Then TextBox1Excel模板产品名称宽度.Text = 英文帮助.fw("打印尺寸", "Excel模板产品名称宽度", "", 软件目录与文件).ToString
+            If 英文帮助.fw("打印", "打印方式", "", 软件目录与文件).ToString <> "" Then
+                ComboBox1打印方式.Text = 英文帮助.fw("打印", "打印方式", "", 软件目录与文件).ToString.Trim
+            Else
+                ' With no saved print mode, the first item is chosen and written back, so later
+                ' loads take the branch above.
+                ComboBox1打印方式.SelectedIndex = 0
+                Call 英文帮助.写入配置("打印", "打印方式", ComboBox1打印方式.Text.Trim, 软件目录与文件)
+            End If
+
+            If 英文帮助.fw("公司", "单号前缀", "", 软件目录与文件).ToString <> "" Then TextBox1单号前缀.Text = 英文帮助.fw("公司", "单号前缀", "", 软件目录与文件).ToString
+            If 英文帮助.fw("打印", "打印模板", "", 软件目录与文件).ToString <> "" Then TextBox1打印模板.Text = 英文帮助.fw("打印", "打印模板", "", 软件目录与文件).ToString
+            ' Contains also matches ".xlsx", so both Excel formats show the Excel panel and the
+            ' custom-label button.
+            If TextBox1打印模板.Text.Trim.ToLower.Contains(".xls") Then
+                Panel2xls设置.Visible = True
+                Button1邦定自定义标签.Visible = True
+            Else
+                Panel2xls设置.Visible = False
+                Button1邦定自定义标签.Visible = False
+            End If
+            Call 报表隐藏()
+            If 英文帮助.fw("打印", "制表人", "", 软件目录与文件).ToString <> "" Then TextBox1制表人.Text = 英文帮助.fw("打印", "制表人", "", 软件目录与文件).ToString
+
+            If 英文帮助.fw("纸张", "纸张大小", "", 软件目录与文件).ToString <> "" Then
+                ComboBox1纸张大小选择.Text = 英文帮助.fw("纸张", "纸张大小", "", 软件目录与文件).ToString
+            Else
+                ComboBox1纸张大小选择.Text = "A4"
+                Call 英文帮助.写入配置("纸张", "纸张大小", ComboBox1纸张大小选择.Text.Trim, 软件目录与文件)
+            End If
+            ' Only the custom paper size needs the width and height panel.
+            If ComboBox1纸张大小选择.Text = "自定义纸张大小" Then
+                Panel2纸张尺寸.Visible = True
+            Else
+                Panel2纸张尺寸.Visible = False
+            End If
+            Me.Refresh()
+            Call 读取公司资料()
+            Call 读取业务员()
+            ' Edit mode needs both the flag and a positive id. Anything else opens a new blank
+            ' note.
+            If 修改 = True And 修改订单id > 0 Then
+                订单ID = 修改订单id
+                Dim dt As DataTable = 数据库操作.Read("select * from 订单 where ID=" & 修改订单id)
+                If dt.Rows.Count > 0 Then
+                    For Each dr As DataRow In dt.Rows
+                        Dim 客户编码 As String = dr("客户编码").ToString
+                        RichTextBox1自定义字段.Text = dr("自定义字段").ToString
+                        If dr("打印模板").ToString.Trim <> "" Then
+                            TextBox1打印模板.Text = dr("打印模板").ToString
+                            If My.Computer.FileSystem.FileExists(英文帮助.软件目录 & "\" & TextBox1打印模板.Text.Trim) Then
+                                Dim 文件 As String = My.Computer.FileSystem.ReadAllText(英文帮助.软件目录 & "\" & TextBox1打印模板.Text.Trim)
+                                文件 = 英文帮助.去除内容(文件, 英文帮助.取标记("else"))
+                                Try
+                                    ' The 信息陈列 block holds comma-separated "n=Header" pairs. For
+                                    ' example, "2=Color" sets the header of column 自定义字段2 to
+                                    ' "Color". A pair with no "=", or a column name that does not
+                                    ' exist, throws; the error is reported and the remaining pairs
+                                    ' are skipped.
+                                    Dim str1 As String = 英文帮助.fz("@" & "信息陈列@", "@" & "信息陈列@", 文件)
+                                    For Each xin As String In str1.Split(",")
+                                        Dim 项 As String = xin.ToString.Trim
+                                        If 项 <> "" Then
+                                            If 项.Split("=")(0).Trim <> "" And 项.Split("=")(1).Trim <> "" Then
+                                                DataGridView1产品列表.Columns("自定义字段" & 项.Split("=")(0).Trim).HeaderText = 项.Split("=")(1)
+                                            End If
+                                        End If
+                                    Next
+                                Catch ex As Exception
+                                    错误提示(ex)
+                                End Try
+                            End If
+                        End If
+                        ' Empty amounts show as "0". Non-empty ones go through 小数点后两位.
+                        TextBox1运费.Text = "0"
+                        If dr("运费").ToString.Trim <> "" Then
+                            TextBox1运费.Text = 小数点后两位(Convert.ToDouble(dr("运费").ToString))
+                        End If
+                        TextBox1优惠.Text = "0"
+                        If dr("优惠").ToString.Trim <> "" Then
+                            TextBox1优惠.Text = 小数点后两位(Convert.ToDouble(dr("优惠").ToString))
+                        End If
+                        TextBox1优惠后总额.Text = "0"
+                        If dr("优惠后总额").ToString.Trim <> "" Then
+                            TextBox1优惠后总额.Text = 小数点后两位(Convert.ToDouble(dr("优惠后总额").ToString))
+                        End If
+                        TextBox1客户id.Text = 客户编码
+                        ' The order's 客户编码 column holds the 客户资料 row ID. The textbox above keeps
+                        ' that ID, and the readable code comes from 客户资料. An empty or non-numeric
+                        ' value makes Long.Parse throw, which ends the load in the outer handler.
+                        Dim dt1 As DataTable = 数据库操作.Read("select * from 客户资料 where ID=" & Long.Parse(客户编码))
+                        If dt1.Rows.Count > 0 Then
+                            TextBox1客户编码.Text = dt1.Rows(0)("客户编码").ToString
+                            TextBox1客户名称.Text = dt1.Rows(0)("客户名称").ToString
+                            TextBox1联系人.Text = dt1.Rows(0)("联系人").ToString
+                            TextBox1手机.Text = dt1.Rows(0)("手机").ToString
+                            TextBox1电话.Text = dt1.Rows(0)("电话").ToString
+                            TextBox2传真.Text = dt1.Rows(0)("传真").ToString
+                            TextBox1送货地址.Text = dt1.Rows(0)("送货地址").ToString
+                        End If
+                        Dim 业务员id As String = dr("业务员ID").ToString
+                        Dim dt2 As DataTable = 数据库操作.Read("select * from 业务员 where ID=" & Long.Parse(业务员id))
+                        If dt2.Rows.Count > 0 Then
+                            ComboBox1业务员.Text = dt2.Rows(0)("业务员名称").ToString
+                        End If
+                        TextBox2合同编号.Text = dr("合同编号").ToString.Trim
+                        Try
+                            DateTimePicker1送货日期.Value = dr("送货日期")
+                        Catch
+                        End Try
+                        ' In edit mode the list is not refilled from 设置, so the stored value shows
+                        ' only as text.
+                        ComboBox1结账方式.Items.Clear()
+                        ComboBox1结账方式.Text = dr("结账方式").ToString.Trim
+                        TextBox1单号.Text = dr("单号").ToString.Trim
+                        ComboBox1送货车.Text = dr("送货车").ToString.Trim
+                        TextBox1备注.Text = dr("备注").ToString.Trim
+                        TextBox1备注1.Text = dr("备注1").ToString.Trim
+                        TextBox1备注2.Text = dr("备注2").ToString.Trim
+                        TextBox1备注3.Text = dr("备注3").ToString.Trim
+                        TextBox1备注4.Text = dr("备注4").ToString.Trim
+                        TextBox1备注5.Text = dr("备注5").ToString.Trim
+                        TextBox1备注6.Text = dr("备注6").ToString.Trim
+                        TextBox1统计数量.Text = dr("统计数量").ToString
+                        ' Unlike the amounts above, an empty 统计总额 is passed straight to CDbl,
+                        ' which throws on it.
+                        TextBox1统计总额.Text = 小数点后两位(CDbl(dr("统计总额").ToString))
+                        Try
+                            TextBox1制表日期.Text = dr("制表日期")
+                        Catch
+                        End Try
+                        TextBox1制表人.Text = dr("制表人").ToString.Trim
+                        ComboBox1订单状态.Text = dr("订单状态").ToString
+                        Dim 产品ID As String = dr("产品ID").ToString
+                        ' Every 订单产品 row that shares the order's 产品ID belongs to this order.
+                        Dim dt5 As DataTable = 数据库操作.Read("select * from 订单产品 where 产品ID=" & Long.Parse(产品ID))
+                        If dt5.Rows.Count > 0 Then
+                            For Each dr5 As DataRow In dt5.Rows
+                                Dim cpmc As String = dr5("产品名称").ToString
+                                Dim cppc As String = ""
+                                Dim cksl As String = dr5("产品规格").ToString
+                                Dim cpdw As String = dr5("产品单位").ToString
+
+                                Dim fjcz As String = dr5("附加材质").ToString
+                                Dim gdjf As String = dr5("固定加价").ToString
+                                ' Passing the value through Double before storing it as a string
+                                ' normalises it. For example, "12.50" becomes "12.5".
+                                Dim cpje As String = Convert.ToDouble(dr5("产品单价").ToString)
+                                Dim sl As String = Convert.ToDouble(dr5("数量").ToString)
+                                Dim jine As String = dr5("金额").ToString
+
+                                Dim dg As String = dr5("打印规格").ToString
+                                Dim wkd As String = dr5("完扣料").ToString
+                                Dim zdf As String = dr5("自定义字段").ToString
+                                Dim zdf1 As String = dr5("自定义字段1").ToString
+                                Dim zdf2 As String = dr5("自定义字段2").ToString
+                                Dim zdf3 As String = dr5("自定义字段3").ToString
+                                Dim zdf4 As String = dr5("自定义字段4").ToString
+                                Dim zdf5 As String = dr5("自定义字段5").ToString
+                                Dim beizhu As String = dr5("产品备注").ToString
+                                Dim cpid As String = dr5("ID").ToString
+                                Dim cpbh As String = dr5("产品编号").ToString
+                                Dim bz As String = dr5("包装").ToString
+                                Dim js As String = dr5("件数").ToString
+                                Dim zl As String = dr5("重量").ToString
+                                Dim tjl As String = dr5("体积").ToString
+                                Dim ck As String = dr5("仓库").ToString
+                                Dim ph As String = dr5("批号").ToString
+                                ' Single quotes are doubled for the SQL literal. Only the first
+                                ' matching product supplies the short name, and with no match the
+                                ' short name stays blank.
+                                Dim dt3 As DataTable = 数据库操作.Read("select * from 产品资料 where 产品名称='" & cpmc.Replace("'", "''") & "'")
+                                If dt3.Rows.Count > 0 Then
+                                    cppc = dt3.Rows(0)("产品简称").ToString
+                                End If
+                                ' The argument order must follow the grid's column order. The
+                                ' first cell is a running number taken from the current RowCount.
+                                DataGridView1产品列表.Rows.Add(DataGridView1产品列表.RowCount + 1, cpmc, cppc, fjcz, cpdw, cpje, gdjf, sl, cksl, ph, jine, zdf4, js, bz, zl, cpid, zdf5, beizhu, cpbh, tjl, ck, dg, wkd, zdf, zdf1, zdf2, zdf3)
+                            Next
+                        End If
+                    Next
+                End If
+            Else
+                TextBox1制表日期.Text = DateTime.Now.ToString("yyyy-MM-dd")
+                If 英文帮助.制表人.Trim <> "" Then
+                    TextBox1制表人.Text = 英文帮助.制表人
+                End If
+                ' A new note starts with one blank row for entry.
+                DataGridView1产品列表.Rows.Add("", "", "", "", "", "", "", "")
+                ComboBox1送货车.Items.Clear()
+                ComboBox1结账方式.Items.Clear()
+                Dim dt As DataTable = 数据库操作.Read("select * from 设置")
+                If dt.Rows.Count > 0 Then
+
+                    Dim 结账方式 As String = dt.Rows(0)("结账方式").ToString.Trim
+                    ' 设置 stores the options separated by "|". For example, "现金|月结|" gives two
+                    ' items, and blank parts are skipped. Without a "|", the whole value is added
+                    ' as one item, even when it is empty.
+                    If 结账方式.Contains("|") Then
+                        For Each xin As String In 结账方式.Split("|")
+                            If xin.ToString.Trim <> "" Then
+                                ComboBox1结账方式.Items.Add(xin.Trim)
+                            End If
+                        Next
+                    Else
+                        ComboBox1结账方式.Items.Add(结账方式)
+                    End If
+                    Dim 送货车 As String = dt.Rows(0)("送货车").ToString.Trim
+                    If 送货车.Contains("|") Then
+                        For Each xin As String In 送货车.Split("|")
+                            If xin.ToString.Trim <> "" Then
+                                ComboBox1送货车.Items.Add(xin.Trim)
+                            End If
+                        Next
+                    Else
+                        ComboBox1送货车.Items.Add(送货车)
+                    End If
+                End If
+                ' This needs ComboBox1订单状态 to already hold at least one item.
+                ComboBox1订单状态.SelectedIndex = 0
+
+                If My.Computer.FileSystem.FileExists(英文帮助.软件目录 & "\" & TextBox1打印模板.Text.Trim) Then
+                    Dim zd As String = ""
+                    Dim 文件 As String = My.Computer.FileSystem.ReadAllText(英文帮助.软件目录 & "\" & TextBox1打印模板.Text.Trim)
+                    文件 = 英文帮助.去除内容(文件, 英文帮助.取标记("else"))
+                    ' Every custom-label tag in the template is collected into a comma-terminated
+                    ' list. For example, two matches give "a,b,".
+                    Dim matchs0 As MatchCollection = 英文帮助.正则匹配("@" & "自定义标签", "@" & "", 文件)
+                    If matchs0.Count > 0 Then
+                        For i As Integer = 0 To matchs0.Count - 1
+                            zd &= matchs0(i).Value.ToString & ","
+                        Next
+                        RichTextBox1自定义字段.Text = zd
+                    End If
+                    Try
+                        Dim str1 As String = 英文帮助.fz("@" & "信息陈列@", "@" & "信息陈列@", 文件)
+                        For Each xin As String In str1.Split(",")
+                            Dim 项 As String = xin.ToString.Trim
+                            If 项 <> "" Then
+                                If 项.Split("=")(0).Trim <> "" And 项.Split("=")(1).Trim <> "" Then
+                                    DataGridView1产品列表.Columns("自定义字段" & 项.Split("=")(0).Trim).HeaderText = 项.Split("=")(1)
+                                End If
+                            End If
+                        Next
+                    Catch ex As Exception
+                        错误提示(ex)
+                    End Try
+                    Try
+                        ' A footer label is replaced only when its block in the template is not
+                        ' blank. Otherwise the designer text stays.
+                        Dim sj1 As String = 英文帮助.fz("@" & "页脚备注1@", "@" & "页脚备注1@", 文件)
+                        If sj1.Trim <> "" Then Label1备注1.Text = sj1
+                        Dim sj2 As String = 英文帮助.fz("@" & "页脚备注2@", "@" & "页脚备注2@", 文件)
+                        If sj2.Trim <> "" Then Label1备注2.Text = sj2
+                        Dim sj3 As String = 英文帮助.fz("@" & "页脚备注3@", "@" & "页脚备注3@", 文件)
+                        If sj3.Trim <> "" Then Label1备注3.Text = sj3
+                        Dim sj4 As String = 英文帮助.fz("@" & "页脚备注4@", "@" & "页脚备注4@", 文件)
+                        If sj4.Trim <> "" Then Label1备注4.Text = sj4
+                        Dim sj5 As String = 英文帮助.fz("@" & "页脚备注5@", "@" & "页脚备注5@", 文件)
+                        If sj5.Trim <> "" Then Label1备注5.Text = sj5
+                        Dim sj6 As String = 英文帮助.fz("@" & "页脚备注6@", "@" & "页脚备注6@", 文件)
+                        If sj6.Trim <> "" Then Label1备注6.Text = sj6
+                    Catch ex As Exception
+                        错误提示(ex)
+                    End Try
+                End If
+            End If
+            ' Column visibility is stored per header text. A header seen for the first time is
+            ' shown and saved as True. Headers that still contain 自定义字段1 are left out of the menu
+            ' and the config.
+            For i As Integer = 0 To DataGridView1产品列表.ColumnCount - 1
+                Dim a As String = DataGridView1产品列表.Columns(i).HeaderText.ToString.Replace("通用自定义字段1", "")
+                If a.Contains("自定义字段1") = False And a.Contains("通用自定义字段1") = False And a.ToString <> "通用自定义字段1" Then '包含固定邦定的字段名，不显示悬赏菜单
+                    If 英文帮助.fw("自定义字段1", a, "", 英文帮助.自定义字段配置文件).ToString <> "" Then
+                        ' A stored value that is not a boolean makes CBool throw, and the outer
+                        ' handler then stops the load.
+                        If CBool(英文帮助.fw("自定义字段1", a, "", 英文帮助.自定义字段配置文件).ToString) Then
+                            添加右键菜单(a, "显示")
+                            显示隐藏列(a, True)
+                        Else
+                            添加右键菜单(a, "")
+                            显示隐藏列(a, False)
+                        End If
+                    Else
+                        添加右键菜单(a, "隐藏列")
+                        英文帮助.写入配置("自定义字段1", a, True, 英文帮助.自定义字段配置文件)
+                        显示隐藏列(a, True)
+                    End If
+                End If
+            Next
+            Try
+                If My.Computer.FileSystem.FileExists(英文帮助.fb) Then
+                    For i As Integer = 0 To DataGridView1产品列表.ColumnCount - 1
+                        ' Order is keyed by column Name, not header text, so renamed headers keep
+                        ' their position. An out-of-range index throws, is reported, and leaves
+                        ' the remaining columns unordered.
+                        If 英文帮助.fw("排序", DataGridView1产品列表.Columns(i).Name, "", 英文帮助.fb).ToString <> "" Then
+                            DataGridView1产品列表.Columns(i).DisplayIndex = 英文帮助.fw("排序", DataGridView1产品列表.Columns(i).Name, "", 英文帮助.fb).ToString
+                        End If
+                    Next
+                End If
+            Catch ex As Exception
+                错误提示(ex)
+            End Try
+            打印单据程序启动完 = True
+            ' The tip timer runs only for new notes, firing after one second.
+            If 修改 = False Then
+                Timer1提示.Interval = 1000
+                Timer1提示.Enabled = True
+            End If
+
+            Me.Refresh()
+        Catch ex As Exception
+            错误提示(ex)
+        End Try
+        ' This sits after the outer Catch, so the form is re-enabled whether or not loading
+        ' failed.
+        Me.Enabled = True
+    End Sub
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form2_批量导入产品
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox1第一行为标题 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents ListBox1单位 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox1规格 As System.Windows.Forms.ListBox
+    Friend WithEvents Button1重新读取 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox1表名 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1雷达效果 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel2EXCEL文件批量导入 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox1判断重复条件 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox1批量导入判断_条码 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1批量导入判断_拼音编码 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1批量导入判断_商品名称 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label25导入状态 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox1产品图片前缀 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1产品图片后缀 As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ComboBox重量 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox规格 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox产地 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox销售价1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox成本价 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox条码 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox所属分类 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox拼音编码 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox单位 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox1产品图片地址 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox产品名称 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox型号 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button1确定开始批量导入 As System.Windows.Forms.Button
+End Class

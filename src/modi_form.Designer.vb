@@ -1,0 +1,4 @@
+Partial Class 修改模板
+    Inherits System.Windows.Forms.Form
+
+End Class
