@@ -33,7 +33,7 @@ Partial Public Class Form1
             ' button, and the next call toggles the splitter.
             _inFullScreen = False
         Catch ex As Exception
-            MsgBoxEx(ex)
+            错误处理(ex)
         End Try
     End Sub
 
@@ -55,7 +55,7 @@ Partial Public Class Form1
             当前.BackgroundImage = PictureBox2菜单背景.Image
             当前.BackgroundImageLayout = ImageLayout.Stretch
         Catch ex As Exception
-            MsgBoxEx(ex)
+            错误处理(ex)
         End Try
     End Sub
     '分页

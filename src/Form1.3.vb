@@ -21,7 +21,7 @@ Partial Public Class Form1
 
     Sub 读取订单(sqlstr As String)
         Try
-            Dim dt As DataTable = SqlHelper.CreateDataTable("select id as 订单id,* from wms_ckd where " + sqlstr + "")
+            Dim dt As DataTable = 查询表("select id as 订单id,* from wms_ckd where " + sqlstr + "")
 
             If dt.Rows.Count > 0 Then
                 Column1单号.DataPropertyName = "ddno"
@@ -61,7 +61,7 @@ Partial Public Class Form1
                 End If
             End If
         Catch ex As Exception
-            WorkVAR.ShowError(ex)
+            错误处理(ex)
         End Try
     End Sub
 

@@ -136,4 +136,14 @@ Partial Public Class Form1
     Friend WithEvents 输入注册码ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripStatusLabel1使用教程 As System.Windows.Forms.ToolStripStatusLabel
 
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        更新()
+    End Sub
+
+    ''' <summary>把 读取订单 读出的表交给分页表格。</summary>
+    Sub 调用合计()
+        数据表 = CITwpgaDdW
+        读取()
+    End Sub
+
 End Class

@@ -16,7 +16,16 @@ Partial Friend Class FormsApplication
 
     <DebuggerStepThrough()> _
     Protected Overrides Sub OnCreateMainForm()
-        Me.MainForm = My.Forms.DeliveryNoteForm
+        Me.MainForm = My.Forms.Form1
+    End Sub
+
+    Protected Overrides Sub OnCreateSplashScreen()
+        Me.SplashScreen = My.Forms.程序启动
+    End Sub
+
+    <STAThread()> _
+    Shared Sub Main(ByVal args As String())
+        Call New FormsApplication().Run(args)
     End Sub
 
 End Class

@@ -1,0 +1,34 @@
+-- 发货单打印软件的数据库结构：数据库文件不存在时由 数据访问.连接字符串 建立。
+
+-- 发货单（订单）与它的产品行（详情.费用ID = 订单.id）
+CREATE TABLE 订单 (id INTEGER PRIMARY KEY AUTOINCREMENT, 编号 TEXT, 单据 TEXT, 合同 TEXT, 结账方式 TEXT, 客户id TEXT, 状态 TEXT, 送货车 TEXT,
+  送货地址 TEXT, 送货日期 TEXT, 物流 TEXT, 制表人 TEXT, 制表日期 TEXT DEFAULT (datetime('now','localtime')), 总额 REAL, 数量 REAL, 运费 REAL, 优惠 REAL,
+  优惠后总额 REAL, 打印模板 TEXT, 自定义 TEXT, 备注 TEXT, 备注1 TEXT, 备注2 TEXT, 备注3 TEXT, 备注4 TEXT, 备注5 TEXT, 备注6 TEXT);
+CREATE TABLE 详情 (id INTEGER PRIMARY KEY AUTOINCREMENT, 费用ID INTEGER, 客户ID TEXT, 名称 TEXT, 编号 TEXT, 单位 TEXT, 金额 REAL, 单价 REAL, 型号 TEXT,
+  数量 REAL, 厚度 TEXT, 备注1 TEXT, 备注2 TEXT, 备注3 TEXT, 备注4 TEXT, 备注5 TEXT, 备注6 TEXT, 备注7 TEXT, 备注8 TEXT, 备注9 TEXT, 备注10 TEXT,
+  备注11 TEXT, 备注12 TEXT, 备注13 TEXT, 备注14 TEXT, 备注15 TEXT, 备注16 TEXT, 备注17 TEXT);
+
+-- 客户与客户分类（SJid 为上级分类的 ID，0 为顶级）
+CREATE TABLE 客户资料表 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 客户编码 TEXT, 客户名称 TEXT, 拼音编码 TEXT, 联系人 TEXT, 手机 TEXT, 电话 TEXT, 传真 TEXT,
+  送货地址 TEXT, 更多送货地址 TEXT, QQ TEXT, 邮箱 TEXT, 网站 TEXT, 法人代表 TEXT, 开户银行 TEXT, 银行开户名称 TEXT, 银行帐号 TEXT, 注册资金 TEXT,
+  公司类型 TEXT, 所属分类 TEXT, 业务员ID TEXT, 备注 TEXT, 自定义1 TEXT, 自定义2 TEXT, 自定义3 TEXT, 自定义4 TEXT, 自定义5 TEXT, 自定义6 TEXT);
+CREATE TABLE All_Type (ID INTEGER PRIMARY KEY AUTOINCREMENT, ClassName TEXT, SJid INTEGER DEFAULT 0);
+
+-- 产品、产品分类与产品属性列表（内容 以 "|" 连接）
+CREATE TABLE 产品表 (索引 INTEGER PRIMARY KEY AUTOINCREMENT, 产品名称 TEXT, 拼音编码 TEXT, 所属分类 TEXT, 型号 TEXT, 规格 TEXT, 单位 TEXT, 色泽 TEXT,
+  产地 TEXT, 供应商 TEXT, 材质 TEXT, 包装方式 TEXT, 条码 TEXT, 重量 TEXT, 成本价 REAL, 销售价 REAL, 销售价2 REAL, 是否系列 TEXT, 产品图片 TEXT,
+  自定义1 TEXT, 自定义2 TEXT, 自定义3 TEXT, 自定义4 TEXT, 自定义5 TEXT, 自定义6 TEXT);
+CREATE TABLE 分类 (ID INTEGER PRIMARY KEY AUTOINCREMENT, ClassName TEXT, SJid INTEGER DEFAULT 0);
+CREATE TABLE 产品属性 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 属性 TEXT, 内容 TEXT);
+CREATE TABLE 产品属性表 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 产地 TEXT, 单位 TEXT, 供应商 TEXT, 规格 TEXT, 色泽 TEXT, 型号 TEXT);
+
+-- 公司资料（只有一行）、部门、职务、业务员
+CREATE TABLE companydata (id INTEGER PRIMARY KEY AUTOINCREMENT, 公司全称 TEXT, 公司简称 TEXT, 英文名 TEXT, 法人 TEXT, 地址 TEXT, 电话 TEXT, 傅真 TEXT,
+  mobile TEXT, qq TEXT, Email TEXT, 网站 TEXT, 公司商标 TEXT, 开户名称 TEXT, 开户银行 TEXT, 银行帐户 TEXT, 税务号 TEXT);
+INSERT INTO companydata (公司全称) VALUES ('');
+CREATE TABLE bubenzhanghao (id INTEGER PRIMARY KEY AUTOINCREMENT, 部门名称 TEXT, 上级部门 INTEGER DEFAULT 0);
+CREATE TABLE tb_zhiWu (职务ID INTEGER PRIMARY KEY AUTOINCREMENT, 职务名称 TEXT);
+CREATE TABLE 业务员 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 姓名 TEXT);
+
+-- 结账方式与送货车列表（"|" 连接，只有一行）
+CREATE TABLE 自定义 (id INTEGER PRIMARY KEY AUTOINCREMENT, 结账方式 TEXT, 送货车 TEXT);

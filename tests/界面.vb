@@ -1,0 +1,46 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' 测试辅助：在 STA 线程上运行界面代码，并替用户回答其间弹出的消息框。
+''' </summary>
+Public Module 界面
+
+    ''' <summary>测试中弹出过的消息框的文字。</summary>
+    Public ReadOnly 消息 As New List(Of String)
+
+    ''' <summary>运行 动作；其间每个消息框都以 答复 关闭。动作里的异常在测试线程上重新抛出。</summary>
+    Public Sub 运行(ByVal 动作 As Action, Optional ByVal 答复 As DialogResult = DialogResult.OK)
+        Dim 错误 As Exception = Nothing
+        消息.Clear()
+        Dim 线程 As New Thread(
+            Sub()
+                Dim 定时器 As New System.Windows.Forms.Timer With {.Interval = 100}
+                AddHandler 定时器.Tick, Sub() 回答消息框(答复)
+                定时器.Start()
+                Try
+                    动作()
+                    Application.DoEvents()
+                Catch ex As Exception
+                    错误 = ex
+                Finally
+                    定时器.Dispose()
+                End Try
+            End Sub)
+        线程.SetApartmentState(ApartmentState.STA)
+        线程.Start()
+        线程.Join()
+        If 错误 IsNot Nothing Then Throw New TargetInvocationException(错误)
+    End Sub
+
+    Private Sub 回答消息框(ByVal 答复 As DialogResult)
+        For Each 窗体 As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim 文字 As FieldInfo = 窗体.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If 文字 IsNot Nothing AndAlso 窗体.Visible Then
+                消息.Add(CStr(文字.GetValue(窗体)))
+                窗体.DialogResult = 答复
+            End If
+        Next
+    End Sub
+
+End Module
