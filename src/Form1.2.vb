@@ -16,8 +16,8 @@ Partial Public Class Form1
             ' must stay the same or the toggle stops switching.
             If 折叠按钮.Text = Chr(22686) & Chr(64) Then
                 If Not _inFullScreen Then
-                    ' A distance of 1 hides the menu; 180 restores its width.
-                    SplitContainer1.SplitterDistance = 1
+                    ' The smallest distance the splitter allows hides the menu; 180 restores its width.
+                    SplitContainer1.SplitterDistance = SplitContainer1.Panel1MinSize
                     折叠按钮.Text = Chr(22825) & Chr(64)
                 End If
                 折叠按钮.Location = New Drawing.Point(SplitContainer1.Panel1.Right - 8, SplitContainer1.Panel1.Height / 2)

@@ -19,9 +19,9 @@ Partial Public Class Form1
 
     Dim CITwpgaDdW As DataTable
 
-    Sub 读取订单(sqlstr As String)
+    Sub 读取订单(sqlstr As String, ParamArray 参数() As Object)
         Try
-            Dim dt As DataTable = 查询表("select id as 订单id,* from wms_ckd where " + sqlstr + "")
+            Dim dt As DataTable = 查询表("select id as 订单id,* from wms_ckd where " + sqlstr + "", 参数)
 
             If dt.Rows.Count > 0 Then
                 Column1单号.DataPropertyName = "ddno"

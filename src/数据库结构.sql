@@ -32,3 +32,9 @@ CREATE TABLE 业务员 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 姓名 TEXT);
 
 -- 结账方式与送货车列表（"|" 连接，只有一行）
 CREATE TABLE 自定义 (id INTEGER PRIMARY KEY AUTOINCREMENT, 结账方式 TEXT, 送货车 TEXT);
+
+-- 主窗口的历史单据列表（读取订单）用英文列名读订单，连同客户与业务员
+CREATE VIEW wms_ckd AS SELECT o.id AS id, o.编号 AS ddno, o.送货日期 AS psdate, o.状态 AS bstart, y.姓名 AS pp1, c.客户名称 AS Company,
+  c.联系人 AS name, c.手机 AS mobile, o.总额 AS summoney, o.备注 AS comment, o.备注1 AS pp2, o.备注2 AS pp4, o.备注3 AS pp5, o.备注4 AS pp6,
+  o.备注5 AS pp7, o.备注6 AS pp8, o.客户id AS 客户id, o.物流 AS 业务员id, o.制表日期 AS 制表日期
+  FROM 订单 o LEFT JOIN 客户资料表 c ON c.ID = o.客户id LEFT JOIN 业务员 y ON y.ID = o.物流;

@@ -33,11 +33,20 @@ Public Module 数据访问
         Return sql
     End Function
 
+    ''' <summary>把 参数 依次作为 @p0、@p1 … 交给命令。</summary>
+    Private Function 建命令(ByVal sql As String, ByVal 连接 As SqliteConnection, ByVal 参数() As Object) As SqliteCommand
+        Dim 结果 As New SqliteCommand(改写SQL(sql), 连接)
+        For i As Integer = 0 To 参数.Length - 1
+            结果.Parameters.AddWithValue("@p" & i, 参数(i))
+        Next
+        Return 结果
+    End Function
+
     ''' <summary>执行查询，结果放进一张表。</summary>
-    Public Function 查询表(ByVal sql As String) As DataTable
+    Public Function 查询表(ByVal sql As String, ByVal ParamArray 参数() As Object) As DataTable
         Dim 表 As New DataTable
         Using 连接 As New SqliteConnection(连接字符串())
-            Using 适配器 As New SqliteDataAdapter(改写SQL(sql), 连接)
+            Using 适配器 As New SqliteDataAdapter(建命令(sql, 连接, 参数))
                 适配器.Fill(表)
             End Using
         End Using
@@ -45,11 +54,11 @@ Public Module 数据访问
     End Function
 
     ''' <summary>执行不返回结果的 SQL，给出受影响的行数。</summary>
-    Public Function SQL执行(ByVal sql As String) As Integer
+    Public Function SQL执行(ByVal sql As String, ByVal ParamArray 参数() As Object) As Integer
         Using 连接 As New SqliteConnection(连接字符串())
             连接.Open()
-            Using 命令 As New SqliteCommand(改写SQL(sql), 连接)
-                Return 命令.ExecuteNonQuery()
+            Using 执行 As SqliteCommand = 建命令(sql, 连接, 参数)
+                Return 执行.ExecuteNonQuery()
             End Using
         End Using
     End Function

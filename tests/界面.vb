@@ -8,11 +8,14 @@ Public Module 界面
 
     ''' <summary>测试中弹出过的消息框的文字。</summary>
     Public ReadOnly 消息 As New List(Of String)
+    ''' <summary>测试中以模态方式打开过的其他窗体的类名；它们都以 Cancel 关闭。</summary>
+    Public ReadOnly 对话框 As New List(Of String)
 
     ''' <summary>运行 动作；其间每个消息框都以 答复 关闭。动作里的异常在测试线程上重新抛出。</summary>
     Public Sub 运行(ByVal 动作 As Action, Optional ByVal 答复 As DialogResult = DialogResult.OK)
         Dim 错误 As Exception = Nothing
         消息.Clear()
+        对话框.Clear()
         Dim 线程 As New Thread(
             Sub()
                 Dim 定时器 As New System.Windows.Forms.Timer With {.Interval = 100}
@@ -33,12 +36,24 @@ Public Module 界面
         If 错误 IsNot Nothing Then Throw New TargetInvocationException(错误)
     End Sub
 
+    ''' <summary>调用 对象 的非公开方法（如控件的 OnClick 或窗体的事件处理），就像事件发生了一样。</summary>
+    Public Sub 引发(ByVal 对象 As Object, ByVal 方法 As String, ParamArray ByVal 参数() As Object)
+        Dim 类型 As Type = 对象.GetType()
+        Do Until 类型.GetMethod(方法, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly) IsNot Nothing
+            类型 = 类型.BaseType
+        Loop
+        类型.GetMethod(方法, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).Invoke(对象, 参数)
+    End Sub
+
     Private Sub 回答消息框(ByVal 答复 As DialogResult)
         For Each 窗体 As Form In Application.OpenForms.Cast(Of Form).ToList()
             Dim 文字 As FieldInfo = 窗体.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If 文字 IsNot Nothing AndAlso 窗体.Visible Then
                 消息.Add(CStr(文字.GetValue(窗体)))
                 窗体.DialogResult = 答复
+            ElseIf 窗体.Modal Then
+                对话框.Add(窗体.GetType().Name)
+                窗体.DialogResult = DialogResult.Cancel
             End If
         Next
     End Sub
