@@ -272,6 +272,21 @@ Partial Public Class Form1
         注册窗口.ShowDialog()
     End Sub
 
+    Private Sub ToolStripButton1公司资料_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1公司资料.Click
+        Dim 窗口 As New 公司资料
+        窗口.ShowDialog()
+    End Sub
+
+    Private Sub ToolStripButton1员工管理_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1员工管理.Click
+        Dim 窗口 As New 部门管理
+        窗口.ShowDialog()
+    End Sub
+
+    Private Sub ToolStripButton1系统设置_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1系统设置.Click
+        Dim 窗口 As New 职务
+        窗口.ShowDialog()
+    End Sub
+
     Private Sub ToolStripStatusLabel1硬盘号_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripStatusLabel1硬盘号.Click
         Clipboard.SetText(MachineCode)
         提示信息(MachineCode)

@@ -6,7 +6,7 @@ Public Class 职务
             ' Cleared first so that an empty table leaves the grid blank instead of still showing
             ' the previous rows.
             DataGridView1.DataSource = Nothing
-            Dim dt As DataTable = DataConnection.CreateDatatable("select * from tb_zhiWu")
+            Dim dt As DataTable = 查询表("select * from tb_zhiWu")
             If dt.Rows.Count > 0 Then
                 Me.职务ID.DataPropertyName = "职务ID"
                 Me.职务名称.DataPropertyName = "职务名称"
@@ -21,23 +21,23 @@ Public Class 职务
     Private Sub Button1确定添加_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1确定添加.Click
         Try
             If TextBox1职务名称.Text.Trim() = "" Then
-                SystemSpeech.SpeechNotice("请输入职务名称！")
+                提示信息("请输入职务名称！")
                 Exit Sub
             End If
             Dim rightname As String = TextBox1职务名称.Text.Trim()
             ' Single quotes are doubled to keep the name inside the SQL literal, e.g. O'Neil
             ' becomes O''Neil.
-            Dim dt As DataTable = DataConnection.CreateDatatable("select * from tb_zhiWu where 职务名称='" & Replace(rightname, "'", "''") & "'")
+            Dim dt As DataTable = 查询表("select * from tb_zhiWu where 职务名称='" & Replace(rightname, "'", "''") & "'")
             If dt.Rows.Count > 0 Then  '此栏位的值已经存在
-                SystemSpeech.SpeechNotice("职务已经存在,不能重复添加！")
+                提示信息("职务已经存在,不能重复添加！")
                 Exit Sub
             End If
-            ' Only the name is supplied; this insert never gives a value for 职务ID.
-            DataConnection.executenonreturnsql("insert into tb_zhiWu values('" & Replace(rightname, "'", "''") & "')")
+            ' 职务ID is given by the database.
+            SQL执行("insert into tb_zhiWu(职务名称) values('" & Replace(rightname, "'", "''") & "')")
             TextBox1职务名称.Text = ""
             读取职务()
         Catch ex As Exception
-            SystemSpeech.SpeechERROR(ex)
+            错误处理(ex)
         End Try
     End Sub
 
@@ -46,17 +46,17 @@ Public Class 职务
         Try
             读取职务()
         Catch ex As Exception
-            SystemSpeech.SpeechERROR(ex)
+            错误处理(ex)
         End Try
     End Sub
 
     Private Sub 删除选中职务ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除选中职务ToolStripMenuItem.Click
         Try
             Dim rightname As String = Me.DataGridView1.CurrentRow.Cells("职务名称").Value
-            DataConnection.executenonreturnsql("delete from tb_zhiWu where 职务名称='" & Replace(rightname, "'", "''"))
+            SQL执行("delete from tb_zhiWu where 职务名称='" & Replace(rightname, "'", "''") & "'")
             读取职务()
         Catch ex As Exception
-            SystemSpeech.SpeechERROR(ex)
+            错误处理(ex)
         End Try
     End Sub
 

@@ -20,33 +20,36 @@ Public Class 部门管理
     End Sub
     Private Sub 部门管理_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Common.FormHelper.SetWindowTheme(Me.Handle, Me.Text)
+            设置窗体标题(Me.Handle, Me.Text)
             读取部门()
         Catch ex As Exception
-            Common.FormHelper.ShowError(ex)
+            错误处理(ex)
         End Try
     End Sub
     Public Sub 读取部门()
         Try
             ComboBox1所属部门.Items.Clear()
             ' Value "0" stands for the top level and matches the root filter used in 加载子部门.
-            ComboBox1所属部门.Items.Add(New Common.FormHelper.ComboBoxItem("顶级权限", "0"))
-            Common.FormHelper.InitComboBoxText(ComboBox1所属部门, 0, "")
+            ComboBox1所属部门.Items.Add(New 下拉项目("顶级权限", "0"))
+            ComboBox1所属部门.SelectedIndex = 0
         Catch ex As Exception
-            Common.FormHelper.ShowError(ex)
+            错误处理(ex)
         End Try
 
         Try
             TreeView1部门列表.Nodes.Clear()
         Catch ex As Exception
-            Common.FormHelper.ShowError(ex)
+            错误处理(ex)
         End Try
         Try
-            Dim dt As DataTable = MySql.DB.n_rst("select * from bubenzhanghao")
+            Dim dt As DataTable = 查询表("select * from bubenzhanghao")
+            For Each 行 As DataRow In dt.Rows
+                ComboBox1所属部门.Items.Add(New 下拉项目(行("部门名称").ToString, 行("id").ToString))
+            Next
             加载子部门(0, TreeView1部门列表.Nodes, dt)
             TreeView1部门列表.ExpandAll()
         Catch ex As Exception
-            Common.FormHelper.ShowError(ex)
+            错误处理(ex)
         End Try
     End Sub
     Private Sub Button1确定添加_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1确定添加.Click
@@ -60,20 +63,20 @@ Public Class 部门管理
                 ' Tag.
                 If Button1确定添加.Tag Is Nothing Then
                     ' Single quotes are doubled to fit inside the SQL string literal.
-                    MySql.DB.n_exec("insert into bubenzhanghao (部门名称,上级部门) values('" & TextBox1部门名称.Text.Trim.Replace("'", "''") & "','" & CType(ComboBox1所属部门.SelectedItem, Common.FormHelper.ComboBoxItem).GetValue & "')")
-                    Common.FormHelper.ShowMessage("部门添加成功！")
+                    SQL执行("insert into bubenzhanghao (部门名称,上级部门) values('" & TextBox1部门名称.Text.Trim.Replace("'", "''") & "','" & CType(ComboBox1所属部门.SelectedItem, 下拉项目).值 & "')")
+                    提示信息("部门添加成功！")
                 Else
-                    MySql.DB.n_exec("update bubenzhanghao set 部门名称='" & TextBox1部门名称.Text.Trim.Replace("'", "''") & "',上级部门=" & CType(ComboBox1所属部门.SelectedItem, Common.FormHelper.ComboBoxItem).GetValue & " where id=" & Button1确定添加.Tag)
+                    SQL执行("update bubenzhanghao set 部门名称='" & TextBox1部门名称.Text.Trim.Replace("'", "''") & "',上级部门=" & CType(ComboBox1所属部门.SelectedItem, 下拉项目).值 & " where id=" & Button1确定添加.Tag)
                     ' Reset to add mode so the next save inserts instead of updating.
                     Button1确定添加.Tag = Nothing
                     Button1确定添加.Text = "保存"
-                    Common.FormHelper.ShowMessage("部门修改完成！")
+                    提示信息("部门修改完成！")
                 End If
                 TextBox1部门名称.Text = ""
                 读取部门()
             End If
         Catch ex As Exception
-            Common.FormHelper.ShowError(ex)
+            错误处理(ex)
         End Try
     End Sub
 
@@ -85,13 +88,13 @@ Public Class 部门管理
             Button1确定添加.Tag = ss(0)
             Button1确定添加.Text = "保存修改"
             For i As Integer = 0 To ComboBox1所属部门.Items.Count - 1
-                Dim dt As Integer = CType(CType(ComboBox1所属部门.Items(i), Common.FormHelper.ComboBoxItem).GetValue, Integer)
+                Dim dt As Integer = CType(CType(ComboBox1所属部门.Items(i), 下拉项目).值, Integer)
                 If dt = ss(1) Then
-                    ComboBox1所属部门.Text = CType(ComboBox1所属部门.Items(i), Common.FormHelper.ComboBoxItem).GetText
+                    ComboBox1所属部门.Text = CType(ComboBox1所属部门.Items(i), 下拉项目).文本
                 End If
             Next
         Catch ex As Exception
-            Common.FormHelper.ShowError(ex)
+            错误处理(ex)
         End Try
 
     End Sub
@@ -102,18 +105,18 @@ Public Class 部门管理
             Dim idss As Integer = CType(ids(0), Integer)
             ' Only this row is deleted. Rows below it stay in the table, but they drop out of the
             ' tree on the next reload.
-            MySql.DB.n_exec("delete from bubenzhanghao where id=" & idss)
+            SQL执行("delete from bubenzhanghao where id=" & idss)
             TreeView1部门列表.Nodes.Remove(TreeView1部门列表.SelectedNode)
             For i As Integer = 0 To ComboBox1所属部门.Items.Count - 1
-                Dim dt As Integer = CType(CType(ComboBox1所属部门.Items(i), Common.FormHelper.ComboBoxItem).GetValue, Integer)
+                Dim dt As Integer = CType(CType(ComboBox1所属部门.Items(i), 下拉项目).值, Integer)
                 If dt = ids(0) Then
                     ComboBox1所属部门.Items.RemoveAt(i)
                     Exit For
                 End If
             Next
-            Common.FormHelper.ShowMessage("删除成功")
+            提示信息("删除成功")
         Catch ex As Exception
-            Common.FormHelper.ShowError(ex)
+            错误处理(ex)
         End Try
     End Sub
 

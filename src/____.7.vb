@@ -26,18 +26,16 @@ Public Class 公司资料
             Dim youxiang As String = TextBox1email.Text.Trim 'email
             Dim shouji As String = TextBox1手机.Text.Trim '手机
 
-            ' There is no WHERE clause, so every row of companydata is overwritten and the table
-            ' is kept as a single record. On an empty table nothing is stored, though success is
-            ' still shown.
+            ' There is no WHERE clause: the schema keeps companydata as a single record.
             SelectList = "update companydata set qq='" + SqlText(qq) + "',傅真='" + SqlText(chuanzhen) + "',地址='" + SqlText(dizhi) + "',电话='" + SqlText(dianhua) + "',法人='" + SqlText(faren) + "',公司商标='" + SqlText(shangbiao) + "',公司简称='" + SqlText(jiancheng) + "',公司全称='" + SqlText(quancheng) + "',开户名称='" + SqlText(kaihumingcheng) + "',开户银行='" + SqlText(kaihuyinhang) + "',税务号='" + SqlText(shuiwuhao) + "',网站='" + SqlText(wangzhan) + "',银行帐户='" + SqlText(yinhangzhanghao) + "',英文名='" + SqlText(yingwenming) + "',Email='" + SqlText(youxiang) + "',mobile='" + SqlText(shouji) + "'"
-            数据库.执行语句(SelectList)
-            公共模块.显示消息("资料保存成功")
+            SQL执行(SelectList)
+            提示信息("资料保存成功")
 
             Button1确定保存.Enabled = True
             Me.Close()
         Catch ex As Exception
             Button1确定保存.Enabled = True
-            公共模块.错误处理(ex)
+            错误处理(ex)
         End Try
     End Sub
 
@@ -56,7 +54,7 @@ Public Class 公司资料
             If (OpenFileDialog1.FileName.Length) <> 0 Then '判断是否选择了文件
                 PictureBox1公司商标.ImageLocation = OpenFileDialog1.FileName '在图片控件显示图片
                 Dim wenjianming As String = System.IO.Path.GetFileName(OpenFileDialog1.FileName)
-                Dim saveFile As String = Application.StartupPath + "\Temp\" + wenjianming
+                Dim saveFile As String = AppPath + "\Temp\" + wenjianming
                 ' CopyFile does not overwrite by default and throws if the target exists, so an
                 ' old copy is deleted first. Files with the same name from different folders
                 ' replace each other.
@@ -69,7 +67,7 @@ Public Class 公司资料
                 RichTextBox1.Text = wenjianming
             End If
         Catch ex As Exception
-            公共模块.错误处理(ex)
+            错误处理(ex)
         End Try
     End Sub
 
@@ -77,13 +75,13 @@ Public Class 公司资料
         Try
             Me.Close()
         Catch ex As Exception
-            公共模块.错误处理(ex)
+            错误处理(ex)
         End Try
     End Sub
 
     Private Sub 公司资料_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim dt As DataTable = 数据库.查询表("select * from companydata")
+            Dim dt As DataTable = 查询表("select * from companydata")
             ' With no row the fields stay blank.
             If dt.Rows.Count > 0 Then
                 TextBox1QQ.Text = dt.Rows(0)("qq").ToString.Trim
@@ -92,7 +90,7 @@ Public Class 公司资料
                 TextBox1电话.Text = dt.Rows(0)("电话").ToString.Trim
                 TextBox1法人代表.Text = dt.Rows(0)("法人").ToString.Trim
                 RichTextBox1.Text = dt.Rows(0)("公司商标").ToString.Trim
-                PictureBox1公司商标.ImageLocation = 公共模块.程序路径 + "\Temp\" + dt.Rows(0)("公司商标").ToString.Trim
+                PictureBox1公司商标.ImageLocation = AppPath + "\Temp\" + dt.Rows(0)("公司商标").ToString.Trim
                 TextBox1公司简称.Text = dt.Rows(0)("公司简称").ToString.Trim
                 TextBox1公司全称.Text = dt.Rows(0)("公司全称").ToString.Trim
                 TextBox1开户名称.Text = dt.Rows(0)("开户名称").ToString.Trim
@@ -106,7 +104,7 @@ Public Class 公司资料
                 TextBox1公司全称.SelectionStart = TextBox1公司全称.Text.Length
             End If
         Catch ex As Exception
-            公共模块.错误处理(ex)
+            错误处理(ex)
         End Try
     End Sub
 End Class

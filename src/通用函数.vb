@@ -125,4 +125,24 @@ Public Module 通用函数
         End Try
     End Function
 
+    ''' <summary>给窗体设标题（窗体样式的挂钩）。</summary>
+    Public Sub 设置窗体标题(ByVal 句柄 As IntPtr, ByVal 标题 As String)
+        Control.FromHandle(句柄).Text = 标题
+    End Sub
+
 End Module
+
+''' <summary>下拉框的一项：显示 文本，带一个 值。</summary>
+Public Class 下拉项目
+    Public ReadOnly 文本 As String
+    Public ReadOnly 值 As String
+
+    Public Sub New(ByVal 文本 As String, ByVal 值 As String)
+        Me.文本 = 文本
+        Me.值 = 值
+    End Sub
+
+    Public Overrides Function ToString() As String
+        Return 文本
+    End Function
+End Class

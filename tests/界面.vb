@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Threading
 
 ''' <summary>
-''' 测试辅助：在 STA 线程上运行界面代码，并替用户回答其间弹出的消息框。
+''' 测试辅助：在一个界面线程上运行界面代码，并替用户回答其间弹出的消息框和对话框。
 ''' </summary>
 Public Module 界面
 
@@ -10,29 +10,46 @@ Public Module 界面
     Public ReadOnly 消息 As New List(Of String)
     ''' <summary>测试中以模态方式打开过的其他窗体的类名；它们都以 Cancel 关闭。</summary>
     Public ReadOnly 对话框 As New List(Of String)
+    ''' <summary>不为空时，下一个打开或保存文件的对话框选这个文件。</summary>
+    Public 选择文件 As String
 
-    ''' <summary>运行 动作；其间每个消息框都以 答复 关闭。动作里的异常在测试线程上重新抛出。</summary>
+    Private ReadOnly 任务 As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private 界面线程 As Thread
+
+    ''' <summary>
+    ''' 在唯一的界面线程上运行 动作（窗体只在建它的线程上收消息）；其间每个消息框都以 答复 关闭。
+    ''' 动作里的异常在测试线程上重新抛出。
+    ''' </summary>
     Public Sub 运行(ByVal 动作 As Action, Optional ByVal 答复 As DialogResult = DialogResult.OK)
+        If 界面线程 Is Nothing Then
+            界面线程 = New Thread(Sub()
+                                 For Each 一件 As Action In 任务.GetConsumingEnumerable()
+                                     一件()
+                                 Next
+                             End Sub) With {.IsBackground = True}
+            界面线程.SetApartmentState(ApartmentState.STA)
+            界面线程.Start()
+        End If
         Dim 错误 As Exception = Nothing
         消息.Clear()
         对话框.Clear()
-        Dim 线程 As New Thread(
-            Sub()
-                Dim 定时器 As New System.Windows.Forms.Timer With {.Interval = 100}
-                AddHandler 定时器.Tick, Sub() 回答消息框(答复)
-                定时器.Start()
-                Try
-                    动作()
-                    Application.DoEvents()
-                Catch ex As Exception
-                    错误 = ex
-                Finally
-                    定时器.Dispose()
-                End Try
-            End Sub)
-        线程.SetApartmentState(ApartmentState.STA)
-        线程.Start()
-        线程.Join()
+        Using 完成 As New ManualResetEventSlim
+            任务.Add(Sub()
+                       Dim 定时器 As New System.Windows.Forms.Timer With {.Interval = 100}
+                       AddHandler 定时器.Tick, Sub() 回答消息框(答复)
+                       定时器.Start()
+                       Try
+                           动作()
+                           Application.DoEvents()
+                       Catch ex As Exception
+                           错误 = ex
+                       Finally
+                           定时器.Dispose()
+                           完成.Set()
+                       End Try
+                   End Sub)
+            完成.Wait()
+        End Using
         If 错误 IsNot Nothing Then Throw New TargetInvocationException(错误)
     End Sub
 
@@ -48,9 +65,15 @@ Public Module 界面
     Private Sub 回答消息框(ByVal 答复 As DialogResult)
         For Each 窗体 As Form In Application.OpenForms.Cast(Of Form).ToList()
             Dim 文字 As FieldInfo = 窗体.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Dim 所属 As FieldInfo = 窗体.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)
             If 文字 IsNot Nothing AndAlso 窗体.Visible Then
                 消息.Add(CStr(文字.GetValue(窗体)))
                 窗体.DialogResult = 答复
+            ElseIf 窗体.Modal AndAlso 选择文件 <> "" AndAlso 所属 IsNot Nothing AndAlso TypeOf 所属.GetValue(窗体) Is FileDialog Then
+                Dim 类型 As Type = GetType(FileDialog)
+                CType(类型.GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(所属.GetValue(窗体)), ComboBox).Text = 选择文件
+                选择文件 = ""
+                类型.GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(所属.GetValue(窗体), {Nothing, EventArgs.Empty})
             ElseIf 窗体.Modal Then
                 对话框.Add(窗体.GetType().Name)
                 窗体.DialogResult = DialogResult.Cancel
