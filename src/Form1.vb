@@ -272,6 +272,28 @@ Partial Public Class Form1
         注册窗口.ShowDialog()
     End Sub
 
+    ''' <summary>把一个模块窗体嵌在主程序面板中显示（已打开的就移到最前），并标出它的工具栏按钮。</summary>
+    Sub 显示模块(Of T As {Form, New})(ByVal 按钮 As ToolStripButton)
+        Dim 窗体 As Form = Panel1主程序.Controls.OfType(Of T).FirstOrDefault()
+        If 窗体 Is Nothing Then
+            窗体 = New T With {.TopLevel = False, .FormBorderStyle = FormBorderStyle.None, .Dock = DockStyle.Fill}
+            Panel1主程序.Controls.Add(窗体)
+            窗体.Show()
+        End If
+        窗体.BringToFront()
+        改变菜单按钮背景(按钮)
+    End Sub
+
+    Private Sub ToolStripButton1历史单据_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1历史单据.Click
+        SplitContainer1.BringToFront()
+        折叠按钮.BringToFront()
+        改变菜单按钮背景(ToolStripButton1历史单据)
+    End Sub
+
+    Private Sub ToolStripButton1客户管理_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1客户管理.Click
+        显示模块(Of 客户管理)(ToolStripButton1客户管理)
+    End Sub
+
     Private Sub ToolStripButton1公司资料_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1公司资料.Click
         Dim 窗口 As New 公司资料
         窗口.ShowDialog()

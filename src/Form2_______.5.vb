@@ -12,16 +12,16 @@ Partial Public Class Form2_批量导入客户
             Try
                 Me.ComboBox所属业务员.Items.Clear()
             Catch ex As Exception
-                sub_Msgbox(ex)
+                错误处理(ex)
             End Try
-            Call GetCombox四个下拉列表分类输入框函数设置(Me.ComboBox所属分类, 0, "200")
-            Dim DataTable业务员 As DataTable = DataTable_查找多条记录("select * from 客户表 order by md")
+            Call 加载列表到控件(Me.ComboBox所属分类, 0, "All_Type")
+            Dim DataTable业务员 As DataTable = 查询表("select * from 客户表 order by md")
             ' Setting SelectedIndex to 0 on an empty list would throw, so it is only set when
             ' salesperson rows exist.
             If DataTable业务员.Rows.Count > 0 Then
                 For Each dr As DataRow In DataTable业务员.Rows
                     ' Each item shows 客户名称 and carries md as its value, listed in md order.
-                    Me.ComboBox所属业务员.Items.Add(New Class_ComboBoxItem与下拉项关联的数据(dr("客户名称").ToString, dr("md").ToString))
+                    Me.ComboBox所属业务员.Items.Add(New 下拉项目(dr("客户名称").ToString, dr("md").ToString))
                 Next
                 Me.ComboBox所属业务员.SelectedIndex = 0
             End If
@@ -29,20 +29,20 @@ Partial Public Class Form2_批量导入客户
             ' A setting is applied only when its key holds text, so a missing key keeps the
             ' designer default. The text must convert to Boolean ("True"/"False"). Otherwise the
             ' outer Try skips every later setting, including the saved file path.
-            If fw_INIRead("(批量导入客户列的设置)", "键是否已经设置", "", INI配置文件路径).ToString <> "" Then
-                Me.CheckBox1第一行为标题.Checked = fw_INIRead("(批量导入客户列的设置)", "键是否已经设置", "", INI配置文件路径).ToString
+            If ReadIniValue("(批量导入客户列的设置)", "键是否已经设置", "", IniPath).ToString <> "" Then
+                Me.CheckBox1第一行为标题.Checked = ReadIniValue("(批量导入客户列的设置)", "键是否已经设置", "", IniPath).ToString
             End If
-            If fw_INIRead("(批量导入客户列的设置)", "键判断客户名称重复", "", INI配置文件路径).ToString <> "" Then
-                Me.CheckBox1批量导入判断_客户名称.Checked = fw_INIRead("(批量导入客户列的设置)", "键判断客户名称重复", "", INI配置文件路径).ToString
+            If ReadIniValue("(批量导入客户列的设置)", "键判断客户名称重复", "", IniPath).ToString <> "" Then
+                Me.CheckBox1批量导入判断_客户名称.Checked = ReadIniValue("(批量导入客户列的设置)", "键判断客户名称重复", "", IniPath).ToString
             End If
-            If fw_INIRead("(批量导入客户列的设置)", "键判断联系人重复", "", INI配置文件路径).ToString <> "" Then
-                Me.CheckBox1批量导入判断_联系人.Checked = fw_INIRead("(批量导入客户列的设置)", "键判断联系人重复", "", INI配置文件路径).ToString
+            If ReadIniValue("(批量导入客户列的设置)", "键判断联系人重复", "", IniPath).ToString <> "" Then
+                Me.CheckBox1批量导入判断_联系人.Checked = ReadIniValue("(批量导入客户列的设置)", "键判断联系人重复", "", IniPath).ToString
             End If
-            If fw_INIRead("(批量导入客户列的设置)", "键判断电话重复", "", INI配置文件路径).ToString <> "" Then
-                Me.CheckBox1批量导入判断_电话.Checked = fw_INIRead("(批量导入客户列的设置)", "键判断电话重复", "", INI配置文件路径).ToString
+            If ReadIniValue("(批量导入客户列的设置)", "键判断电话重复", "", IniPath).ToString <> "" Then
+                Me.CheckBox1批量导入判断_电话.Checked = ReadIniValue("(批量导入客户列的设置)", "键判断电话重复", "", IniPath).ToString
             End If
-            If fw_INIRead("(批量导入客户列的设置)", "键保存好的EXCEL文件地址", "", INI配置文件路径).ToString.Trim <> "" Then
-                Me.TextBox1EXCEL文件地址.Text = fw_INIRead("(批量导入客户列的设置)", "键保存好的EXCEL文件地址", "", INI配置文件路径).ToString.Trim
+            If ReadIniValue("(批量导入客户列的设置)", "键保存好的EXCEL文件地址", "", IniPath).ToString.Trim <> "" Then
+                Me.TextBox1EXCEL文件地址.Text = ReadIniValue("(批量导入客户列的设置)", "键保存好的EXCEL文件地址", "", IniPath).ToString.Trim
             End If
             Me.ComboBox公司类型.SelectedIndex = 0
             ' Puts the caret at the end so the file name of a long path is visible.
@@ -95,7 +95,7 @@ Partial Public Class Form2_批量导入客户
                 ' A failure to read the sheet names is reported, but loading still goes ahead.
                 Call GetExcelTableNames(_新文件路径) ' 获取表名
             Catch ex As Exception
-                sub_Msgbox(ex)
+                错误处理(ex)
             End Try
             '============================================================================
             _bool是正在导入数据 = True
@@ -104,7 +104,7 @@ Partial Public Class Form2_批量导入客户
             _线程th.IsBackground = True
             _线程th.Start()
         Catch ex As Exception
-            sub_Msgbox(ex)
+            错误处理(ex)
         End Try
     End Sub
 
@@ -134,7 +134,7 @@ Partial Public Class Form2_批量导入客户
 
 
         Catch ex As Exception
-            sub_Msgbox(ex)
+            错误处理(ex)
         End Try
     End Sub
 

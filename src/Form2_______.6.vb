@@ -20,8 +20,7 @@ Partial Public Class Form2_批量导入客户
             ' [Sheet1$].
             Dim strSql = "select * from [" & 表名 & "$]"
             If filePath.ToLower.Contains(".dbf") = True Then strSql = "select * from " & System.IO.Path.GetFileName(filePath)
-            Dim odp As New System.Data.OleDb.OleDbDataAdapter(strSql, strCon)
-            odp.Fill(ds)
+            ds.Tables.Add(读取工作表(filePath, 表名, CheckBox1第一行为标题.Checked))
             System.Threading.Thread.Sleep(100)
             ' The grid must be bound before the loop below, because the drop-downs are filled from
             ' the grid's column names, not from the DataSet.
@@ -111,7 +110,7 @@ Partial Public Class Form2_批量导入客户
                     End If
                 Next
             Catch ex As Exception
-                MSGA(ex)
+                错误处理(ex)
             End Try
 
             ' Every reload resets all field mappings to the blank entry.
@@ -143,7 +142,7 @@ Partial Public Class Form2_批量导入客户
             Me.ComboBox自定义6.SelectedIndex = 0
             ComboBox1表名.Enabled = True
         Catch ex As Exception
-            MSGA(ex)
+            错误处理(ex)
         End Try
     End Sub
 
@@ -165,7 +164,7 @@ Partial Public Class Form2_批量导入客户
 
     Private Sub CheckBox1第一行为标题_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox1第一行为标题.Click
         Try
-            写ini文件("批量导入客户", "发货单打印软件", CStr(Me.CheckBox1第一行为标题.Checked), Me.软件安装路径)
+            WriteIniValue("(批量导入客户列的设置)", "键是否已经设置", CStr(Me.CheckBox1第一行为标题.Checked), IniPath)
             ' A reload is needed because HDR changes whether the first row becomes the column
             ' names or a data row.
             Button1重新读取_Click(Button1重新读取, Nothing)
@@ -177,7 +176,7 @@ Partial Public Class Form2_批量导入客户
         Try
             ' The button caption doubles as the start/cancel state, so changing either caption
             ' text breaks this toggle.
-            If Me.Button1确定开始批量导入.Text.Trim = "确定开始批量导入" Then
+            If Me.Button1确定开始批量导入.Text.Trim <> "放弃批量导入客户" Then
                 ' Names are trimmed so they match the drop-down items, which were added trimmed.
                 For i = 0 To DataGridView2批量导入.Columns.Count - 1
                     DataGridView2批量导入.Columns(i).HeaderText = DataGridView2批量导入.Columns(i).HeaderText.Trim()
@@ -200,8 +199,97 @@ Partial Public Class Form2_批量导入客户
                 程序已经停止 = True
             End If
         Catch ex As Exception
-            MSGA(ex)
+            错误处理(ex)
         End Try
+    End Sub
+
+    Dim intKCFruschck As Integer = 0
+    Dim _bool是正在导入数据 As Boolean = False
+    Dim _b判断网络连接是否可以 As Boolean = False
+
+    Delegate Sub 邦定数据委托(ByVal 表 As DataTable)
+
+    Private Sub 邦定数据(ByVal 表 As DataTable)
+        DataGridView2批量导入.DataSource = 表
+    End Sub
+
+    ''' <summary>把文件中的工作表列进 ComboBox1表名，选中第一个。</summary>
+    Private Sub GetExcelTableNames(ByVal 文件 As String)
+        ComboBox1表名.Items.Clear()
+        ComboBox1表名.Items.AddRange(读取表名(文件).ToArray())
+        ComboBox1表名.SelectedIndex = 0
+    End Sub
+
+    Private Sub Button1重新读取_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1重新读取.Click
+        Dim 线程 As New System.Threading.Thread(AddressOf 导入数据1) With {.IsBackground = True}
+        线程.Start()
+    End Sub
+
+    ''' <summary>客户资料表的列与为它选择表格列的下拉框。</summary>
+    Private Function 列对应() As Dictionary(Of String, ComboBox)
+        Return New Dictionary(Of String, ComboBox) From {{"客户名称", ComboBox客户名称}, {"拼音编码", ComboBox拼音编码}, {"联系人", ComboBox联系人},
+            {"手机", ComboBox手机}, {"传真", ComboBox传真}, {"电话", ComboBox电话}, {"QQ", ComboBoxQQ}, {"邮箱", ComboBoxEmail}, {"网站", ComboBox网站},
+            {"备注", ComboBox备注}, {"送货地址", ComboBox地址}, {"法人代表", ComboBox法人代表}, {"银行帐号", ComboBox银行帐号}, {"开户银行", ComboBox开户银行},
+            {"银行开户名称", ComboBox开户名称}, {"注册资金", ComboBox注册资金}, {"自定义1", ComboBox自定义1}, {"自定义2", ComboBox自定义2},
+            {"自定义3", ComboBox自定义3}, {"自定义4", ComboBox自定义4}, {"自定义5", ComboBox自定义5}, {"自定义6", ComboBox自定义6}}
+    End Function
+
+    ''' <summary>按上次导入时保存的选择，为各列下拉框重新选中表格列。</summary>
+    Private Sub 读取列记录()
+        For Each 项 In 列对应()
+            Dim 列名 As String = ReadIniValue("(批量导入客户列的设置)", 项.Key, "", IniPath)
+            If 项.Value.Items.Contains(列名) Then 项.Value.Text = 列名
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' 导入线程：把表格的每一行按列对应插入客户资料表，按勾选跳过客户名称、联系人或电话重复的行，
+    ''' 显示进度，按下放弃时停下。
+    ''' </summary>
+    Private Sub 开始导出数据()
+        Dim 导入 As Integer = 0, 跳过 As Integer = 0
+        Try
+            Dim 对应 As Dictionary(Of String, ComboBox) = 列对应()
+            For Each 项 In 对应
+                WriteIniValue("(批量导入客户列的设置)", 项.Key, 项.Value.Text, IniPath)
+            Next
+            WriteIniValue("(批量导入客户列的设置)", "键判断客户名称重复", CheckBox1批量导入判断_客户名称.Checked, IniPath)
+            WriteIniValue("(批量导入客户列的设置)", "键判断联系人重复", CheckBox1批量导入判断_联系人.Checked, IniPath)
+            WriteIniValue("(批量导入客户列的设置)", "键判断电话重复", CheckBox1批量导入判断_电话.Checked, IniPath)
+            WriteIniValue("(批量导入客户列的设置)", "键保存好的EXCEL文件地址", TextBox1EXCEL文件地址.Text.Trim, IniPath)
+            Dim 列 As New List(Of String)(对应.Keys) From {"公司类型", "所属分类", "业务员ID"}
+            Dim 插入 As String = "insert into 客户资料表(" & String.Join(",", 列) & ") values(" & String.Join(",", 列.Select(Function(c, i) "@p" & i)) & ")"
+            Dim 查重 As New List(Of String)
+            If CheckBox1批量导入判断_客户名称.Checked Then 查重.Add("客户名称")
+            If CheckBox1批量导入判断_联系人.Checked Then 查重.Add("联系人")
+            If CheckBox1批量导入判断_电话.Checked Then 查重.Add("电话")
+            Dim 表 As DataTable = CType(DataGridView2批量导入.DataSource, DataTable)
+            For 行号 As Integer = 0 To 表.Rows.Count - 1
+                If 程序已经停止 Then Exit For
+                Dim 行 As DataRow = 表.Rows(行号)
+                Dim 值 As New List(Of Object)(对应.Values.Select(Function(框) CObj(If(表.Columns.Contains(框.Text), 行(框.Text).ToString.Trim, ""))))
+                值.AddRange({ComboBox公司类型.Text, If(TypeOf ComboBox所属分类.SelectedItem Is 下拉项目, CType(ComboBox所属分类.SelectedItem, 下拉项目).值, "0"),
+                            If(TypeOf ComboBox所属业务员.SelectedItem Is 下拉项目, CType(ComboBox所属业务员.SelectedItem, 下拉项目).值, "0")})
+                If 查重.Any(Function(c) 值(列.IndexOf(c)).ToString <> "" AndAlso 查询表("select ID from 客户资料表 where " & c & "=@p0", 值(列.IndexOf(c))).Rows.Count > 0) Then
+                    跳过 += 1
+                ElseIf 值(0).ToString <> "" Then
+                    SQL执行(插入, 值.ToArray())
+                    导入 += 1
+                End If
+                Invoke(New MethodInvoker(Sub()
+                                             ProgressBar1.Value = Math.Min(行号, ProgressBar1.Maximum)
+                                             Label25导入状态.Text = "已导入 " & 导入 & " 条，跳过重复 " & 跳过 & " 条"
+                                         End Sub))
+            Next
+        Catch ex As Exception
+            WriteErrorLog(ex)
+        End Try
+        Invoke(New MethodInvoker(Sub()
+                                     PictureBox1雷达效果.Visible = False
+                                     Button1确定开始批量导入.Text = "确定开始批量导入"
+                                     程序已经停止 = True
+                                     提示信息("批量导入完成：导入 " & 导入 & " 条，跳过重复 " & 跳过 & " 条。")
+                                 End Sub))
     End Sub
 
 End Class

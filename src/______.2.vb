@@ -15,21 +15,21 @@ Public Class 添加客户分类
             End If
             ' The row to change is taken from the save button's Tag, not from 分类id.
             If 修改 = True Then
-                构造命令("UPDATE All_Type SET ClassName='" & Me.TextBox1分类名称.Text.Trim.Replace("'", "''") & "',SJid=" & CType(Me.ComboBox1所属分类.SelectedItem, ClassItem).ID & " WHERE ID =" & Me.Button1确定保存.Tag)
+                SQL执行("UPDATE All_Type SET ClassName='" & Me.TextBox1分类名称.Text.Trim.Replace("'", "''") & "',SJid=" & CType(Me.ComboBox1所属分类.SelectedItem, 下拉项目).值 & " WHERE ID =" & Me.Button1确定保存.Tag)
 
-                MSG提示信息("修改成功")
+                提示信息("修改成功")
                 Me.Close()
             Else
-                构造命令("INSERT INTO All_Type (ClassName,SJid)VALUES('" & Me.TextBox1分类名称.Text.Trim.Replace("'", "''") & "'," & CType(Me.ComboBox1所属分类.SelectedItem, ClassItem).ID & ")")
+                SQL执行("INSERT INTO All_Type (ClassName,SJid)VALUES('" & Me.TextBox1分类名称.Text.Trim.Replace("'", "''") & "'," & CType(Me.ComboBox1所属分类.SelectedItem, 下拉项目).值 & ")")
 
                 ' Reloaded so the category just added can be picked as a parent for the next one,
                 ' since the form stays open.
                 Call 读取客户分类11()
-                MSG提示信息("保存成功")
+                提示信息("保存成功")
                 Me.TextBox1分类名称.Text = ""
             End If
         Catch ex As Exception
-            处理错误(ex)
+            错误处理(ex)
         End Try
 
     End Sub
@@ -42,11 +42,12 @@ Public Class 添加客户分类
                 ' would repeat.
                 Me.ComboBox1所属分类.Items.Clear()
                 ' The placeholder carries ID 0, so saving without picking a parent stores SJid 0.
-                Me.ComboBox1所属分类.Items.Add(New ClassItem("请选择", "0"))
+                Me.ComboBox1所属分类.Items.Add(New 下拉项目("请选择", "0"))
 
                 加载列表到控件(Me.ComboBox1所属分类, 0, "All_Type")
+                Me.ComboBox1所属分类.SelectedIndex = 0
             Catch ex As Exception
-                处理错误(ex)
+                错误处理(ex)
             End Try
         Catch ex As Exception
 
@@ -63,16 +64,16 @@ Public Class 添加客户分类
             '当修改时
             If Me.修改 Then
                 For i As Integer = 0 To Me.ComboBox1所属分类.Items.Count - 1
-                    Dim 自己的ID As Integer = CInt(CType(Me.ComboBox1所属分类.Items(i), ClassItem).ID)
+                    Dim 自己的ID As Integer = CInt(CType(Me.ComboBox1所属分类.Items(i), 下拉项目).值)
                     If 自己的ID = 父id Then
                         ' Setting Text on a drop-down list selects the item with that name; if no
                         ' item has 父id, no parent is preselected.
-                        Me.ComboBox1所属分类.Text = CType(Me.ComboBox1所属分类.Items(i), ClassItem).ClassName
+                        Me.ComboBox1所属分类.Text = CType(Me.ComboBox1所属分类.Items(i), 下拉项目).文本
                     End If
                 Next
             End If
         Catch ex As Exception
-            处理错误(ex)
+            错误处理(ex)
         End Try
     End Sub
 

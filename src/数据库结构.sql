@@ -38,3 +38,6 @@ CREATE VIEW wms_ckd AS SELECT o.id AS id, o.编号 AS ddno, o.送货日期 AS ps
   c.联系人 AS name, c.手机 AS mobile, o.总额 AS summoney, o.备注 AS comment, o.备注1 AS pp2, o.备注2 AS pp4, o.备注3 AS pp5, o.备注4 AS pp6,
   o.备注5 AS pp7, o.备注6 AS pp8, o.客户id AS 客户id, o.物流 AS 业务员id, o.制表日期 AS 制表日期
   FROM 订单 o LEFT JOIN 客户资料表 c ON c.ID = o.客户id LEFT JOIN 业务员 y ON y.ID = o.物流;
+
+-- 批量导入客户的业务员下拉框（客户名称 为业务员的名字，md 为其 ID）
+CREATE VIEW 客户表 AS SELECT ID AS md, 姓名 AS 客户名称 FROM 业务员;

@@ -130,6 +130,47 @@ Public Module 通用函数
         Control.FromHandle(句柄).Text = 标题
     End Sub
 
+    ''' <summary>
+    ''' 把 表（ID, ClassName, SJid 的分类表：客户分类 All_Type 或产品分类 分类）中 父id 之下的各级分类
+    ''' 依次加到下拉框里；下拉框原有的项保留。
+    ''' </summary>
+    Public Sub 加载列表到控件(ByVal 下拉框 As ComboBox, ByVal 父id As Integer, ByVal 表 As String)
+        Try
+            Dim 分类 As DataTable = 查询表("select ID, ClassName, SJid from [" & 表 & "] order by ID")
+            加载子分类(下拉框, 父id, 分类)
+        Catch ex As Exception
+            错误处理(ex)
+        End Try
+    End Sub
+
+    Private Sub 加载子分类(ByVal 下拉框 As ComboBox, ByVal 父id As Integer, ByVal 分类 As DataTable)
+        For Each 行 As DataRow In 分类.Select("SJid=" & 父id)
+            下拉框.Items.Add(New 下拉项目(行("ClassName").ToString, 行("ID").ToString))
+            加载子分类(下拉框, CInt(行("ID")), 分类)
+        Next
+    End Sub
+
+    ''' <summary>名称的拼音编码：每个汉字取拼音首字母（GB2312 一级汉字），字母和数字照写。</summary>
+    Public Function 获取拼音编码(ByVal 名称 As String) As String
+        Dim 界限 As Integer() = {45217, 45253, 45761, 46318, 46826, 47010, 47297, 47614, 48119, 49062, 49324, 49896, 50371, 50614, 50622, 50906, 51387, 51446, 52218, 52698, 52980, 53689, 54481, 55290}
+        Const 字母 As String = "ABCDEFGHJKLMNOPQRSTWXYZ"
+        Dim 结果 As New Text.StringBuilder
+        For Each 字 As Char In If(名称, "")
+            If Char.IsLetterOrDigit(字) AndAlso AscW(字) < 128 Then
+                结果.Append(Char.ToUpper(字))
+            Else
+                Dim 码 As Byte() = Text.Encoding.GetEncoding(936).GetBytes(字.ToString)
+                If 码.Length = 2 Then
+                    Dim 值 As Integer = 码(0) * 256 + 码(1)
+                    For i As Integer = 0 To 字母.Length - 1
+                        If 值 >= 界限(i) AndAlso 值 < 界限(i + 1) Then 结果.Append(字母(i))
+                    Next
+                End If
+            End If
+        Next
+        Return 结果.ToString
+    End Function
+
 End Module
 
 ''' <summary>下拉框的一项：显示 文本，带一个 值。</summary>

@@ -21,3 +21,9 @@ Public Module WorkVAR
         Return ""
     End Function
 End Module
+
+Public Module fYu9Z4pImAiesXcCVE
+    Public Function o44dmqrmX(ByVal 编号 As Integer) As String
+        Return ""
+    End Function
+End Module

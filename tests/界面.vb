@@ -62,6 +62,15 @@ Public Module 界面
         类型.GetMethod(方法, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).Invoke(对象, 参数)
     End Sub
 
+    ''' <summary>在界面线程上处理消息，直到 条件 成立（最多十秒），给后台线程回到界面的机会。</summary>
+    Public Sub 等待(ByVal 条件 As Func(Of Boolean))
+        Dim 截止 As Date = Now.AddSeconds(10)
+        Do Until 条件() OrElse Now > 截止
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+    End Sub
+
     Private Sub 回答消息框(ByVal 答复 As DialogResult)
         For Each 窗体 As Form In Application.OpenForms.Cast(Of Form).ToList()
             Dim 文字 As FieldInfo = 窗体.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
