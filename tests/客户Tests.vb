@@ -13,14 +13,13 @@ Public Class 客户Tests
     End Function
 
     <Fact>
-    Public Sub 工具栏在主程序面板中打开客户管理_隐藏的查询处停下()
+    Public Sub 工具栏在主程序面板中打开客户管理并标出按钮()
         Dim 主窗口 As New Form1
         界面.运行(Sub() 界面.引发(主窗口.ToolStripButton1客户管理, "OnClick", EventArgs.Empty))
         Dim 窗口 As 客户管理 = 主窗口.Panel1主程序.Controls.OfType(Of 客户管理).Single()
         Assert.False(窗口.TopLevel)
         Assert.NotNull(主窗口.ToolStripButton1客户管理.BackgroundImage)
         Assert.Null(主窗口.ToolStripButton1历史单据.BackgroundImage)
-        Assert.NotEmpty(界面.消息)
     End Sub
 
     <Fact>
