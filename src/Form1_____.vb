@@ -15,7 +15,7 @@ Partial Public Class 产品管理
             ' Cleared before reloading so repeated edits never duplicate items; if no matching row
             ' exists the list stays empty.
             ComboBox3产地.Items.Clear()
-            Dim dt = 数据库连接.查询数据表("select * from 产品属性 where 属性='产地'")
+            Dim dt = 查询表("select * from 产品属性 where 属性='产地'")
             If dt.Rows.Count > 0 Then
                 ' Only the first matching row is read; its 内容 field holds all values as one
                 ' '|'-separated string.
@@ -44,7 +44,7 @@ Partial Public Class 产品管理
             f.ShowDialog()
 
             ComboBox1单位.Items.Clear()
-            Dim dt = 数据库连接.查询数据表("select * from 产品属性 where 属性='单位'")
+            Dim dt = 查询表("select * from 产品属性 where 属性='单位'")
             If dt.Rows.Count > 0 Then
                 Dim sv = dt.Rows(0).Item("内容").ToString.Trim
                 If sv.Contains("|") Then
@@ -68,7 +68,7 @@ Partial Public Class 产品管理
             f.ShowDialog()
 
             ComboBox1规格.Items.Clear()
-            Dim dt = 数据库连接.查询数据表("select * from 产品属性 where 属性='规格'")
+            Dim dt = 查询表("select * from 产品属性 where 属性='规格'")
             If dt.Rows.Count > 0 Then
                 Dim sv = dt.Rows(0).Item("内容").ToString.Trim
                 If sv.Contains("|") Then
@@ -92,7 +92,7 @@ Partial Public Class 产品管理
             f.ShowDialog()
 
             ComboBox1型号.Items.Clear()
-            Dim dt = 数据库连接.查询数据表("select * from 产品属性 where 属性='型号'")
+            Dim dt = 查询表("select * from 产品属性 where 属性='型号'")
             If dt.Rows.Count > 0 Then
                 Dim sv = dt.Rows(0).Item("内容").ToString.Trim
                 If sv.Contains("|") Then
@@ -117,7 +117,7 @@ Partial Public Class 产品管理
             f.ShowDialog()
 
             ComboBox1供应商.Items.Clear()
-            Dim dt = 数据库连接.查询数据表("select * from 产品属性 where 属性='供应商'")
+            Dim dt = 查询表("select * from 产品属性 where 属性='供应商'")
             If dt.Rows.Count > 0 Then
                 Dim sv = dt.Rows(0).Item("内容").ToString.Trim
                 If sv.Contains("|") Then
@@ -144,7 +144,7 @@ Partial Public Class 产品管理
                 读取产品(0, "")
             End If
         Catch ex As Exception
-            简洁报错(ex)
+            错误处理(ex)
         End Try
 
     End Sub
@@ -157,7 +157,7 @@ Partial Public Class 产品管理
         Try
             监控搜索()
         Catch ex As Exception
-            简洁报错(ex)
+            错误处理(ex)
         End Try
 
     End Sub

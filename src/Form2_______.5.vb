@@ -21,7 +21,7 @@ Partial Public Class Form2_批量导入客户
             If DataTable业务员.Rows.Count > 0 Then
                 For Each dr As DataRow In DataTable业务员.Rows
                     ' Each item shows 客户名称 and carries md as its value, listed in md order.
-                    Me.ComboBox所属业务员.Items.Add(New 下拉项目(dr("客户名称").ToString, dr("md").ToString))
+                    Me.ComboBox所属业务员.Items.Add(New 下拉项目(dr("md").ToString, dr("客户名称").ToString))
                 Next
                 Me.ComboBox所属业务员.SelectedIndex = 0
             End If

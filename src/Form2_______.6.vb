@@ -215,9 +215,7 @@ Partial Public Class Form2_批量导入客户
 
     ''' <summary>把文件中的工作表列进 ComboBox1表名，选中第一个。</summary>
     Private Sub GetExcelTableNames(ByVal 文件 As String)
-        ComboBox1表名.Items.Clear()
-        ComboBox1表名.Items.AddRange(读取表名(文件).ToArray())
-        ComboBox1表名.SelectedIndex = 0
+        列出工作表(ComboBox1表名, 文件)
     End Sub
 
     Private Sub Button1重新读取_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1重新读取.Click
@@ -247,7 +245,7 @@ Partial Public Class Form2_批量导入客户
     ''' 显示进度，按下放弃时停下。
     ''' </summary>
     Private Sub 开始导出数据()
-        Dim 导入 As Integer = 0, 跳过 As Integer = 0
+        Dim 结果 As Integer() = {0, 0}
         Try
             Dim 对应 As Dictionary(Of String, ComboBox) = 列对应()
             For Each 项 In 对应
@@ -257,30 +255,23 @@ Partial Public Class Form2_批量导入客户
             WriteIniValue("(批量导入客户列的设置)", "键判断联系人重复", CheckBox1批量导入判断_联系人.Checked, IniPath)
             WriteIniValue("(批量导入客户列的设置)", "键判断电话重复", CheckBox1批量导入判断_电话.Checked, IniPath)
             WriteIniValue("(批量导入客户列的设置)", "键保存好的EXCEL文件地址", TextBox1EXCEL文件地址.Text.Trim, IniPath)
-            Dim 列 As New List(Of String)(对应.Keys) From {"公司类型", "所属分类", "业务员ID"}
-            Dim 插入 As String = "insert into 客户资料表(" & String.Join(",", 列) & ") values(" & String.Join(",", 列.Select(Function(c, i) "@p" & i)) & ")"
             Dim 查重 As New List(Of String)
             If CheckBox1批量导入判断_客户名称.Checked Then 查重.Add("客户名称")
             If CheckBox1批量导入判断_联系人.Checked Then 查重.Add("联系人")
             If CheckBox1批量导入判断_电话.Checked Then 查重.Add("电话")
             Dim 表 As DataTable = CType(DataGridView2批量导入.DataSource, DataTable)
-            For 行号 As Integer = 0 To 表.Rows.Count - 1
-                If 程序已经停止 Then Exit For
-                Dim 行 As DataRow = 表.Rows(行号)
-                Dim 值 As New List(Of Object)(对应.Values.Select(Function(框) CObj(If(表.Columns.Contains(框.Text), 行(框.Text).ToString.Trim, ""))))
-                值.AddRange({ComboBox公司类型.Text, If(TypeOf ComboBox所属分类.SelectedItem Is 下拉项目, CType(ComboBox所属分类.SelectedItem, 下拉项目).值, "0"),
-                            If(TypeOf ComboBox所属业务员.SelectedItem Is 下拉项目, CType(ComboBox所属业务员.SelectedItem, 下拉项目).值, "0")})
-                If 查重.Any(Function(c) 值(列.IndexOf(c)).ToString <> "" AndAlso 查询表("select ID from 客户资料表 where " & c & "=@p0", 值(列.IndexOf(c))).Rows.Count > 0) Then
-                    跳过 += 1
-                ElseIf 值(0).ToString <> "" Then
-                    SQL执行(插入, 值.ToArray())
-                    导入 += 1
-                End If
-                Invoke(New MethodInvoker(Sub()
-                                             ProgressBar1.Value = Math.Min(行号, ProgressBar1.Maximum)
-                                             Label25导入状态.Text = "已导入 " & 导入 & " 条，跳过重复 " & 跳过 & " 条"
-                                         End Sub))
-            Next
+            结果 = 导入表格行(表, "客户资料表",
+                Function(行)
+                    Dim 值 As Dictionary(Of String, String) = 对应.ToDictionary(Function(项) 项.Key, Function(项) If(表.Columns.Contains(项.Value.Text), 行(项.Value.Text).ToString.Trim, ""))
+                    值("公司类型") = ComboBox公司类型.Text
+                    值("所属分类") = If(TypeOf ComboBox所属分类.SelectedItem Is 下拉项目, CType(ComboBox所属分类.SelectedItem, 下拉项目).值, "0")
+                    值("业务员ID") = If(TypeOf ComboBox所属业务员.SelectedItem Is 下拉项目, CType(ComboBox所属业务员.SelectedItem, 下拉项目).值, "0")
+                    Return 值
+                End Function, "客户名称", 查重, Function() 程序已经停止,
+                Sub(行号, 导入, 跳过) Invoke(New MethodInvoker(Sub()
+                                                                ProgressBar1.Value = Math.Min(行号, ProgressBar1.Maximum)
+                                                                Label25导入状态.Text = "已导入 " & 导入 & " 条，跳过重复 " & 跳过 & " 条"
+                                                            End Sub)))
         Catch ex As Exception
             WriteErrorLog(ex)
         End Try
@@ -288,7 +279,7 @@ Partial Public Class Form2_批量导入客户
                                      PictureBox1雷达效果.Visible = False
                                      Button1确定开始批量导入.Text = "确定开始批量导入"
                                      程序已经停止 = True
-                                     提示信息("批量导入完成：导入 " & 导入 & " 条，跳过重复 " & 跳过 & " 条。")
+                                     提示信息("批量导入完成：导入 " & 结果(0) & " 条，跳过重复 " & 结果(1) & " 条。")
                                  End Sub))
     End Sub
 

@@ -3,7 +3,8 @@ Partial Public Class 产品管理
 
     Private _当前页数 As Integer ' 当前页数
     Private _计算总页数 As Integer ' 总页数
-    Private _每页行数 As Integer
+    Private _每页行数 As Integer = 88
+    Private _SQL参数 As Object() = {}
     Private _分类id As String
     Private _SQL查询条件 As String
 
@@ -11,23 +12,23 @@ Partial Public Class 产品管理
         Try
             Me.ComboBox1所属分类.Items.Clear()
         Catch ex As Exception
-            消息(ex)
+            错误处理(ex)
         End Try
 
-        修改下拉框(Me.ComboBox1所属分类, 0, P.DM(70802))
+        加载列表到控件(Me.ComboBox1所属分类, 0, P.DM(70802))
 
         Try
             Me.TreeView1产品分类.Nodes.Clear() '刷新之前清空
         Catch ex As Exception
-            消息(ex)
+            错误处理(ex)
         End Try
         Try
-            Dim dt As DataTable = DbHelper.获取数据表(P.DM(70814))
+            Dim dt As DataTable = 查询表(P.DM(70814))
 
             添加分类子节点(0, Me.TreeView1产品分类.Nodes, dt)
             Me.TreeView1产品分类.ExpandAll()
         Catch ex As Exception
-            消息(ex)
+            错误处理(ex)
         End Try
     End Sub
 
@@ -53,17 +54,17 @@ Partial Public Class 产品管理
     ''' <summary>
     ''' 0=获取所有产品,否则就是根据id获取
     ''' </summary>
-    Public Sub 读取产品(ByVal 分类id As Integer, ByVal Sql As String)
+    Public Sub 读取产品(ByVal 分类id As Integer, ByVal Sql As String, ByVal ParamArray 参数() As Object)
         Try
             Try
                 Me.DataGridView1产品列表.Rows.Clear()
             Catch ex As Exception
-                消息(ex)
+                错误处理(ex)
             End Try
 
             Dim sqlx As String = P.DM(70970) & Sql
 
-            Dim sdt As DataTable = DbHelper.获取数据表(sqlx)
+            Dim sdt As DataTable = 查询表(sqlx, 参数)
             Me._计算总页数 = sdt.Rows.Count \ Me._每页行数
             If sdt.Rows.Count > Me._每页行数 Then
                 If sdt.Rows.Count Mod Me._每页行数 > 0 Then
@@ -93,7 +94,7 @@ Partial Public Class 产品管理
             End If
             Dim sql分页 As String = P.DM(71268) & CStr(Me._每页行数) & P.DM(71294) & s & str & Sql & P.DM(71440)
 
-            Dim x As DataTable = DbHelper.获取数据表(sql分页)
+            Dim x As DataTable = 查询表(sql分页, 参数)
             If x.Rows.Count > 0 Then
                 Dim i As Integer = 0
                 For Each thisrow As DataRow In x.Rows
@@ -136,7 +137,7 @@ Partial Public Class 产品管理
             End If
 
         Catch ex As Exception
-            消息(ex)
+            错误处理(ex)
         End Try
 
     End Sub
@@ -144,9 +145,9 @@ Partial Public Class 产品管理
     Private Sub je(ByVal 发送者 As Object, ByVal 事件 As EventArgs) Handles Button1头页.Click
         Try
             Me._当前页数 = 1
-            读取产品(CInt(Me._分类id), Me._SQL查询条件)
+            读取产品(CInt(Me._分类id), Me._SQL查询条件, Me._SQL参数)
         Catch ex As Exception
-            消息(ex)
+            错误处理(ex)
         End Try
 
     End Sub
@@ -157,9 +158,9 @@ Partial Public Class 产品管理
             If Me._当前页数 < 1 Then
                 Me._当前页数 = 1
             End If
-            读取产品(CInt(Me._分类id), Me._SQL查询条件)
+            读取产品(CInt(Me._分类id), Me._SQL查询条件, Me._SQL参数)
         Catch ex As Exception
-            消息(ex)
+            错误处理(ex)
         End Try
 
     End Sub
@@ -171,9 +172,9 @@ Partial Public Class 产品管理
             If Me._当前页数 > Me._计算总页数 Then
                 Me._当前页数 = Me._计算总页数
             End If
-            读取产品(CInt(Me._分类id), Me._SQL查询条件)
+            读取产品(CInt(Me._分类id), Me._SQL查询条件, Me._SQL参数)
         Catch ex As Exception
-            消息(ex)
+            错误处理(ex)
         End Try
 
     End Sub
@@ -181,9 +182,9 @@ Partial Public Class 产品管理
     Private Sub hmPktqBRA(ByVal 发送者 As Object, ByVal 事件 As EventArgs) Handles Button1尾页.Click
         Try
             Me._当前页数 = Me._计算总页数
-            读取产品(CInt(Me._分类id), Me._SQL查询条件)
+            读取产品(CInt(Me._分类id), Me._SQL查询条件, Me._SQL参数)
         Catch ex As Exception
-            消息(ex)
+            错误处理(ex)
         End Try
 
     End Sub
@@ -191,9 +192,9 @@ Partial Public Class 产品管理
     Private Sub jg(ByVal 发送者 As Object, ByVal 事件 As EventArgs) Handles Button1跳转.Click
         Try
             Me._当前页数 = CInt(Me.TextBox1跳转.Text.Trim())
-            读取产品(CInt(Me._分类id), Me._SQL查询条件)
+            读取产品(CInt(Me._分类id), Me._SQL查询条件, Me._SQL参数)
         Catch ex As Exception
-            消息(ex)
+            错误处理(ex)
         End Try
 
     End Sub
@@ -208,10 +209,10 @@ Partial Public Class 产品管理
                 Me.ComboBox2色泽.Items.Clear()
                 Me.ComboBox1型号.Items.Clear()
             Catch ex As Exception
-                消息(ex)
+                错误处理(ex)
             End Try
 
-            Dim dt As DataTable = DbHelper.获取数据表(P.DM(71966))
+            Dim dt As DataTable = 查询表(P.DM(71966))
             If dt.Rows.Count > 0 Then
                 Dim i As Integer = 0
                 Dim Location As String = dt.Rows(0)(P.DM(72066)).ToString().Trim()
@@ -287,7 +288,7 @@ Partial Public Class 产品管理
                 End If
             End If
         Catch ex As Exception
-            消息(ex)
+            错误处理(ex)
         End Try
 
     End Sub

@@ -30,7 +30,7 @@ Public Class 部门管理
         Try
             ComboBox1所属部门.Items.Clear()
             ' Value "0" stands for the top level and matches the root filter used in 加载子部门.
-            ComboBox1所属部门.Items.Add(New 下拉项目("顶级权限", "0"))
+            ComboBox1所属部门.Items.Add(New 下拉项目("0", "顶级权限"))
             ComboBox1所属部门.SelectedIndex = 0
         Catch ex As Exception
             错误处理(ex)
@@ -44,7 +44,7 @@ Public Class 部门管理
         Try
             Dim dt As DataTable = 查询表("select * from bubenzhanghao")
             For Each 行 As DataRow In dt.Rows
-                ComboBox1所属部门.Items.Add(New 下拉项目(行("部门名称").ToString, 行("id").ToString))
+                ComboBox1所属部门.Items.Add(New 下拉项目(行("id").ToString, 行("部门名称").ToString))
             Next
             加载子部门(0, TreeView1部门列表.Nodes, dt)
             TreeView1部门列表.ExpandAll()
@@ -90,7 +90,7 @@ Public Class 部门管理
             For i As Integer = 0 To ComboBox1所属部门.Items.Count - 1
                 Dim dt As Integer = CType(CType(ComboBox1所属部门.Items(i), 下拉项目).值, Integer)
                 If dt = ss(1) Then
-                    ComboBox1所属部门.Text = CType(ComboBox1所属部门.Items(i), 下拉项目).文本
+                    ComboBox1所属部门.Text = CType(ComboBox1所属部门.Items(i), 下拉项目).文字
                 End If
             Next
         Catch ex As Exception

@@ -5,7 +5,7 @@ Partial Class 产品管理
 
     Private Sub 产品管理_Load(ByVal e As Object, ByVal w As System.EventArgs) Handles MyBase.Load
         Try
-            lianjiexitongdb.初始化窗体(Me.Handle, Me.Text)
+            设置窗体标题(Me.Handle, Me.Text)
             读取产品分类()
             ' Hides the panel through the same routine so the list grows back by the panel's
             ' height. Setting Visible directly would leave a gap above the list.
@@ -13,14 +13,14 @@ Partial Class 产品管理
                 ' Passes Nothing for both arguments because the handler uses neither.
                 Button1关闭添加产品_Click(Nothing, Nothing)
             End If
-            If lianjiexitongdb.读取配置("系统配置", "所有信息", "", lianjiexitongdb.配置文件).ToString <> "" AndAlso lianjiexitongdb.读取配置("系统配置", "所有信息", "", lianjiexitongdb.配置文件).ToString = "True" Then
-                DataGridView1产品列表.Columns("图片").Visible = False
+            If ReadIniValue("系统配置", "所有信息", "", IniPath).ToString <> "" AndAlso ReadIniValue("系统配置", "所有信息", "", IniPath).ToString = "False" Then
+                DataGridView1产品列表.Columns("Column1产品图片").Visible = False
                 ' RowTemplate.Height only applies to rows created afterwards, so it must be set
                 ' before 读取产品 loads the rows.
                 DataGridView1产品列表.RowTemplate.Height = 23
                 CheckBox1显示产品图片.Checked = False
             Else
-                DataGridView1产品列表.Columns("图片").Visible = True
+                DataGridView1产品列表.Columns("Column1产品图片").Visible = True
                 DataGridView1产品列表.RowTemplate.Height = 100
                 CheckBox1显示产品图片.Checked = True
             End If
@@ -31,14 +31,14 @@ Partial Class 产品管理
 
             ' The stored value is applied only when it is non-empty. Text that CBool cannot parse
             ' throws, which skips the Refresh below and goes to 错误处理.
-            If lianjiexitongdb.读取配置("系统配置", "搜索包含子分类", "", lianjiexitongdb.配置文件).ToString <> "" Then
-                Me.CheckBox1包含子分类.Checked = CBool(lianjiexitongdb.读取配置("系统配置", "搜索包含子分类", "", lianjiexitongdb.配置文件).ToString)
+            If ReadIniValue("系统配置", "搜索包含子分类", "", IniPath).ToString <> "" Then
+                Me.CheckBox1包含子分类.Checked = CBool(ReadIniValue("系统配置", "搜索包含子分类", "", IniPath).ToString)
             End If
             Me.Refresh()
 
         Catch ex As Exception
 
-            lianjiexitongdb.错误处理(ex)
+            错误处理(ex)
         End Try
     End Sub
     Private Sub CheckBox1显示产品图片_Click(ByVal e As Object, ByVal w As System.EventArgs) Handles CheckBox1显示产品图片.Click
@@ -46,18 +46,18 @@ Partial Class 产品管理
 
 
             ' Stores the checkbox state as the text "True" or "False".
-            lianjiexitongdb.写入配置("系统配置", "所有信息", CStr(CheckBox1显示产品图片.Checked), lianjiexitongdb.配置文件)
+            WriteIniValue("系统配置", "所有信息", CStr(CheckBox1显示产品图片.Checked), IniPath)
             If CheckBox1显示产品图片.Checked = True Then
-                DataGridView1产品列表.Columns("图片").Visible = True
+                DataGridView1产品列表.Columns("Column1产品图片").Visible = True
                 DataGridView1产品列表.RowTemplate.Height = 100
             Else
-                DataGridView1产品列表.Columns("图片").Visible = False
+                DataGridView1产品列表.Columns("Column1产品图片").Visible = False
                 DataGridView1产品列表.RowTemplate.Height = 23
             End If
             读取产品(CInt(当前分类ID), 当前关键字)
         Catch ex As Exception
 
-            lianjiexitongdb.错误处理(ex)
+            错误处理(ex)
         End Try
     End Sub
     Private Sub Button1关闭添加产品_Click(ByVal e As Object, ByVal w As System.EventArgs) Handles Button1关闭添加产品.Click
@@ -66,7 +66,7 @@ Partial Class 产品管理
             关闭显示添加产品(False)
         Catch ex As Exception
 
-            lianjiexitongdb.错误处理(ex)
+            错误处理(ex)
         End Try
     End Sub
     ''' <summary>
@@ -94,7 +94,7 @@ Partial Class 产品管理
 
         Catch ex As Exception
 
-            lianjiexitongdb.错误处理(ex)
+            错误处理(ex)
         End Try
     End Sub
     Private Sub Button1显示添加产品_Click(ByVal e As Object, ByVal w As System.EventArgs) Handles Button1显示添加产品.Click
@@ -102,7 +102,7 @@ Partial Class 产品管理
             关闭显示添加产品(True)
         Catch ex As Exception
 
-            lianjiexitongdb.错误处理(ex)
+            错误处理(ex)
         End Try
 
     End Sub
@@ -117,28 +117,28 @@ Partial Class 产品管理
             读取产品分类()
         Catch ex As Exception
 
-            lianjiexitongdb.错误处理(ex)
+            错误处理(ex)
         End Try
     End Sub
     Private Sub TextBox1产品名称_TextChanged(ByVal e As Object, ByVal w As System.EventArgs) Handles TextBox1产品名称.TextChanged
         Try
             ' Runs on every keystroke, so any manual edit to the pinyin code is overwritten
             ' whenever the name changes.
-            Me.TextBox1拼音编码.Text = lianjiexitongdb.获取拼音编码(Me.TextBox1产品名称.Text.Trim)
+            Me.TextBox1拼音编码.Text = 获取拼音编码(Me.TextBox1产品名称.Text.Trim)
         Catch ex As Exception
 
-            lianjiexitongdb.错误处理(ex)
+            错误处理(ex)
         End Try
     End Sub
 
     Private Sub Button1重置表单_Click(ByVal e As Object, ByVal w As System.EventArgs) Handles Button1重置表单.Click
         Try
             重置()
-            lianjiexitongdb.提示信息("表单重置完成")
+            提示信息("表单重置完成")
 
         Catch ex As Exception
 
-            lianjiexitongdb.错误处理(ex)
+            错误处理(ex)
         End Try
     End Sub
 
@@ -167,7 +167,7 @@ Partial Class 产品管理
             Me.PictureBox1产品图片.Tag = ""
         Catch ex As Exception
 
-            lianjiexitongdb.错误处理(ex)
+            错误处理(ex)
         End Try
     End Sub
 End Class

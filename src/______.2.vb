@@ -42,7 +42,7 @@ Public Class 添加客户分类
                 ' would repeat.
                 Me.ComboBox1所属分类.Items.Clear()
                 ' The placeholder carries ID 0, so saving without picking a parent stores SJid 0.
-                Me.ComboBox1所属分类.Items.Add(New 下拉项目("请选择", "0"))
+                Me.ComboBox1所属分类.Items.Add(New 下拉项目("0", "请选择"))
 
                 加载列表到控件(Me.ComboBox1所属分类, 0, "All_Type")
                 Me.ComboBox1所属分类.SelectedIndex = 0
@@ -68,7 +68,7 @@ Public Class 添加客户分类
                     If 自己的ID = 父id Then
                         ' Setting Text on a drop-down list selects the item with that name; if no
                         ' item has 父id, no parent is preselected.
-                        Me.ComboBox1所属分类.Text = CType(Me.ComboBox1所属分类.Items(i), 下拉项目).文本
+                        Me.ComboBox1所属分类.Text = CType(Me.ComboBox1所属分类.Items(i), 下拉项目).文字
                     End If
                 Next
             End If

@@ -5,7 +5,7 @@ Public Class 添加产品分类
 
     Private Sub 添加产品分类_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            DLL1_ZXC.初始化指定窗体样式(Me.Handle, Me.Text)
+            设置窗体标题(Me.Handle, Me.Text)
             读取客户分类11()
             If 修改 = True Then '修改分类时
                 For i As Integer = 0 To ComboBox1所属分类.Items.Count - 1
@@ -16,7 +16,7 @@ Public Class 添加产品分类
 
             End If
         Catch ex As Exception
-            任何错误(ex)
+            错误处理(ex)
         End Try
     End Sub
     Public Sub 读取客户分类11()
@@ -25,9 +25,9 @@ Public Class 添加产品分类
                 ComboBox1所属分类.Items.Clear()
                 ' The "0" entry stands for the top level, so a 父id of 0 selects it when editing.
                 ComboBox1所属分类.Items.Add(New 下拉项目("0", "分类"))
-                DLL1_ZXC.初始下拉框项目(ComboBox1所属分类, 0, "分类")
+                加载列表到控件(ComboBox1所属分类, 0, "分类")
             Catch ex As Exception
-                任何错误(ex)
+                错误处理(ex)
             End Try
         Catch ex As Exception
         End Try
@@ -48,16 +48,16 @@ Public Class 添加产品分类
                 ' must set Tag before showing the dialog.
                 DLLFORPOST.pliok接口POST返回字符串("提交产品分类修改.php?分类名=" & TextBox1分类名称.Text.Trim & "&父id=" & CType(ComboBox1所属分类.SelectedItem, 下拉项目).值 & "&id=" & Button1确定保存.Tag)
 
-                DLL1_ZXC.显示提示信息("修改成功")
+                提示信息("修改成功")
                 Me.Close()
             Else
                 DLLFORPOST.pliok接口POST返回字符串("添加产品分类.php?分类名=" & TextBox1分类名称.Text.Trim & "&父id=" & CType(ComboBox1所属分类.SelectedItem, 下拉项目).值)
                 读取客户分类11()
                 TextBox1分类名称.Text = ""
-                DLL1_ZXC.显示提示信息("添加成功")
+                提示信息("添加成功")
             End If
         Catch ex As Exception
-            任何错误(ex)
+            错误处理(ex)
         End Try
     End Sub
 

@@ -8,6 +8,9 @@ Imports Mono.Data.Sqlite
 ''' </summary>
 Public Module 数据访问
 
+    ''' <summary>代码中"数据库类型"的开关读的设置：这里的数据库是 SQLite。</summary>
+    Public Const 数据库类型 As String = "SQLite"
+
     ''' <summary>数据库文件。</summary>
     Public ReadOnly Property 数据库文件 As String
         Get

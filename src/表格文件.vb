@@ -52,4 +52,33 @@ Public Module 表格文件
         Return 表
     End Function
 
+    ''' <summary>
+    ''' 批量导入的共同部分：把 表 的每一行经 取值 变成 目标表 的一行插入，名称列 为空的行不导入，
+    ''' 查重 中有一列的值已在 目标表 中的行跳过。每行之后调用 进度(行号, 导入数, 跳过数)；停止() 为真时停下。
+    ''' 给出 {导入数, 跳过数}。
+    ''' </summary>
+    Public Function 导入表格行(ByVal 表 As DataTable, ByVal 目标表 As String, ByVal 取值 As Func(Of DataRow, Dictionary(Of String, String)), ByVal 名称列 As String,
+                          ByVal 查重 As List(Of String), ByVal 停止 As Func(Of Boolean), ByVal 进度 As Action(Of Integer, Integer, Integer)) As Integer()
+        Dim 导入 As Integer = 0, 跳过 As Integer = 0
+        For 行号 As Integer = 0 To 表.Rows.Count - 1
+            If 停止() Then Exit For
+            Dim 值 As Dictionary(Of String, String) = 取值(表.Rows(行号))
+            If 查重.Any(Function(列) 值(列) <> "" AndAlso 查询表("select 1 from " & 目标表 & " where " & 列 & "=@p0", 值(列)).Rows.Count > 0) Then
+                跳过 += 1
+            ElseIf 值(名称列) <> "" Then
+                SQL执行("insert into " & 目标表 & "(" & String.Join(",", 值.Keys) & ") values(" & String.Join(",", 值.Keys.Select(Function(列, i) "@p" & i)) & ")", 值.Values.Cast(Of Object).ToArray())
+                导入 += 1
+            End If
+            进度(行号, 导入, 跳过)
+        Next
+        Return {导入, 跳过}
+    End Function
+
+    ''' <summary>把文件中的工作表列进下拉框，选中第一个。</summary>
+    Public Sub 列出工作表(ByVal 下拉框 As ComboBox, ByVal 文件 As String)
+        下拉框.Items.Clear()
+        下拉框.Items.AddRange(读取表名(文件).ToArray())
+        下拉框.SelectedIndex = 0
+    End Sub
+
 End Module

@@ -77,6 +77,11 @@ Public Module 通用函数
         End Try
     End Sub
 
+    ''' <summary>把一条操作记录写进程序文件夹的操作日志。</summary>
+    Public Sub 记录操作目志(ByVal 内容 As String)
+        File.AppendAllText(Path.Combine(AppPath, "操作日志.txt"), Now.ToString("yyyy-MM-dd HH:mm:ss") & " " & 内容 & vbCrLf)
+    End Sub
+
     ''' <summary>给用户一条消息。</summary>
     Public Sub 提示信息(ByVal 内容 As String)
         MsgBox(内容, MsgBoxStyle.Information)
@@ -145,7 +150,7 @@ Public Module 通用函数
 
     Private Sub 加载子分类(ByVal 下拉框 As ComboBox, ByVal 父id As Integer, ByVal 分类 As DataTable)
         For Each 行 As DataRow In 分类.Select("SJid=" & 父id)
-            下拉框.Items.Add(New 下拉项目(行("ClassName").ToString, 行("ID").ToString))
+            下拉框.Items.Add(New 下拉项目(行("ID").ToString, 行("ClassName").ToString))
             加载子分类(下拉框, CInt(行("ID")), 分类)
         Next
     End Sub
@@ -173,17 +178,17 @@ Public Module 通用函数
 
 End Module
 
-''' <summary>下拉框的一项：显示 文本，带一个 值。</summary>
+''' <summary>下拉框的一项：显示 文字，带一个 值。</summary>
 Public Class 下拉项目
-    Public ReadOnly 文本 As String
     Public ReadOnly 值 As String
+    Public ReadOnly 文字 As String
 
-    Public Sub New(ByVal 文本 As String, ByVal 值 As String)
-        Me.文本 = 文本
+    Public Sub New(ByVal 值 As String, ByVal 文字 As String)
         Me.值 = 值
+        Me.文字 = 文字
     End Sub
 
     Public Overrides Function ToString() As String
-        Return 文本
+        Return 文字
     End Function
 End Class

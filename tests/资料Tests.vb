@@ -51,9 +51,9 @@ Public Class 资料Tests
                 End Sub)
         Dim 销售部 As DataRow = 查询表("select * from bubenzhanghao where 部门名称='销售部'").Rows(0)
         Assert.Equal(0L, 销售部("上级部门"))
-        Dim 上级 = 窗口.ComboBox1所属部门.Items.Cast(Of 下拉项目).Single(Function(i) i.文本 = "销售部")
+        Dim 上级 = 窗口.ComboBox1所属部门.Items.Cast(Of 下拉项目).Single(Function(i) i.文字 = "销售部")
         界面.运行(Sub()
-                    窗口.ComboBox1所属部门.SelectedItem = 窗口.ComboBox1所属部门.Items.Cast(Of 下拉项目).Single(Function(i) i.文本 = "销售部")
+                    窗口.ComboBox1所属部门.SelectedItem = 窗口.ComboBox1所属部门.Items.Cast(Of 下拉项目).Single(Function(i) i.文字 = "销售部")
                     窗口.TextBox1部门名称.Text = "一组"
                     界面.引发(窗口.Button1确定添加, "OnClick", EventArgs.Empty)
                 End Sub)
