@@ -294,6 +294,10 @@ Partial Public Class Form1
         显示模块(Of 客户管理)(ToolStripButton1客户管理)
     End Sub
 
+    Private Sub ToolStripButton1产品管理_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1产品管理.Click
+        显示模块(Of 产品管理)(ToolStripButton1产品管理)
+    End Sub
+
     Private Sub ToolStripButton1公司资料_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1公司资料.Click
         Dim 窗口 As New 公司资料
         窗口.ShowDialog()

@@ -43,7 +43,7 @@ Partial Public Class Form2_批量导入产品
                 ' A failure here is only logged; the background load still starts.
                 GetExcelTableNames(strFileName)
             Catch ex As Exception
-                AppErrLog(ex)
+                WriteErrorLog(ex)
             End Try
 
             导入数据1完 = True
@@ -52,7 +52,7 @@ Partial Public Class Form2_批量导入产品
             t.IsBackground = True
             t.Start()
         Catch ex As Exception
-            AppErrLog(ex)
+            WriteErrorLog(ex)
         End Try
 
     End Sub
@@ -81,7 +81,7 @@ Partial Public Class Form2_批量导入产品
                 正在导入数Value = 1
             End If
         Catch ex As Exception
-            AppErrLog(ex)
+            WriteErrorLog(ex)
         End Try
     End Sub
 

@@ -36,8 +36,7 @@ Partial Public Class Form2_批量导入产品
             If filePath.ToLower.Contains(".csv") Then
                 Strsql = "select * from [" & Path.GetFileName(filePath).Replace("]", "") & "]"
             End If
-            Dim da As New OleDbDataAdapter(Strsql, strConnection)
-            da.Fill(dataset)
+            dataset.Tables.Add(读取工作表(filePath, Sheet表名筛选后缀, CheckBox1第一行为标题.Checked))
             Threading.Thread.Sleep(100)
             ' Invoke is synchronous, so the grid is already bound when the column names are read
             ' at 132.
@@ -144,9 +143,9 @@ Partial Public Class Form2_批量导入产品
 
                 Next
             Catch ex As Exception
-                写入错误日志(ex)
+                WriteErrorLog(ex)
             End Try
-            Dim dt单位 As DataTable = 产品数据库.data.查询数据表("select 单位名称 as 名称 from 单位表")
+            Dim dt单位 As DataTable = 查询表("select 单位名称 as 名称, 包装规格, 等级标准, 工艺颜色, 生产地区, 厂家品牌 from 单位表")
             ' Stored lookup values come from the first row only. Each list is preceded by its
             ' marker item.
             If dt单位.Rows.Count > 0 Then
@@ -203,7 +202,7 @@ Partial Public Class Form2_批量导入产品
             ComboBox1表名.Enabled = True
 
         Catch ex As Exception
-            写入错误日志(ex)
+            WriteErrorLog(ex)
         End Try
     End Sub
 
@@ -236,7 +235,7 @@ Partial Public Class Form2_批量导入产品
     ''' </summary>
     Private Sub CheckBox1第一行为标题_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1第一行为标题.Click
         Try
-            写入ini文件带备份写的东西(str组, "批量导入产品第一行是否标题", CheckBox1第一行为标题.Checked, str导入的文件100)
+            WriteIniValue(str组, "批量导入产品第一行是否标题", CheckBox1第一行为标题.Checked, IniPath)
             Button1重新读取_Click(Button1重新读取, Nothing)
         Catch ex As Exception
 
@@ -247,7 +246,7 @@ Partial Public Class Form2_批量导入产品
     Private Sub Button1确定开始批量导入_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1确定开始批量导入.Click
         Try
             ' The button text doubles as the start/stop state, so both texts must stay as written.
-            If Button1确定开始批量导入.Text.Trim = "开始批量导入" Then
+            If Button1确定开始批量导入.Text.Trim <> "停止批量导入" Then
                 ' Trims grid names to match the trimmed names offered in the mapping boxes.
                 For i = 0 To DataGridView2批量导入.Columns.Count - 1
                     DataGridView2批量导入.Columns(i).HeaderText = DataGridView2批量导入.Columns(i).HeaderText.Trim
@@ -271,8 +270,110 @@ Partial Public Class Form2_批量导入产品
                 是否停止批量导入 = True
             End If
         Catch ex As Exception
-            写入错误日志(ex)
+            WriteErrorLog(ex)
         End Try
+    End Sub
+
+    ''' <summary>本窗体在配置文件中的节。</summary>
+    Dim str组 As String = "批量导入产品"
+
+    Delegate Sub 邦定数据委托(ByVal 表 As DataTable)
+
+    Private Sub 邦定数据(ByVal 表 As DataTable)
+        DataGridView2批量导入.DataSource = 表
+    End Sub
+
+    Private Sub GetExcelTableNames(ByVal 文件 As String)
+        列出工作表(ComboBox1表名, 文件)
+    End Sub
+
+    ''' <summary>填产品分类下拉框，读回上次的设置。</summary>
+    Private Sub Form2_批量导入产品_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        ComboBox所属分类.Items.Add(New 下拉项目("0", "无分类"))
+        加载列表到控件(ComboBox所属分类, 0, "分类")
+        ComboBox所属分类.SelectedIndex = 0
+        For Each 勾选 As CheckBox In {CheckBox1第一行为标题, CheckBox1批量导入判断_条码, CheckBox1批量导入判断_拼音编码, CheckBox1批量导入判断_商品名称}
+            Dim 值 As String = ReadIniValue(str组, If(勾选 Is CheckBox1第一行为标题, "批量导入产品第一行是否标题", 勾选.Name), "", IniPath)
+            If 值 <> "" Then 勾选.Checked = CBool(值)
+        Next
+        For Each 框 As TextBox In {TextBox1EXCEL文件地址, TextBox1产品图片前缀, TextBox1产品图片后缀}
+            框.Text = ReadIniValue(str组, 框.Name, 框.Text, IniPath)
+        Next
+    End Sub
+
+    Private Sub Button1重新读取_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1重新读取.Click
+        Dim 线程 As New Threading.Thread(AddressOf 导入数据1) With {.IsBackground = True}
+        线程.Start()
+    End Sub
+
+    ''' <summary>产品表的列与为它选择表格列（或固定值）的下拉框。</summary>
+    Private Function 列对应() As Dictionary(Of String, ComboBox)
+        Return New Dictionary(Of String, ComboBox) From {{"产品名称", ComboBox产品名称}, {"拼音编码", ComboBox拼音编码}, {"条码", ComboBox条码},
+            {"重量", ComboBox重量}, {"单位", ComboBox单位}, {"包装方式", ComboBox包装方式}, {"规格", ComboBox规格}, {"型号", ComboBox型号},
+            {"产地", ComboBox产地}, {"供应商", ComboBox供应商}, {"材质", ComboBox材质}, {"产品图片", ComboBox1产品图片地址}, {"色泽", ComboBox色泽},
+            {"成本价", ComboBox成本价}, {"销售价", ComboBox销售价1}, {"销售价2", ComboBox销售价2}, {"自定义1", ComboBox自定义1},
+            {"自定义2", ComboBox自定义2}, {"自定义3", ComboBox自定义3}, {"自定义4", ComboBox自定义4}, {"自定义5", ComboBox自定义5}, {"自定义6", ComboBox自定义6}}
+    End Function
+
+    ''' <summary>按上次导入时保存的选择，重新选中各下拉框的表格列。</summary>
+    Private Sub 读取列记录()
+        For Each 项 In 列对应()
+            Dim 选择 As String = ReadIniValue(str组, 项.Key, "", IniPath)
+            If 项.Value.Items.Contains(选择) Then 项.Value.Text = 选择
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' 一个下拉框的选择在一行中的值：表格列（可带 N: T: D: C: L2: S: 前缀）取该列，"-自动选择…-" 为空，
+    ''' 其他（从可选值中选的）是对每行都一样的固定值。
+    ''' </summary>
+    Private Shared Function 取列值(ByVal 选择 As String, ByVal 行 As DataRow) As String
+        For Each 前缀 As String In {"", "N:", "T:", "D:", "C:", "L2:", "S:"}
+            If 选择.StartsWith(前缀) AndAlso 选择.Length > 前缀.Length AndAlso 行.Table.Columns.Contains(选择.Substring(前缀.Length)) Then Return 行(选择.Substring(前缀.Length)).ToString.Trim
+        Next
+        Return If(选择.StartsWith("-自动选择"), "", 选择.Trim)
+    End Function
+
+    ''' <summary>
+    ''' 导入线程：把表格的每一行按列对应插入产品表（所属分类为选中的分类，图片名加上前缀后缀，没有拼音编码时由名称算出），
+    ''' 按勾选跳过条码、拼音编码或产品名称重复的行，显示进度，按下停止时停下；导入完成后窗口以 OK 关闭。
+    ''' </summary>
+    Private Sub 开始导出数据()
+        Dim 结果 As Integer() = {0, 0}
+        Try
+            Dim 对应 As Dictionary(Of String, ComboBox) = 列对应()
+            For Each 项 In 对应
+                WriteIniValue(str组, 项.Key, 项.Value.Text, IniPath)
+            Next
+            For Each 控件 As Control In {CheckBox1批量导入判断_条码, CheckBox1批量导入判断_拼音编码, CheckBox1批量导入判断_商品名称, TextBox1EXCEL文件地址, TextBox1产品图片前缀, TextBox1产品图片后缀}
+                WriteIniValue(str组, 控件.Name, If(TypeOf 控件 Is CheckBox, CStr(CType(控件, CheckBox).Checked), 控件.Text), IniPath)
+            Next
+            Dim 查重 As New List(Of String)
+            If CheckBox1批量导入判断_条码.Checked Then 查重.Add("条码")
+            If CheckBox1批量导入判断_拼音编码.Checked Then 查重.Add("拼音编码")
+            If CheckBox1批量导入判断_商品名称.Checked Then 查重.Add("产品名称")
+            结果 = 导入表格行(CType(DataGridView2批量导入.DataSource, DataTable), "产品表",
+                Function(行)
+                    Dim 值 As Dictionary(Of String, String) = 对应.ToDictionary(Function(项) 项.Key, Function(项) 取列值(项.Value.Text, 行))
+                    If 值("拼音编码") = "" Then 值("拼音编码") = 获取拼音编码(值("产品名称"))
+                    If 值("产品图片") <> "" Then 值("产品图片") = TextBox1产品图片前缀.Text & 值("产品图片") & TextBox1产品图片后缀.Text
+                    值("所属分类") = CType(ComboBox所属分类.SelectedItem, 下拉项目).文字
+                    Return 值
+                End Function, "产品名称", 查重, Function() 是否停止批量导入,
+                Sub(行号, 导入, 跳过) Invoke(New MethodInvoker(Sub()
+                                                                ProgressBar1.Value = Math.Min(行号, ProgressBar1.Maximum)
+                                                                Label25导入状态.Text = "已导入 " & 导入 & " 条，跳过重复 " & 跳过 & " 条"
+                                                            End Sub)))
+        Catch ex As Exception
+            WriteErrorLog(ex)
+        End Try
+        Invoke(New MethodInvoker(Sub()
+                                     PictureBox1雷达效果.Visible = False
+                                     Button1确定开始批量导入.Text = "确定开始批量导入"
+                                     提示信息("批量导入完成：导入 " & 结果(0) & " 条，跳过重复 " & 结果(1) & " 条。")
+                                     If Not 是否停止批量导入 Then DialogResult = DialogResult.OK
+                                     是否停止批量导入 = True
+                                 End Sub))
     End Sub
 
 End Class

@@ -20,7 +20,6 @@ CREATE TABLE 产品表 (索引 INTEGER PRIMARY KEY AUTOINCREMENT, 产品名称 T
   自定义1 TEXT, 自定义2 TEXT, 自定义3 TEXT, 自定义4 TEXT, 自定义5 TEXT, 自定义6 TEXT);
 CREATE TABLE 分类 (ID INTEGER PRIMARY KEY AUTOINCREMENT, ClassName TEXT, SJid INTEGER DEFAULT 0);
 CREATE TABLE 产品属性 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 属性 TEXT, 内容 TEXT);
-CREATE TABLE 产品属性表 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 产地 TEXT, 单位 TEXT, 供应商 TEXT, 规格 TEXT, 色泽 TEXT, 型号 TEXT);
 
 -- 公司资料（只有一行）、部门、职务、业务员
 CREATE TABLE companydata (id INTEGER PRIMARY KEY AUTOINCREMENT, 公司全称 TEXT, 公司简称 TEXT, 英文名 TEXT, 法人 TEXT, 地址 TEXT, 电话 TEXT, 傅真 TEXT,
@@ -41,3 +40,16 @@ CREATE VIEW wms_ckd AS SELECT o.id AS id, o.编号 AS ddno, o.送货日期 AS ps
 
 -- 批量导入客户的业务员下拉框（客户名称 为业务员的名字，md 为其 ID）
 CREATE VIEW 客户表 AS SELECT ID AS md, 姓名 AS 客户名称 FROM 业务员;
+
+-- 产品管理保存时写的属性列表（一行六列，以 "，" 连接）即 产品属性 中各属性以 "|" 连接的 内容
+CREATE VIEW 产品属性表 AS SELECT (SELECT 内容 FROM 产品属性 WHERE 属性='产地') AS 产地, (SELECT 内容 FROM 产品属性 WHERE 属性='单位') AS 单位,
+  (SELECT 内容 FROM 产品属性 WHERE 属性='供应商') AS 供应商, (SELECT 内容 FROM 产品属性 WHERE 属性='规格') AS 规格,
+  (SELECT 内容 FROM 产品属性 WHERE 属性='色泽') AS 色泽, (SELECT 内容 FROM 产品属性 WHERE 属性='型号') AS 型号;
+CREATE TRIGGER 产品属性表_保存 INSTEAD OF UPDATE ON 产品属性表 BEGIN
+  DELETE FROM 产品属性 WHERE 属性 IN ('产地','单位','供应商','规格','色泽','型号');
+  INSERT INTO 产品属性(属性,内容) VALUES ('产地',replace(NEW.产地,'，','|')), ('单位',replace(NEW.单位,'，','|')), ('供应商',replace(NEW.供应商,'，','|')),
+    ('规格',replace(NEW.规格,'，','|')), ('色泽',replace(NEW.色泽,'，','|')), ('型号',replace(NEW.型号,'，','|'));
+END;
+
+-- 批量导入产品的可选值：单位、包装规格（规格）、等级标准（型号）、工艺颜色（色泽）、生产地区（产地）、厂家品牌（供应商）
+CREATE VIEW 单位表 AS SELECT 产地 AS 生产地区, 单位 AS 单位名称, 供应商 AS 厂家品牌, 规格 AS 包装规格, 色泽 AS 工艺颜色, 型号 AS 等级标准 FROM 产品属性表;

@@ -87,6 +87,11 @@ Public Module 通用函数
         MsgBox(内容, MsgBoxStyle.Information)
     End Sub
 
+    ''' <summary>只让数字、小数点和控制键进入数字框。</summary>
+    Public Sub 只许输入数字(ByVal e As KeyPressEventArgs)
+        If Not (Char.IsDigit(e.KeyChar) OrElse e.KeyChar = "."c OrElse Char.IsControl(e.KeyChar)) Then e.Handled = True
+    End Sub
+
     ''' <summary>取 文本 中 开始 与 结束 两个标记之间的文字；找不到时给空文本。</summary>
     Public Function GetBetween(ByVal 开始 As String, ByVal 结束 As String, ByVal 文本 As String) As String
         If String.IsNullOrEmpty(文本) OrElse String.IsNullOrEmpty(开始) OrElse String.IsNullOrEmpty(结束) Then Return ""

@@ -27,3 +27,9 @@ Public Module fYu9Z4pImAiesXcCVE
         Return ""
     End Function
 End Module
+
+Public Module P
+    Public Function DM(ByVal 编号 As Integer) As String
+        Return ""
+    End Function
+End Module

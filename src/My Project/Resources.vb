@@ -697,6 +697,12 @@ Namespace My.Resources
                 Return 图像("面板3背景")
             End Get
         End Property
+
+        Friend ReadOnly Property [module]() As Global.System.Drawing.Bitmap
+            Get
+                Return 图像("module")
+            End Get
+        End Property
     End Module
 End Namespace
 
