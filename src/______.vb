@@ -26,6 +26,7 @@ Public Class 添加产品分类
                 ' The "0" entry stands for the top level, so a 父id of 0 selects it when editing.
                 ComboBox1所属分类.Items.Add(New 下拉项目("0", "分类"))
                 加载列表到控件(ComboBox1所属分类, 0, "分类")
+                ComboBox1所属分类.SelectedIndex = 0
             Catch ex As Exception
                 错误处理(ex)
             End Try
