@@ -21,6 +21,7 @@ Partial Class 打印单据
     Friend WithEvents RichTextBox1自定义字段 As System.Windows.Forms.RichTextBox
     Friend WithEvents Panel2自定义字段 As System.Windows.Forms.Panel
     Friend WithEvents TextBox1左移 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2excel模板存放路径 As System.Windows.Forms.TextBox
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents TextBox1上移 As System.Windows.Forms.TextBox
     Friend WithEvents PictureBox1优惠问号 As System.Windows.Forms.PictureBox

@@ -22,7 +22,7 @@ Public Class Form2_设计模板
                 MsgBox("模板已保存")
             End If
         Catch ex As Exception
-            BZ模块.LogTextB(ex)
+            WriteErrorLog(ex)
         End Try
 
     End Sub

@@ -77,7 +77,7 @@ Public Class Form2_打印单据
         Try
             Dim 公司资料表 As DataTable
 
-            公司资料表 = Form1_首页.ExecuteDataTable("select top 1* from SystemSetting where ID=1")
+            公司资料表 = 查询表("select top 1* from SystemSetting where ID=1")
             ' An empty table leaves every company field unchanged rather than raising an error.
             If 公司资料表.Rows.Count > 0 Then
                 公司名称 = 公司资料表.Rows(0).Item("CompanyName").ToString
@@ -104,7 +104,7 @@ Public Class Form2_打印单据
         Catch ex As Exception
             ' Errors are logged and swallowed, so the caller cannot tell that company data is
             ' missing.
-            PublicClass.ErrorLog(ex)
+            WriteErrorLog(ex)
         End Try
     End Sub
     Private Sub Form2_打印单据_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -114,19 +114,19 @@ Public Class Form2_打印单据
             Try
                 读取公司资料()
             Catch ex As Exception
-                PublicClass.ErrorLog(ex)
+                WriteErrorLog(ex)
             End Try
             ' If this load fails, the outer Catch skips all filling and the viewer is never
             ' started. The form then opens empty.
             report.LoadFromFile(模板地址)
             ' The connection string is set only for templates that have a detail grid.
             If report.DetailGrid IsNot Nothing Then
-                If PublicClass.数据库类型 = "sqlserver" Then
+                If 数据库类型 = "sqlserver" Then
                     ' Built by plain concatenation. 附加连接参数 is inserted verbatim before the final
                     ' semicolon.
                     report.DetailGrid.Recordset.ConnectionString = "provider=sqloledb.1;server=" & PublicClass.服务器数据源 & ";database=" & PublicClass.SQLServer数据库名称 & ";uid=" & PublicClass.用户名 & ";pwd=" & PublicClass.密码 & ";" & PublicClass.附加连接参数 & ";"
                 Else
-                    report.DetailGrid.Recordset.ConnectionString = Form1_首页.在线获取数据库Access()
+                    report.DetailGrid.Recordset.ConnectionString = 连接字符串()
                 End If
             End If
             ' Only templates that define this parameter receive 订单ID. Other templates are
@@ -198,7 +198,7 @@ Public Class Form2_打印单据
             If report.ControlByName("公司图片>") IsNot Nothing Then
                 ' The image path is relative to the program folder. When 图片地址 is empty the path
                 ' ends at the images folder itself.
-                report.ControlByName("公司图片>").AsPictureBox.ImageFile = PublicClass.程序目录 & "\images\" & 图片地址
+                report.ControlByName("公司图片>").AsPictureBox.ImageFile = AppPath & "\images\" & 图片地址
             End If
             If report.ControlByName("优惠后总额>") IsNot Nothing Then
                 report.ControlByName("优惠后总额>").AsMemoBox.Text = 优惠后总额
@@ -306,7 +306,7 @@ Public Class Form2_打印单据
             Me.AxGRPrintViewer1.ShowToolbar = False
 
         Catch ex As Exception
-            PublicClass.ErrorLog(ex)
+            WriteErrorLog(ex)
         End Try
 
     End Sub
@@ -321,7 +321,7 @@ Public Class Form2_打印单据
             frm.模板地址 = 模板地址
             frm.ShowDialog()
         Catch ex As Exception
-            PublicClass.ErrorLog(ex)
+            WriteErrorLog(ex)
         End Try
 
     End Sub
@@ -331,7 +331,7 @@ Public Class Form2_打印单据
             ' True asks the library to show the print dialog before printing.
             report.Print(True)
         Catch ex As Exception
-            PublicClass.ErrorLog(ex)
+            WriteErrorLog(ex)
         End Try
 
     End Sub

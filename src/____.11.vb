@@ -17,7 +17,7 @@ Partial Public Class 打印单据
     Public Sub 读取业务员()
         Try
             Dim DT业务员 As DataTable
-            DT业务员 = 数据库操作.查询数据库("select * from [业务员]")
+            DT业务员 = 查询表("select * from [业务员]")
 
             ' The display and value members are set only when rows exist; the table is still bound
             ' when it is empty, so the drop-down clears.
@@ -28,7 +28,7 @@ Partial Public Class 打印单据
             End If
             ComboBox1业务员.DataSource = DT业务员
         Catch ex As Exception
-            捕捉异常(ex)
+            错误处理(ex)
         End Try
     End Sub
     Public Sub 显示隐藏自定义字段()
@@ -58,7 +58,7 @@ Partial Public Class 打印单据
             Panel2自定义字段.Visible = False
             Me.Refresh()
         Catch ex As Exception
-            捕捉异常(ex)
+            错误处理(ex)
         End Try
 
     End Sub

@@ -146,6 +146,7 @@ Partial Class 打印单据
 		Me.TextBox1上移 = New System.Windows.Forms.TextBox()
 		Me.Label26 = New System.Windows.Forms.Label()
 		Me.TextBox1左移 = New System.Windows.Forms.TextBox()
+		Me.TextBox2excel模板存放路径 = New System.Windows.Forms.TextBox()
 		Me.Panel2纸张尺寸 = New System.Windows.Forms.Panel()
 		Me.TextBox1打印尺寸高 = New System.Windows.Forms.TextBox()
 		Me.TextBox1打印尺寸宽 = New System.Windows.Forms.TextBox()
@@ -1385,6 +1386,7 @@ Partial Class 打印单据
 		Me.Panel2xls设置.Controls.Add(Me.TextBox1上移)
 		Me.Panel2xls设置.Controls.Add(Me.Label26)
 		Me.Panel2xls设置.Controls.Add(Me.TextBox1左移)
+		Me.Panel2xls设置.Controls.Add(Me.TextBox2excel模板存放路径)
 		Me.Panel2xls设置.Location = New System.Drawing.Point(103, 9)
 		Me.Panel2xls设置.Name = "Panel2xls设置"
 		Me.Panel2xls设置.Size = New System.Drawing.Size(226, 27)
@@ -1441,6 +1443,13 @@ Partial Class 打印单据
 		Me.TextBox1左移.Size = New System.Drawing.Size(34, 21)
 		Me.TextBox1左移.TabIndex = 26
 		Me.TextBox1左移.Text = "0.00"
+		'
+		'TextBox2excel模板存放路径
+		'
+		Me.TextBox2excel模板存放路径.Location = New System.Drawing.Point(0, 0)
+		Me.TextBox2excel模板存放路径.Name = "TextBox2excel模板存放路径"
+		Me.TextBox2excel模板存放路径.Size = New System.Drawing.Size(100, 21)
+		Me.TextBox2excel模板存放路径.TabIndex = 35
 		'
 		'Panel2纸张尺寸
 		'

@@ -7,7 +7,7 @@ Partial Public Class 打印单据
         Try
 
             Me.Enabled = False
-            Call 英文帮助._设置窗体标题(Me.Handle, Me.Text)
+            Call 设置窗体标题(Me.Handle, Me.Text)
 
             Try
                 ' Renaming runs first because the template header overrides and the visibility
@@ -38,29 +38,29 @@ Partial Public Class 打印单据
             Catch ex As Exception
 
             End Try
-            If 英文帮助.fw("计算方式", "计算公式", "", 软件目录与文件).ToString <> "" Then
+            If ReadIniValue("计算方式", "计算公式", "", IniPath).ToString <> "" Then
                 ' The saved value is a string turned into an index. A non-numeric or out-of-range
                 ' value throws, and the outer handler then skips the rest of the load.
-                ComboBox1计算公式.SelectedIndex = 英文帮助.fw("计算方式", "计算公式", "", 软件目录与文件).ToString
+                ComboBox1计算公式.SelectedIndex = ReadIniValue("计算方式", "计算公式", "", IniPath).ToString
             Else
                 ComboBox1计算公式.SelectedIndex = 0
             End If
-            If 英文帮助.fw("打印尺寸", "宽", "", 软件目录与文件).ToString <> "" Then TextBox1打印尺寸宽.Text = 英文帮助.fw("打印尺寸", "宽", "", 软件目录与文件).ToString
-            If 英文帮助.fw("打印尺寸", "高", "", 软件目录与文件).ToString <> "" Then TextBox1打印尺寸高.Text = 英文帮助.fw("打印尺寸", "高", "", 软件目录与文件).ToString
-            If 英文帮助.fw("打印尺寸", "左移", "", 软件目录与文件).ToString <> "" Then TextBox1左移.Text = 英文帮助.fw("打印尺寸", "左移", "", 软件目录与文件).ToString
-            If 英文帮助.fw("打印尺寸", "上移", "", 软件目录与文件).ToString <> "" Then TextBox1上移.Text = 英文帮助.fw("打印尺寸", "上移", "", 软件目录与文件).ToString
-            If 英文帮助.fw("打印尺寸", "Excel模板产品名称宽度", "", 软件目录与文件).ToString <> "" Then TextBox1Excel模板产品名称宽度.Text = 英文帮助.fw("打印尺寸", "Excel模板产品名称宽度", "", 软件目录与文件).ToString
-            If 英文帮助.fw("打印", "打印方式", "", 软件目录与文件).ToString <> "" Then
-                ComboBox1打印方式.Text = 英文帮助.fw("打印", "打印方式", "", 软件目录与文件).ToString.Trim
+            If ReadIniValue("打印尺寸", "宽", "", IniPath).ToString <> "" Then TextBox1打印尺寸宽.Text = ReadIniValue("打印尺寸", "宽", "", IniPath).ToString
+            If ReadIniValue("打印尺寸", "高", "", IniPath).ToString <> "" Then TextBox1打印尺寸高.Text = ReadIniValue("打印尺寸", "高", "", IniPath).ToString
+            If ReadIniValue("打印尺寸", "左移", "", IniPath).ToString <> "" Then TextBox1左移.Text = ReadIniValue("打印尺寸", "左移", "", IniPath).ToString
+            If ReadIniValue("打印尺寸", "上移", "", IniPath).ToString <> "" Then TextBox1上移.Text = ReadIniValue("打印尺寸", "上移", "", IniPath).ToString
+            If ReadIniValue("打印尺寸", "Excel模板产品名称宽度", "", IniPath).ToString <> "" Then TextBox1Excel模板产品名称宽度.Text = ReadIniValue("打印尺寸", "Excel模板产品名称宽度", "", IniPath).ToString
+            If ReadIniValue("打印", "打印方式", "", IniPath).ToString <> "" Then
+                ComboBox1打印方式.Text = ReadIniValue("打印", "打印方式", "", IniPath).ToString.Trim
             Else
                 ' With no saved print mode, the first item is chosen and written back, so later
                 ' loads take the branch above.
                 ComboBox1打印方式.SelectedIndex = 0
-                Call 英文帮助.写入配置("打印", "打印方式", ComboBox1打印方式.Text.Trim, 软件目录与文件)
+                Call WriteIniValue("打印", "打印方式", ComboBox1打印方式.Text.Trim, IniPath)
             End If
 
-            If 英文帮助.fw("公司", "单号前缀", "", 软件目录与文件).ToString <> "" Then TextBox1单号前缀.Text = 英文帮助.fw("公司", "单号前缀", "", 软件目录与文件).ToString
-            If 英文帮助.fw("打印", "打印模板", "", 软件目录与文件).ToString <> "" Then TextBox1打印模板.Text = 英文帮助.fw("打印", "打印模板", "", 软件目录与文件).ToString
+            If ReadIniValue("公司", "单号前缀", "", IniPath).ToString <> "" Then TextBox1单号前缀.Text = ReadIniValue("公司", "单号前缀", "", IniPath).ToString
+            If ReadIniValue("打印", "打印模板", "", IniPath).ToString <> "" Then TextBox1打印模板.Text = ReadIniValue("打印", "打印模板", "", IniPath).ToString
             ' Contains also matches ".xlsx", so both Excel formats show the Excel panel and the
             ' custom-label button.
             If TextBox1打印模板.Text.Trim.ToLower.Contains(".xls") Then
@@ -71,13 +71,13 @@ Partial Public Class 打印单据
                 Button1邦定自定义标签.Visible = False
             End If
             Call 报表隐藏()
-            If 英文帮助.fw("打印", "制表人", "", 软件目录与文件).ToString <> "" Then TextBox1制表人.Text = 英文帮助.fw("打印", "制表人", "", 软件目录与文件).ToString
+            If ReadIniValue("打印", "制表人", "", IniPath).ToString <> "" Then TextBox1制表人.Text = ReadIniValue("打印", "制表人", "", IniPath).ToString
 
-            If 英文帮助.fw("纸张", "纸张大小", "", 软件目录与文件).ToString <> "" Then
-                ComboBox1纸张大小选择.Text = 英文帮助.fw("纸张", "纸张大小", "", 软件目录与文件).ToString
+            If ReadIniValue("纸张", "纸张大小", "", IniPath).ToString <> "" Then
+                ComboBox1纸张大小选择.Text = ReadIniValue("纸张", "纸张大小", "", IniPath).ToString
             Else
                 ComboBox1纸张大小选择.Text = "A4"
-                Call 英文帮助.写入配置("纸张", "纸张大小", ComboBox1纸张大小选择.Text.Trim, 软件目录与文件)
+                Call WriteIniValue("纸张", "纸张大小", ComboBox1纸张大小选择.Text.Trim, IniPath)
             End If
             ' Only the custom paper size needs the width and height panel.
             If ComboBox1纸张大小选择.Text = "自定义纸张大小" Then
@@ -91,24 +91,24 @@ Partial Public Class 打印单据
             ' Edit mode needs both the flag and a positive id. Anything else opens a new blank
             ' note.
             If 修改 = True And 修改订单id > 0 Then
-                订单ID = 修改订单id
-                Dim dt As DataTable = 数据库操作.Read("select * from 订单 where ID=" & 修改订单id)
+                当前订单id = 修改订单id
+                Dim dt As DataTable = 查询表("select * from 订单 where ID=" & 修改订单id)
                 If dt.Rows.Count > 0 Then
                     For Each dr As DataRow In dt.Rows
                         Dim 客户编码 As String = dr("客户编码").ToString
                         RichTextBox1自定义字段.Text = dr("自定义字段").ToString
                         If dr("打印模板").ToString.Trim <> "" Then
                             TextBox1打印模板.Text = dr("打印模板").ToString
-                            If My.Computer.FileSystem.FileExists(英文帮助.软件目录 & "\" & TextBox1打印模板.Text.Trim) Then
-                                Dim 文件 As String = My.Computer.FileSystem.ReadAllText(英文帮助.软件目录 & "\" & TextBox1打印模板.Text.Trim)
-                                文件 = 英文帮助.去除内容(文件, 英文帮助.取标记("else"))
+                            If My.Computer.FileSystem.FileExists(默认模板地址 & "\" & TextBox1打印模板.Text.Trim) Then
+                                Dim 文件 As String = My.Computer.FileSystem.ReadAllText(默认模板地址 & "\" & TextBox1打印模板.Text.Trim)
+                                文件 = 去除内容(文件, 取标记("else"))
                                 Try
                                     ' The 信息陈列 block holds comma-separated "n=Header" pairs. For
                                     ' example, "2=Color" sets the header of column 自定义字段2 to
                                     ' "Color". A pair with no "=", or a column name that does not
                                     ' exist, throws; the error is reported and the remaining pairs
                                     ' are skipped.
-                                    Dim str1 As String = 英文帮助.fz("@" & "信息陈列@", "@" & "信息陈列@", 文件)
+                                    Dim str1 As String = GetBetween("@" & "信息陈列@", "@" & "信息陈列@", 文件)
                                     For Each xin As String In str1.Split(",")
                                         Dim 项 As String = xin.ToString.Trim
                                         If 项 <> "" Then
@@ -118,7 +118,7 @@ Partial Public Class 打印单据
                                         End If
                                     Next
                                 Catch ex As Exception
-                                    错误提示(ex)
+                                    错误处理(ex)
                                 End Try
                             End If
                         End If
@@ -139,7 +139,7 @@ Partial Public Class 打印单据
                         ' The order's 客户编码 column holds the 客户资料 row ID. The textbox above keeps
                         ' that ID, and the readable code comes from 客户资料. An empty or non-numeric
                         ' value makes Long.Parse throw, which ends the load in the outer handler.
-                        Dim dt1 As DataTable = 数据库操作.Read("select * from 客户资料 where ID=" & Long.Parse(客户编码))
+                        Dim dt1 As DataTable = 查询表("select * from 客户资料 where ID=" & Long.Parse(客户编码))
                         If dt1.Rows.Count > 0 Then
                             TextBox1客户编码.Text = dt1.Rows(0)("客户编码").ToString
                             TextBox1客户名称.Text = dt1.Rows(0)("客户名称").ToString
@@ -150,7 +150,7 @@ Partial Public Class 打印单据
                             TextBox1送货地址.Text = dt1.Rows(0)("送货地址").ToString
                         End If
                         Dim 业务员id As String = dr("业务员ID").ToString
-                        Dim dt2 As DataTable = 数据库操作.Read("select * from 业务员 where ID=" & Long.Parse(业务员id))
+                        Dim dt2 As DataTable = 查询表("select * from 业务员 where ID=" & Long.Parse(业务员id))
                         If dt2.Rows.Count > 0 Then
                             ComboBox1业务员.Text = dt2.Rows(0)("业务员名称").ToString
                         End If
@@ -184,7 +184,7 @@ Partial Public Class 打印单据
                         ComboBox1订单状态.Text = dr("订单状态").ToString
                         Dim 产品ID As String = dr("产品ID").ToString
                         ' Every 订单产品 row that shares the order's 产品ID belongs to this order.
-                        Dim dt5 As DataTable = 数据库操作.Read("select * from 订单产品 where 产品ID=" & Long.Parse(产品ID))
+                        Dim dt5 As DataTable = 查询表("select * from 订单产品 where 产品ID=" & Long.Parse(产品ID))
                         If dt5.Rows.Count > 0 Then
                             For Each dr5 As DataRow In dt5.Rows
                                 Dim cpmc As String = dr5("产品名称").ToString
@@ -220,7 +220,7 @@ Partial Public Class 打印单据
                                 ' Single quotes are doubled for the SQL literal. Only the first
                                 ' matching product supplies the short name, and with no match the
                                 ' short name stays blank.
-                                Dim dt3 As DataTable = 数据库操作.Read("select * from 产品资料 where 产品名称='" & cpmc.Replace("'", "''") & "'")
+                                Dim dt3 As DataTable = 查询表("select * from 产品资料 where 产品名称='" & cpmc.Replace("'", "''") & "'")
                                 If dt3.Rows.Count > 0 Then
                                     cppc = dt3.Rows(0)("产品简称").ToString
                                 End If
@@ -233,14 +233,14 @@ Partial Public Class 打印单据
                 End If
             Else
                 TextBox1制表日期.Text = DateTime.Now.ToString("yyyy-MM-dd")
-                If 英文帮助.制表人.Trim <> "" Then
-                    TextBox1制表人.Text = 英文帮助.制表人
+                If 制表人.Trim <> "" Then
+                    TextBox1制表人.Text = 制表人
                 End If
                 ' A new note starts with one blank row for entry.
                 DataGridView1产品列表.Rows.Add("", "", "", "", "", "", "", "")
                 ComboBox1送货车.Items.Clear()
                 ComboBox1结账方式.Items.Clear()
-                Dim dt As DataTable = 数据库操作.Read("select * from 设置")
+                Dim dt As DataTable = 查询表("select * from 设置")
                 If dt.Rows.Count > 0 Then
 
                     Dim 结账方式 As String = dt.Rows(0)("结账方式").ToString.Trim
@@ -270,13 +270,13 @@ Partial Public Class 打印单据
                 ' This needs ComboBox1订单状态 to already hold at least one item.
                 ComboBox1订单状态.SelectedIndex = 0
 
-                If My.Computer.FileSystem.FileExists(英文帮助.软件目录 & "\" & TextBox1打印模板.Text.Trim) Then
+                If My.Computer.FileSystem.FileExists(默认模板地址 & "\" & TextBox1打印模板.Text.Trim) Then
                     Dim zd As String = ""
-                    Dim 文件 As String = My.Computer.FileSystem.ReadAllText(英文帮助.软件目录 & "\" & TextBox1打印模板.Text.Trim)
-                    文件 = 英文帮助.去除内容(文件, 英文帮助.取标记("else"))
+                    Dim 文件 As String = My.Computer.FileSystem.ReadAllText(默认模板地址 & "\" & TextBox1打印模板.Text.Trim)
+                    文件 = 去除内容(文件, 取标记("else"))
                     ' Every custom-label tag in the template is collected into a comma-terminated
                     ' list. For example, two matches give "a,b,".
-                    Dim matchs0 As MatchCollection = 英文帮助.正则匹配("@" & "自定义标签", "@" & "", 文件)
+                    Dim matchs0 As MatchCollection = 正则取中间文本集合("@" & "自定义标签", "@" & "", 文件)
                     If matchs0.Count > 0 Then
                         For i As Integer = 0 To matchs0.Count - 1
                             zd &= matchs0(i).Value.ToString & ","
@@ -284,7 +284,7 @@ Partial Public Class 打印单据
                         RichTextBox1自定义字段.Text = zd
                     End If
                     Try
-                        Dim str1 As String = 英文帮助.fz("@" & "信息陈列@", "@" & "信息陈列@", 文件)
+                        Dim str1 As String = GetBetween("@" & "信息陈列@", "@" & "信息陈列@", 文件)
                         For Each xin As String In str1.Split(",")
                             Dim 项 As String = xin.ToString.Trim
                             If 项 <> "" Then
@@ -294,25 +294,25 @@ Partial Public Class 打印单据
                             End If
                         Next
                     Catch ex As Exception
-                        错误提示(ex)
+                        错误处理(ex)
                     End Try
                     Try
                         ' A footer label is replaced only when its block in the template is not
                         ' blank. Otherwise the designer text stays.
-                        Dim sj1 As String = 英文帮助.fz("@" & "页脚备注1@", "@" & "页脚备注1@", 文件)
+                        Dim sj1 As String = GetBetween("@" & "页脚备注1@", "@" & "页脚备注1@", 文件)
                         If sj1.Trim <> "" Then Label1备注1.Text = sj1
-                        Dim sj2 As String = 英文帮助.fz("@" & "页脚备注2@", "@" & "页脚备注2@", 文件)
+                        Dim sj2 As String = GetBetween("@" & "页脚备注2@", "@" & "页脚备注2@", 文件)
                         If sj2.Trim <> "" Then Label1备注2.Text = sj2
-                        Dim sj3 As String = 英文帮助.fz("@" & "页脚备注3@", "@" & "页脚备注3@", 文件)
+                        Dim sj3 As String = GetBetween("@" & "页脚备注3@", "@" & "页脚备注3@", 文件)
                         If sj3.Trim <> "" Then Label1备注3.Text = sj3
-                        Dim sj4 As String = 英文帮助.fz("@" & "页脚备注4@", "@" & "页脚备注4@", 文件)
+                        Dim sj4 As String = GetBetween("@" & "页脚备注4@", "@" & "页脚备注4@", 文件)
                         If sj4.Trim <> "" Then Label1备注4.Text = sj4
-                        Dim sj5 As String = 英文帮助.fz("@" & "页脚备注5@", "@" & "页脚备注5@", 文件)
+                        Dim sj5 As String = GetBetween("@" & "页脚备注5@", "@" & "页脚备注5@", 文件)
                         If sj5.Trim <> "" Then Label1备注5.Text = sj5
-                        Dim sj6 As String = 英文帮助.fz("@" & "页脚备注6@", "@" & "页脚备注6@", 文件)
+                        Dim sj6 As String = GetBetween("@" & "页脚备注6@", "@" & "页脚备注6@", 文件)
                         If sj6.Trim <> "" Then Label1备注6.Text = sj6
                     Catch ex As Exception
-                        错误提示(ex)
+                        错误处理(ex)
                     End Try
                 End If
             End If
@@ -322,10 +322,10 @@ Partial Public Class 打印单据
             For i As Integer = 0 To DataGridView1产品列表.ColumnCount - 1
                 Dim a As String = DataGridView1产品列表.Columns(i).HeaderText.ToString.Replace("通用自定义字段1", "")
                 If a.Contains("自定义字段1") = False And a.Contains("通用自定义字段1") = False And a.ToString <> "通用自定义字段1" Then '包含固定邦定的字段名，不显示悬赏菜单
-                    If 英文帮助.fw("自定义字段1", a, "", 英文帮助.自定义字段配置文件).ToString <> "" Then
+                    If ReadIniValue("自定义字段1", a, "", IniPath).ToString <> "" Then
                         ' A stored value that is not a boolean makes CBool throw, and the outer
                         ' handler then stops the load.
-                        If CBool(英文帮助.fw("自定义字段1", a, "", 英文帮助.自定义字段配置文件).ToString) Then
+                        If CBool(ReadIniValue("自定义字段1", a, "", IniPath).ToString) Then
                             添加右键菜单(a, "显示")
                             显示隐藏列(a, True)
                         Else
@@ -334,24 +334,24 @@ Partial Public Class 打印单据
                         End If
                     Else
                         添加右键菜单(a, "隐藏列")
-                        英文帮助.写入配置("自定义字段1", a, True, 英文帮助.自定义字段配置文件)
+                        WriteIniValue("自定义字段1", a, True, IniPath)
                         显示隐藏列(a, True)
                     End If
                 End If
             Next
             Try
-                If My.Computer.FileSystem.FileExists(英文帮助.fb) Then
+                If My.Computer.FileSystem.FileExists(IniPath) Then
                     For i As Integer = 0 To DataGridView1产品列表.ColumnCount - 1
                         ' Order is keyed by column Name, not header text, so renamed headers keep
                         ' their position. An out-of-range index throws, is reported, and leaves
                         ' the remaining columns unordered.
-                        If 英文帮助.fw("排序", DataGridView1产品列表.Columns(i).Name, "", 英文帮助.fb).ToString <> "" Then
-                            DataGridView1产品列表.Columns(i).DisplayIndex = 英文帮助.fw("排序", DataGridView1产品列表.Columns(i).Name, "", 英文帮助.fb).ToString
+                        If ReadIniValue("排序", DataGridView1产品列表.Columns(i).Name, "", IniPath).ToString <> "" Then
+                            DataGridView1产品列表.Columns(i).DisplayIndex = ReadIniValue("排序", DataGridView1产品列表.Columns(i).Name, "", IniPath).ToString
                         End If
                     Next
                 End If
             Catch ex As Exception
-                错误提示(ex)
+                错误处理(ex)
             End Try
             打印单据程序启动完 = True
             ' The tip timer runs only for new notes, firing after one second.
@@ -362,7 +362,7 @@ Partial Public Class 打印单据
 
             Me.Refresh()
         Catch ex As Exception
-            错误提示(ex)
+            错误处理(ex)
         End Try
         ' This sits after the outer Catch, so the form is re-enabled whether or not loading
         ' failed.

@@ -22,7 +22,7 @@ Partial Public Class 打印单据
             oCurToolStripMenuItem.DropDownItems.Add(oAddToolStripMenuItem)
 
         Catch ex As Exception
-            统一报错处理(ex)
+            错误处理(ex)
         End Try
     End Sub
     Public Sub 显示隐藏列(ByVal 列名称 As String, ByVal 真假 As Boolean)
@@ -38,7 +38,7 @@ Partial Public Class 打印单据
                 End If
             Next
         Catch ex As Exception
-            统一报错处理(ex)
+            错误处理(ex)
         End Try
     End Sub
     Public Sub 列事件(ByVal sender As Object, ByVal e As EventArgs)
@@ -51,13 +51,13 @@ Partial Public Class 打印单据
             ' equal.
             If sender.ToString.Contains("√") = True Then
                 列名 = 列名.Replace("√", "")
-                写入文本("隐藏列", 列名, False, 标记文件)
+                WriteIniValue("隐藏列", 列名, False, IniPath)
                 显示隐藏列(列名, False)
                 ' Removing the mark here keeps the menu text in step with the column's new
                 ' visibility for the next click.
                 CType(sender, ToolStripMenuItem).Text = 列名
             Else
-                写入文本("隐藏列", 列名, True, 标记文件)
+                WriteIniValue("隐藏列", 列名, True, IniPath)
                 显示隐藏列(列名, True)
                 CType(sender, ToolStripMenuItem).Text = 列名 & "√"
             End If
@@ -65,7 +65,7 @@ Partial Public Class 打印单据
             显示数据库列ToolStripMenuItem.ShowDropDown()
 
         Catch ex As Exception
-            统一报错处理(ex)
+            错误处理(ex)
         End Try
     End Sub
     Private Sub PictureBox1选择客户_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox1选择客户.Click
@@ -80,7 +80,7 @@ Partial Public Class 打印单据
                 读取选择客户(选中id)
             End If
         Catch ex As Exception
-            统一报错处理(ex)
+            错误处理(ex)
         End Try
     End Sub
     Public Sub 读取选择客户(ByVal 客户id As String)
@@ -115,7 +115,7 @@ Partial Public Class 打印单据
             If 客户id > 0 Then
 
                 Dim 数据表格 As DataTable
-                数据表格 = Access数据库操作.读取("SELECT * FROM 客户资料表 WHERE ID = " & 客户id)
+                数据表格 = 查询表("SELECT * FROM 客户资料表 WHERE ID = " & 客户id)
                 If 数据表格.Rows.Count > 0 Then
                     TextBox1客户编码.Text = 数据表格.Rows(0).Item("客户编码").ToString.Trim
                     TextBox1客户名称.Text = 数据表格.Rows(0).Item("客户名称").ToString.Trim
@@ -147,13 +147,13 @@ Partial Public Class 打印单据
                     Try
                         Dim 获取的业务人员 As String = ""
                         Dim 数据表格2 As DataTable
-                        数据表格2 = Access数据库操作.读取("SELECT * from 用户资料表 where 用户ID = " & 业务员id & " or id in (select id from 权限表 where 权限解释='业务员')")
+                        数据表格2 = 查询表("SELECT * from 用户资料表 where 用户ID = " & 业务员id & " or id in (select id from 权限表 where 权限解释='业务员')")
                         If 数据表格2.Rows.Count > 0 Then
                             For Each item As DataRow In 数据表格2.Rows
                                 Try
                                     ' An entry that fails to add is skipped silently, so one bad
                                     ' row does not stop the list.
-                                    ComboBox1业务员.Items.Add(New 下拉菜单(item!用户ID.ToString, item!用户名称.ToString))
+                                    ComboBox1业务员.Items.Add(New 下拉项目(item!用户ID.ToString, item!用户名称.ToString))
                                 Catch ex As Exception
 
                                 End Try
@@ -168,7 +168,7 @@ Partial Public Class 打印单据
                             ComboBox1业务员.Text = 获取的业务人员
                         End If
                     Catch ex As Exception
-                        统一报错处理(ex)
+                        错误处理(ex)
                     End Try
                 Else
                     ' The ID was valid but no customer row has it.
@@ -178,7 +178,7 @@ Partial Public Class 打印单据
             End If
 
         Catch ex As Exception
-            统一报错处理(ex)
+            错误处理(ex)
         End Try
     End Sub
     Private Sub TextBox1客户编码_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TextBox1客户编码.KeyPress
@@ -189,7 +189,7 @@ Partial Public Class 打印单据
                 e.Handled = True
             End If
         Catch ex As Exception
-            统一报错处理(ex)
+            错误处理(ex)
         End Try
     End Sub
     ''' <summary>
@@ -199,7 +199,7 @@ Partial Public Class 打印单据
         Try
             PictureBox1选择客户_Click(Nothing, Nothing)
         Catch ex As Exception
-            统一报错处理(ex)
+            错误处理(ex)
         End Try
     End Sub
     Private Sub TextBox1客户id_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TextBox1客户id.KeyPress
@@ -221,7 +221,7 @@ Partial Public Class 打印单据
                 e.Handled = True
             End If
         Catch ex As Exception
-            统一报错处理(ex)
+            错误处理(ex)
         End Try
     End Sub
 

@@ -19,7 +19,7 @@ Partial Public Class 打印单据
                     Dim PID = F.产品id
                     ' Single quotes in the id are doubled so they cannot end the SQL string
                     ' literal.
-                    Dim DT = Sql.GetTable("select * from 产品表 where ID='" & Replace(PID, "'", "''") & "'")
+                    Dim DT = 查询表("select * from 产品表 where ID='" & Replace(PID, "'", "''") & "'")
                     If DT.Rows.Count > 0 Then
                         ' Writes into the grid's last row, which is kept as a blank trailing row.
                         ' Each product fills that row and then adds a new blank row below. 增加数量
@@ -81,7 +81,7 @@ Partial Public Class 打印单据
                 End If
             End If
         Catch ex As Exception
-            拦截错误(ex)
+            错误处理(ex)
         End Try
     End Sub
 
@@ -155,7 +155,7 @@ Partial Public Class 打印单据
                     Case 3
                         优惠后总额 = 数量 * 总价 * 单价
                 End Select
-                Me.DataGridView1产品列表.CurrentRow.Cells("优惠后总额").Value = 拦截小数(优惠后总额)
+                Me.DataGridView1产品列表.CurrentRow.Cells("优惠后总额").Value = 小数点后两位(优惠后总额)
             End If
 
             Dim A As Double = 0
@@ -172,7 +172,7 @@ Partial Public Class 打印单据
                 End If
             Next
             Me.TextBox1统计数量.Text = A
-            Me.TextBox1统计总额.Text = 拦截小数(hP827c2kf6)
+            Me.TextBox1统计总额.Text = 小数点后两位(hP827c2kf6)
             ' Unlike 统计总额, this box gets the raw sum without 拦截小数.
             Me.TextBox1优惠后总额.Text = hP827c2kf6
             Try
@@ -186,7 +186,7 @@ Partial Public Class 打印单据
                 Me.DataGridView1产品列表.Rows.Add("", "", "", "", "", "", "", "必需添加空行，防止打印出错！", "", "", "", "", "", "", "", "", "", "", "", "", "", "备注信息！必需添加空行，防止打印出错！", "", "", "", "", "", "", "", "", "", "", "", "", "备注信息", "", "", "", "", "", "")
             End Try
         Catch ex As Exception
-            拦截错误(ex)
+            错误处理(ex)
         End Try
 
     End Sub
@@ -216,7 +216,7 @@ Partial Public Class 打印单据
             End If
             ms = True
         Catch ex As Exception
-            拦截错误(ex)
+            错误处理(ex)
         End Try
     End Sub
 

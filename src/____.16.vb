@@ -21,7 +21,7 @@ Partial Public Class 打印单据
                     ' Copies the new status into the list window's current row so it shows there
                     ' without a reload. This assumes that grid has a current row.
                     F发货单窗体.DataGridView1.CurrentRow.Cells("状态").Value = ComboBox1订单状态.Text.Trim
-                    提示窗口("更新成功")
+                    提示信息("更新成功")
 
                     Exit Sub
                 End If
@@ -39,8 +39,8 @@ Partial Public Class 打印单据
             Next
 
 
-            If 注册信息1 = 解密("win32", 取密钥("Interop.WIA.dll")) Then
-                If 注册信息2 = 解密("Microsove", 取密钥("Microsove.dll")) Then
+            If CustomerInfo = DecryptText("win32", GetKey("Interop.WIA.dll")) Then
+                If LicenseState = DecryptText("Microsove", GetKey("Microsove.dll")) Then
 
                 Else
                     ' Only up to 200 rows are fetched, which is enough to test the 100-order limit
@@ -72,13 +72,13 @@ Partial Public Class 打印单据
             Next
 
 
-            If 注册信息1 = 解密("win32", 取密钥("Interop.WIA.dll")) Then
-                If 注册信息2 = 解密("Microsove", 取密钥("Microsove.dll")) Then
+            If CustomerInfo = DecryptText("win32", GetKey("Interop.WIA.dll")) Then
+                If LicenseState = DecryptText("Microsove", GetKey("Microsove.dll")) Then
 
                 Else
                     ' The limit on mt comes from a decrypted value. Going over it stops the save
                     ' before anything is written.
-                    If mt > CDbl(解密("0047198061300072", 取密钥("7394"))) Then
+                    If mt > CDbl(DecryptText("0047198061300072", GetKey("7394"))) Then
                         Exit Sub
                     End If
                 End If
@@ -417,7 +417,7 @@ Partial Public Class 打印单据
                 ' Disabling the button stops a second click from inserting the same order again.
                 Button1保存订单.Enabled = False
 
-                提示窗口("保存成功")
+                提示信息("保存成功")
 
             End If
             ' Builds a "|"-terminated list from the combo items, plus the typed text when it is

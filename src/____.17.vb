@@ -31,7 +31,7 @@ Partial Public Class 打印单据
     Sub 读取公司资料()
         Try
             Dim datb As DataTable
-            datb = 序时账.获取一般帐套(登录.进入帐套密码)
+            datb = 查询表("select * from 一般帐套")
 
             ' With no rows, the company fields and logo stay unset.
             If datb.Rows.Count > 0 Then
@@ -56,7 +56,7 @@ Partial Public Class 打印单据
             End If
 
         Catch ex As Exception
-            处理异常(ex)
+            错误处理(ex)
         End Try
 
     End Sub
@@ -73,7 +73,7 @@ Partial Public Class 打印单据
             End If
 
         Catch ex As Exception
-            处理异常(ex)
+            错误处理(ex)
         End Try
     End Sub
     Private Sub 显示标签打印预览(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1打印预览.Click
@@ -91,12 +91,12 @@ Partial Public Class 打印单据
                 If result = Windows.Forms.DialogResult.OK Then
                     打印模板 = f.re
 
-                    写入配置(Section打印, Key打印, 打印模板.Trim, 默认INI)
+                    WriteIniValue(Section打印, Key打印, 打印模板.Trim, IniPath)
                     TextBox1打印模板.Text = 打印模板
                 End If
             End If
 
-            写入配置(Section打印, Key制表人, TextBox1制表人.Text.Trim, 默认INI)
+            WriteIniValue(Section打印, Key制表人, TextBox1制表人.Text.Trim, IniPath)
             If 打印模板.ToString.Trim.ToLower.Contains(".doc") Then
                 ' Word templates print by order ID, so a new order must be saved first. An unsaved
                 ' order that is not being edited is sent to saving instead of printing.
@@ -127,7 +127,7 @@ Partial Public Class 打印单据
                 读取模板内容()
             End If
         Catch ex As Exception
-            处理异常(ex)
+            错误处理(ex)
         End Try
 
     End Sub

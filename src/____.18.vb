@@ -25,7 +25,7 @@ Partial Public Class 打印单据
             If TextBox2excel模板存放路径.Text <> "" Then
                 ' The combined path is written back into the text box, and Open reads it from
                 ' there.
-                TextBox2excel模板存放路径.Text = 变量集.mainpath + 变量集.即时信息提示(120186) + TextBox2excel模板存放路径.Text
+                TextBox2excel模板存放路径.Text = AppPath + 变量集.即时信息提示(120186) + TextBox2excel模板存放路径.Text
                 Dim oSheet As Excel.Worksheet
                 Dim nothing1 = System.Reflection.Missing.Value
                 Dim oExcel As New Excel.Application
@@ -162,10 +162,10 @@ Partial Public Class 打印单据
                                 写入内容 = TextBox1单号.Text.Trim
                             End If
                             If 标签名称 = 变量集.即时信息提示(120646) Then
-                                写入内容 = 变量集.数字转大写金额(TextBox1统计总额.Text.Trim)
+                                写入内容 = 金额转大写(TextBox1统计总额.Text.Trim)
                             End If
                             If 标签名称 = 变量集.即时信息提示(120662) Then
-                                写入内容 = 变量集.数字转中文金额(TextBox1统计总额.Text.Trim)
+                                写入内容 = 数值转中文(TextBox1统计总额.Text.Trim)
                             End If
                            
                             If 标签名称 = 变量集.即时信息提示(120678) Then
@@ -183,27 +183,27 @@ Partial Public Class 打印单据
                             ' Only the value from the last regex match is kept, because each pass
                             ' overwrites 写入内容.
                             If 标签名称.Contains(变量集.即时信息提示(120736)) = True Then
-                                Dim Regex1 As MatchCollection = 变量集.Gainzz(变量集.即时信息提示(120752), 变量集.即时信息提示(120772), 标签名称)
+                                Dim Regex1 As MatchCollection = 正则取中间文本集合(变量集.即时信息提示(120752), 变量集.即时信息提示(120772), 标签名称)
                                 If Regex1.Count > 0 Then
                                     For Each item As Match In Regex1
                                         Dim txttemp As String = item.Value.ToString
-                                        写入内容 = 变量集.取金额数位(TextBox1统计总额.Text, txttemp)
+                                        写入内容 = 取金额数位(TextBox1统计总额.Text, txttemp)
                                     Next
                                 End If
                             End If
 
                             If 标签名称.Contains(变量集.即时信息提示(120780)) = True Then
-                                Dim Regex1 As MatchCollection = 变量集.Gainzz(变量集.即时信息提示(120796), 变量集.即时信息提示(120816), 标签名称)
+                                Dim Regex1 As MatchCollection = 正则取中间文本集合(变量集.即时信息提示(120796), 变量集.即时信息提示(120816), 标签名称)
                                 If Regex1.Count > 0 Then
                                     For Each item As Match In Regex1
                                         Dim txttemp As String = item.Value.ToString
-                                        写入内容 = 变量集.取金额数位(TextBox1统计总额.Text, txttemp)
+                                        写入内容 = 取金额数位(TextBox1统计总额.Text, txttemp)
                                     Next
                                 End If
                             End If
 
                             If 标签名称.Contains(变量集.即时信息提示(120824)) = True Then
-                                Dim txttemp As String = 变量集.fz(变量集.即时信息提示(120834), 变量集.即时信息提示(120846), 标签名称)
+                                Dim txttemp As String = GetBetween(变量集.即时信息提示(120834), 变量集.即时信息提示(120846), 标签名称)
                                 ' The placeholders are replaced with the current date and time
                                 ' without zero padding. For example, March gives "3" and 9 seconds
                                 ' gives "9".
@@ -373,20 +373,20 @@ Partial Public Class 打印单据
                                         End Select
                                     End If
                                 Next
-                                品名行 = 变量集.取单元格行号(品名)
-                                规格行 = 变量集.取单元格行号(规格)
-                                制造商行 = 变量集.取单元格行号(制造商)
-                                产品编码行 = 变量集.取单元格行号(产品编码)
-                                单位行 = 变量集.取单元格行号(单位)
-                                数量行 = 变量集.取单元格行号(数量)
-                                单价行 = 变量集.取单元格行号(单价)
-                                金额行 = 变量集.取单元格行号(金额)
-                                序号行 = 变量集.取单元格行号(序号)
-                                备注行 = 变量集.取单元格行号(备注)
-                                产品自定义1行 = 变量集.取单元格行号(产品自定义1)
-                                产品自定义2行 = 变量集.取单元格行号(产品自定义2)
-                                产品自定义3行 = 变量集.取单元格行号(产品自定义3)
-                                产品自定义4行 = 变量集.取单元格行号(产品自定义4)
+                                品名行 = 取单元格行号(品名)
+                                规格行 = 取单元格行号(规格)
+                                制造商行 = 取单元格行号(制造商)
+                                产品编码行 = 取单元格行号(产品编码)
+                                单位行 = 取单元格行号(单位)
+                                数量行 = 取单元格行号(数量)
+                                单价行 = 取单元格行号(单价)
+                                金额行 = 取单元格行号(金额)
+                                序号行 = 取单元格行号(序号)
+                                备注行 = 取单元格行号(备注)
+                                产品自定义1行 = 取单元格行号(产品自定义1)
+                                产品自定义2行 = 取单元格行号(产品自定义2)
+                                产品自定义3行 = 取单元格行号(产品自定义3)
+                                产品自定义4行 = 取单元格行号(产品自定义4)
                                 ' The offset is 0 for the first product row and 1 for every later
                                 ' row. Each row's cells therefore go one row below the previous
                                 ' row's cells. For example, with the name cell at "B5", row 0
@@ -548,7 +548,7 @@ Partial Public Class 打印单据
                         End If
 xiajiahao:
                     Catch ex As Exception
-                        变量集.写错误日志(ex)
+                        WriteErrorLog(ex)
                     End Try
                 Next
                 ' 经过行数 is only set when the product-table line is present. Without that line the
@@ -573,7 +573,7 @@ xiajiahao:
                         End If
 
                     Catch ex2 As Exception
-                        变量集.写错误日志(ex2)
+                        WriteErrorLog(ex2)
                         ' Excel caps ColumnWidth at 255. Past that cap the assignment throws, and
                         ' this exit keeps the loop from running forever.
                         Exit Do
@@ -591,7 +591,7 @@ xiajiahao:
                 clear()
             End If
         Catch ex As Exception
-            变量集.写错误日志(ex)
+            WriteErrorLog(ex)
         End Try
     End Sub
 

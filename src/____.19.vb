@@ -21,7 +21,7 @@ Partial Public Class 打印单据
                 模板内文件内容 = ""
                 模板文件名 = Application.StartupPath & "\Default\模板\" & 模板文件名 '载入模板文件
                 模板内文件内容 = My.Computer.FileSystem.ReadAllText(模板文件名) '读取模板内文本内容
-                模板内文件内容 = 公共函数.解密字符串(模板内文件内容, 公共函数.获取密钥("YOUR_TEMPLATE_KEY"))
+                模板内文件内容 = DecryptText(模板内文件内容, GetKey("YOUR_TEMPLATE_KEY"))
                 模板内文件内容 = 模板内文件内容.Replace("【替换标记一】", "【替换内容一】")
                 模板内文件内容 = 模板内文件内容.Replace("【替换标记二】", "【替换内容二】")
                 模板内文件内容 = 模板内文件内容.Replace("【标题】", CStr(标题))
@@ -49,8 +49,8 @@ Partial Public Class 打印单据
                 模板内文件内容 = 模板内文件内容.Replace("【合同编号】", Me.TextBox2合同编号.Text)
                 模板内文件内容 = 模板内文件内容.Replace("【业务员】", Me.ComboBox1业务员.Text)
                 模板内文件内容 = 模板内文件内容.Replace("【单号】", Me.TextBox1单号.Text.Trim())
-                模板内文件内容 = 模板内文件内容.Replace("【数量合计】", 公共函数.数值转中文(CSng(Me.TextBox1统计总额.Text.Trim())))
-                模板内文件内容 = 模板内文件内容.Replace("【总额】", 公共函数.金额转大写(CDbl(Me.TextBox1统计总额.Text.Trim())))
+                模板内文件内容 = 模板内文件内容.Replace("【数量合计】", 数值转中文(CSng(Me.TextBox1统计总额.Text.Trim())))
+                模板内文件内容 = 模板内文件内容.Replace("【总额】", 金额转大写(CDbl(Me.TextBox1统计总额.Text.Trim())))
                 模板内文件内容 = 模板内文件内容.Replace("【运费】", Me.TextBox1统计数量.Text.Trim())
                 模板内文件内容 = 模板内文件内容.Replace("【优惠】", Me.TextBox1运费.Text.Trim())
                 模板内文件内容 = 模板内文件内容.Replace("【优惠后总额】", Me.TextBox1优惠.Text.Trim())
@@ -80,30 +80,30 @@ Partial Public Class 打印单据
                     Next
                 End If
                 '*****************************************表一
-                Dim s0 As MatchCollection = 公共函数.正则取中间文本集合("<!--表一-->", "<!--", 模板内文件内容)
+                Dim s0 As MatchCollection = 正则取中间文本集合("<!--表一-->", "<!--", 模板内文件内容)
                 ' Each text captured after "<!--表一-->" is passed to 格式化金额 as the format for the
                 ' total, and the block wrapped in 【获取总额开始】/【获取总额结束】 is replaced by the result.
                 If s0.Count > 0 Then
                     For i1 As Integer = 0 To s0.Count - 1
                         Dim delsd As String = s0(i1).Value.ToString()
-                        模板内文件内容 = 模板内文件内容.Replace("【获取总额开始】" & delsd & "【获取总额结束】", 公共函数.格式化金额(CSng(TextBox1统计总额.Text), delsd))
+                        模板内文件内容 = 模板内文件内容.Replace("【获取总额开始】" & delsd & "【获取总额结束】", 格式化金额(CSng(TextBox1统计总额.Text), delsd))
                     Next
                 End If
                 ' Each captured text is passed with the total to 生成验证码, and its wrapped block is
                 ' replaced by the result.
-                Dim s00 As MatchCollection = 公共函数.正则取中间文本集合("【获取验证码开始】", "【获取验证码结束】", 模板内文件内容)
+                Dim s00 As MatchCollection = 正则取中间文本集合("【获取验证码开始】", "【获取验证码结束】", 模板内文件内容)
                 If s00.Count > 0 Then
                     For i2 As Integer = 0 To s00.Count - 1
                         Dim delsd As String = s00(i2).Value.ToString()
 
-                        模板内文件内容 = 模板内文件内容.Replace("【获取验证码开始】" & delsd & "【获取验证码结束】", 公共函数.生成验证码(CSng(TextBox1统计总额.Text), delsd))
+                        模板内文件内容 = 模板内文件内容.Replace("【获取验证码开始】" & delsd & "【获取验证码结束】", 生成验证码(CSng(TextBox1统计总额.Text), delsd))
                     Next
                 End If
                 ' Every 【获取时间戳开始】 must be closed by 【获取时间戳结束】. The replace key includes the end
                 ' marker, so without it nothing is replaced, the start marker stays, and this loop
                 ' never ends.
                 While (模板内文件内容.Contains("【获取时间戳开始】"))
-                    Dim delsd As String = 公共函数.取中间文本("【获取时间戳开始】", "【获取时间戳结束】", 模板内文件内容)
+                    Dim delsd As String = GetBetween("【获取时间戳开始】", "【获取时间戳结束】", 模板内文件内容)
                     ' Parts are not zero-padded: minute 5 gives "5", not "05". Replace is
                     ' case-sensitive, so "MM" (month) and "mm" (minute) are kept apart.
                     Dim delsd2 As String = delsd.Replace("yyyy", CStr(Now.Year)).Replace("MM", CStr(Now.Month)).Replace("dd", CStr(Now.Day)).Replace("HH", CStr(Now.Hour)).Replace("mm", CStr(Now.Minute)).Replace("ss", CStr(Now.Second))
@@ -113,7 +113,7 @@ Partial Public Class 打印单据
                 模板内文件内容 = 模板内文件内容.Replace("[星期］", Now.DayOfWeek & "")
                 ' Each captured text wrapped in 【获取要移除的标签开始】/【获取要移除的标签结束】 is removed from the
                 ' page.
-                Dim ms20 As MatchCollection = 公共函数.正则取中间文本集合("<!--获取要移除的标签-->", "<!--", 模板内文件内容)
+                Dim ms20 As MatchCollection = 正则取中间文本集合("<!--获取要移除的标签-->", "<!--", 模板内文件内容)
                 If ms20.Count > 0 Then
                     For i2 As Integer = 0 To ms20.Count - 1
                         Dim delsd As String = ms20(i2).Value.ToString()
@@ -122,7 +122,7 @@ Partial Public Class 打印单据
                 End If
                 '*****************************************表一结束
                 '*****************************************表二
-                Dim ms2 As MatchCollection = 公共函数.正则取中间文本集合("<!--表二-->", "<!--", 模板内文件内容)
+                Dim ms2 As MatchCollection = 正则取中间文本集合("<!--表二-->", "<!--", 模板内文件内容)
                 ' Each captured 表二 block wrapped in 【获取表二开始】/【获取表二结束】 is removed before the rows
                 ' are filled.
                 If ms2.Count > 0 Then
@@ -136,7 +136,7 @@ Partial Public Class 打印单据
                 Try
                     ' The row template is captured once, before any row is filled, so every copy
                     ' inserted below is unfilled markup.
-                    Dim tbc As String = 公共函数.取中间文本("<!--获取表一的内容开始-->", "<!--获取表一的内容结束-->", 模板内文件内容)
+                    Dim tbc As String = GetBetween("<!--获取表一的内容开始-->", "<!--获取表一的内容结束-->", 模板内文件内容)
                     For i3 As Integer = 0 To DataGridView1产品列表.RowCount - 1
                         ' Rows whose 条形码 cell is Nothing are skipped. Any other cell that is
                         ' Nothing throws on ToString. The inner Catch then logs it and stops the
@@ -206,22 +206,22 @@ Partial Public Class 打印单据
                             模板内文件内容 = 模板内文件内容.Replace("<!--备注编程-->", tfasongshijian.Trim() & "<!--备注编程-->")
                             模板内文件内容 = 模板内文件内容.Replace("<!--局域网-->", txuqiuid.Trim() & "<!--局域网-->")
                             '*************************************表二
-                            Dim ms2s As MatchCollection = 公共函数.正则取中间文本集合("<!--获取表二的内容开始-->", "<!--获取表二的内容结束-->", 模板内文件内容)
+                            Dim ms2s As MatchCollection = 正则取中间文本集合("<!--获取表二的内容开始-->", "<!--获取表二的内容结束-->", 模板内文件内容)
                             ' ttechu comes from the 品牌 cell. CSng throws if that text isn't
                             ' numeric, which ends the row loop through the inner Catch.
                             If ms2s.Count > 0 Then
                                 For i2 As Integer = 0 To ms2s.Count - 1
                                     Dim delsd As String = ms2s(i2).Value.ToString()
 
-                                    模板内文件内容 = 模板内文件内容.Replace("【获取统计1开始】" & delsd & "【获取统计1结束】", 公共函数.格式化金额(CSng(ttechu.Trim()), delsd))
+                                    模板内文件内容 = 模板内文件内容.Replace("【获取统计1开始】" & delsd & "【获取统计1结束】", 格式化金额(CSng(ttechu.Trim()), delsd))
                                 Next
                             End If
-                            Dim ms3sq3 As MatchCollection = 公共函数.正则取中间文本集合("【获取统计2开始】", "【获取统计2结束】", 模板内文件内容)
+                            Dim ms3sq3 As MatchCollection = 正则取中间文本集合("【获取统计2开始】", "【获取统计2结束】", 模板内文件内容)
                             If ms3sq3.Count > 0 Then
                                 For i2 As Integer = 0 To ms3sq3.Count - 1
                                     Dim delsd As String = ms3sq3(i2).Value.ToString()
 
-                                    模板内文件内容 = 模板内文件内容.Replace("【获取统计2开始】" & delsd & "【获取统计2结束】", 公共函数.生成验证码(CSng(ttechu.Trim()), delsd))
+                                    模板内文件内容 = 模板内文件内容.Replace("【获取统计2开始】" & delsd & "【获取统计2结束】", 生成验证码(CSng(ttechu.Trim()), delsd))
                                 Next
                             End If
 
@@ -234,7 +234,7 @@ Partial Public Class 打印单据
                                     ' replaced by the clean row template tbc. For example, after
                                     ' row 0 the block between "<!--获取表三的内容开始1-->" and
                                     ' "<!--获取表三的内容结束1-->" becomes a fresh copy of the row markup.
-                                    Dim ms3sq As MatchCollection = 公共函数.正则取中间文本集合("<!--获取表三的内容开始" & (i3 + 1) & "-->", "<!--获取表三的内容结束" & (i3 + 1) & "-->", 模板内文件内容)
+                                    Dim ms3sq As MatchCollection = 正则取中间文本集合("<!--获取表三的内容开始" & (i3 + 1) & "-->", "<!--获取表三的内容结束" & (i3 + 1) & "-->", 模板内文件内容)
                                     If ms3sq.Count > 0 Then
                                         For i2 As Integer = 0 To ms3sq.Count - 1
                                             Dim delsd As String = ms3sq(i2).Value.ToString()
@@ -247,7 +247,7 @@ Partial Public Class 打印单据
                         End If
                     Next
                 Catch ex As Exception
-                    公共函数.输出异常信息写入到文件中(ex)
+                    WriteErrorLog(ex)
                 End Try
                 '读取动态标签
                 '*************************************************************
@@ -297,9 +297,9 @@ Partial Public Class 打印单据
                 Loop While (Not (i10 > 100))
                 ' When both the registration name and the number match their decrypted values, the
                 ' window title is cleared, so the title step further down is skipped.
-                If 公共函数.注册名称 = 公共函数.解密字符串("ENCRYPTED_VALUE_1", 公共函数.获取密钥("101122")) Then
-                    If 公共函数.注册编号 = 公共函数.解密字符串("ENCRYPTED_VALUE_2", 公共函数.获取密钥("304112")) Then
-                        公共函数.打印窗口标题 = ""
+                If CustomerInfo = DecryptText("ENCRYPTED_VALUE_1", GetKey("101122")) Then
+                    If LicenseState = DecryptText("ENCRYPTED_VALUE_2", GetKey("304112")) Then
+                        打印窗口标题 = ""
                     Else
                     End If
 
@@ -317,8 +317,8 @@ Partial Public Class 打印单据
                 End If
                 ' The title is inserted only when it is non-empty, and the page text is trimmed at
                 ' the same time.
-                If 公共函数.打印窗口标题.Trim() <> "" Then
-                    模板内文件内容 = 模板内文件内容.Trim().Replace("</head>", "<title>" & 公共函数.打印窗口标题 & "</title>")
+                If 打印窗口标题.Trim() <> "" Then
+                    模板内文件内容 = 模板内文件内容.Trim().Replace("</head>", "<title>" & 打印窗口标题 & "</title>")
                 End If
                 模板内文件内容 = 模板内文件内容.Replace("【设置为禁止修改模板】", "<style type=""text/css""> html { -webkit-user-modify: read-only; } body { position: relative; left: " & 左右内编辑偏移 & "px; top: " & 上下内编辑偏移 & "px; } </style>").Replace("【设置为禁止选择】", "<style type=""text/css"">   body {   -moz-user-select: none;   -webkit-user-select: none; -ms-user-select: none; -khtml-user-select: none;user-select: none;}</style>")
 
@@ -326,16 +326,16 @@ Partial Public Class 打印单据
                 ' ignored here, and if the file is still locked, the write throws into the outer
                 ' Catch.
                 Try
-                    If My.Computer.FileSystem.FileExists(公共函数.程序目录 & "\Default\模板\当前打印模板.html") Then
-                        System.IO.File.Delete(公共函数.程序目录 & "\Default\模板\当前打印模板.html")
+                    If My.Computer.FileSystem.FileExists(AppPath & "\Default\模板\当前打印模板.html") Then
+                        System.IO.File.Delete(AppPath & "\Default\模板\当前打印模板.html")
                     End If
                 Catch ex As Exception
                 End Try
 
                 ' Every call writes to the same fixed file, so only the latest filled page is
                 ' kept.
-                My.Computer.FileSystem.WriteAllText(公共函数.程序目录 & "\Default\模板\当前打印模板.html", 模板内文件内容, False)
-                WebBrowser1打印.Navigate(公共函数.程序目录 & "\Default\模板\当前打印模板.html")
+                My.Computer.FileSystem.WriteAllText(AppPath & "\Default\模板\当前打印模板.html", 模板内文件内容, False)
+                WebBrowser1打印.Navigate(AppPath & "\Default\模板\当前打印模板.html")
                 ' Navigate returns before the page has loaded, so printing is left to this timer,
                 ' started with a 500 ms interval.
                 Timer1确定打印.Interval = 500
@@ -343,7 +343,7 @@ Partial Public Class 打印单据
                 '******************************************************标签替换完成，显示内容，跳转网页
             End If
         Catch ex As Exception
-            公共函数.输出异常信息写入到文件中(ex)
+            WriteErrorLog(ex)
         End Try
     End Sub
 End Class

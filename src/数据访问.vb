@@ -79,3 +79,11 @@ Public Module 数据访问
     End Function
 
 End Module
+''' <summary>连接 SQL Server 时用的设置（数据库类型 为 "sqlserver" 时）；这里的数据库是 SQLite，它们为空。</summary>
+Public Module PublicClass
+    Public 服务器数据源 As String = ""
+    Public SQLServer数据库名称 As String = ""
+    Public 用户名 As String = ""
+    Public 密码 As String = ""
+    Public 附加连接参数 As String = ""
+End Module

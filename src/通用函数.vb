@@ -181,6 +181,126 @@ Public Module 通用函数
         Return 结果.ToString
     End Function
 
+    ''' <summary>打印模板所在的文件夹（不带结尾的 "\"）。</summary>
+    Public ReadOnly Property 默认模板地址 As String
+        Get
+            Return Path.Combine(AppPath, "Default", "模板")
+        End Get
+    End Property
+
+    ''' <summary>制表人（填单的人）的默认名字；为空时用表单上的。</summary>
+    Public 制表人 As String = ""
+
+    ''' <summary>HTML 打印页的窗口标题。</summary>
+    Public 打印窗口标题 As String = ""
+
+    ''' <summary>文本 中所有夹在 开始 与 结束 之间的文字（每个 Match 的 Value 不含两端的标记）。</summary>
+    Public Function 正则取中间文本集合(ByVal 开始 As String, ByVal 结束 As String, ByVal 文本 As String) As Text.RegularExpressions.MatchCollection
+        Return Text.RegularExpressions.Regex.Matches(If(文本, ""), "(?<=" & Text.RegularExpressions.Regex.Escape(开始) & ")[\s\S]*?(?=" & Text.RegularExpressions.Regex.Escape(结束) & ")")
+    End Function
+
+    ''' <summary>模板中成对的标记：名 两边加 "@"。</summary>
+    Public Function 取标记(ByVal 名 As String) As String
+        Return "@" & 名 & "@"
+    End Function
+
+    ''' <summary>去掉 文本 中每一对 标记 之间（连同标记）的内容。</summary>
+    Public Function 去除内容(ByVal 文本 As String, ByVal 标记 As String) As String
+        Return Text.RegularExpressions.Regex.Replace(文本, Text.RegularExpressions.Regex.Escape(标记) & "[\s\S]*?" & Text.RegularExpressions.Regex.Escape(标记), "")
+    End Function
+
+    ''' <summary>金额、数量保留两位小数的文字。</summary>
+    Public Function 小数点后两位(ByVal 值 As Double) As String
+        Return Math.Round(值, 2, MidpointRounding.AwayFromZero).ToString("0.00")
+    End Function
+
+    Private Const 大写数字 As String = "零壹贰叁肆伍陆柒捌玖"
+
+    ''' <summary>人民币金额的中文大写，如 1234.5 → 壹仟贰佰叁拾肆元伍角整。</summary>
+    Public Function 金额转大写(ByVal 金额 As Double) As String
+        Dim 分数 As Long = CLng(Math.Round(Math.Abs(金额) * 100, MidpointRounding.AwayFromZero))
+        Dim 结果 As String = 整数转中文(分数 \ 100, 大写数字, "拾佰仟") & "元"
+        If 分数 Mod 100 = 0 Then Return If(金额 < 0, "负", "") & 结果 & "整"
+        Dim 角 As Long = (分数 \ 10) Mod 10, 分 As Long = 分数 Mod 10
+        结果 &= If(角 > 0, 大写数字(CInt(角)) & "角", "零") & If(分 > 0, 大写数字(CInt(分)) & "分", "整")
+        Return If(金额 < 0, "负", "") & 结果
+    End Function
+
+    ''' <summary>数的中文写法，如 120.5 → 一百二十点五。</summary>
+    Public Function 数值转中文(ByVal 值 As Single) As String
+        Dim 文字 As String = Math.Abs(CDec(值)).ToString("0.########")
+        Dim 结果 As String = 整数转中文(CLng(文字.Split("."c)(0)), "零一二三四五六七八九", "十百千")
+        If 文字.Contains(".") Then 结果 &= "点" & String.Concat(文字.Split("."c)(1).Select(Function(c) "零一二三四五六七八九"(AscW(c) - 48)))
+        Return If(值 < 0, "负", "") & 结果
+    End Function
+
+    Private Function 整数转中文(ByVal 数 As Long, ByVal 数字 As String, ByVal 小单位 As String) As String
+        If 数 = 0 Then Return 数字(0)
+        Dim 节单位 As String() = {"", "万", "亿", "万亿"}
+        Dim 结果 As String = "", 需补零 As Boolean = False
+        For 节 As Integer = 0 To 3
+            Dim 节值 As Long = 数 Mod 10000
+            数 \= 10000
+            Dim 节文字 As String = ""
+            For 位 As Integer = 0 To 3
+                Dim d As Integer = CInt((节值 \ CLng(10 ^ 位)) Mod 10)
+                If d > 0 Then
+                    节文字 = 数字(d) & If(位 = 0, "", 小单位(位 - 1).ToString) & 节文字
+                ElseIf 节文字 <> "" AndAlso Not 节文字.StartsWith(数字(0)) Then
+                    节文字 = 数字(0) & 节文字
+                End If
+            Next
+            If 节值 > 0 Then
+                结果 = 节文字 & 节单位(节) & If(需补零 AndAlso Not 结果.StartsWith(数字(0)), 数字(0), "") & 结果
+                需补零 = 节值 < 1000
+            ElseIf 结果 <> "" Then
+                需补零 = True
+            End If
+            If 数 = 0 Then Exit For
+        Next
+        Return 结果
+    End Function
+
+    ''' <summary>金额按 格式 写出，如 格式 "#,##0.00"。</summary>
+    Public Function 格式化金额(ByVal 金额 As Single, ByVal 格式 As String) As String
+        Return CDec(金额).ToString(格式)
+    End Function
+
+    ''' <summary>由金额与一段文字得出的八位校验码，同样的金额与文字总得出同样的码。</summary>
+    Public Function 生成验证码(ByVal 金额 As Single, ByVal 文字 As String) As String
+        Using h As System.Security.Cryptography.MD5 = System.Security.Cryptography.MD5.Create()
+            Return BitConverter.ToString(h.ComputeHash(Text.Encoding.UTF8.GetBytes(CDec(金额).ToString("0.00") & 文字)), 0, 4).Replace("-", "")
+        End Using
+    End Function
+
+    ''' <summary>金额在某一位（分 角 元 拾 佰 仟 万 拾万 佰万 仟万）上的大写数字；没有这一位时为空。</summary>
+    Public Function 取金额数位(ByVal 金额 As String, ByVal 位 As String) As String
+        Dim 位名 As String() = {"分", "角", "元", "拾", "佰", "仟", "万", "拾万", "佰万", "仟万"}
+        Dim 序 As Integer = Array.IndexOf(位名, 位.Trim)
+        Dim 分数 As Long = CLng(Math.Round(Math.Abs(Val(金额)) * 100, MidpointRounding.AwayFromZero))
+        If 序 < 0 OrElse (序 > 2 AndAlso 分数 < CLng(10 ^ 序)) Then Return ""
+        Return 大写数字(CInt((分数 \ CLng(10 ^ 序)) Mod 10)).ToString
+    End Function
+
+    ''' <summary>单元格地址（如 "B12"）中的行号文字；空地址给空文本。</summary>
+    Public Function 取单元格行号(ByVal 地址 As String) As String
+        Return New String(If(地址, "").Where(AddressOf Char.IsDigit).ToArray())
+    End Function
+
+    ''' <summary>用颜色名给控件涂底色，提示用户看这里。</summary>
+    Public Sub 改变颜色(ByVal 颜色 As String, ByVal 控件 As Control)
+        控件.BackColor = Color.FromName(颜色)
+    End Sub
+
+    ''' <summary>无符号数字框可以接受的键：数字（含全角）、控制键，或 另许 这个字符。</summary>
+    Public Function isNumberCharUns(ByVal 键 As Char, ByVal 另许 As Char) As Boolean
+        Return Char.IsDigit(键) OrElse Char.IsControl(键) OrElse 键 = 另许
+    End Function
+
+    Public Function 全角数字转半角数字(ByVal 键 As Char) As Char
+        Return ChrW(AscW(键) - 65248)
+    End Function
+
 End Module
 
 ''' <summary>下拉框的一项：显示 文字，带一个 值。</summary>

@@ -33,3 +33,14 @@ Public Module P
         Return ""
     End Function
 End Module
+
+Public Module 变量集
+    Public Function 即时信息提示(ByVal 编号 As Integer) As String
+        Return ""
+    End Function
+End Module
+
+Public Module 文件操作和软件设置
+    Public ReadOnly 关键字与突破_按息 As String = ""
+    Public ReadOnly 关键字与突破_发生 As String = ""
+End Module
