@@ -272,11 +272,12 @@ Partial Public Class Form1
         注册窗口.ShowDialog()
     End Sub
 
-    ''' <summary>把一个模块窗体嵌在主程序面板中显示（已打开的就移到最前），并标出它的工具栏按钮。</summary>
-    Sub 显示模块(Of T As {Form, New})(ByVal 按钮 As ToolStripButton)
-        Dim 窗体 As Form = Panel1主程序.Controls.OfType(Of T).FirstOrDefault()
-        If 窗体 Is Nothing Then
-            窗体 = New T With {.TopLevel = False, .FormBorderStyle = FormBorderStyle.None, .Dock = DockStyle.Fill}
+    ''' <summary>把一个模块窗体嵌在主程序面板中显示（已嵌入的移到最前），并标出它的工具栏按钮。</summary>
+    Sub 显示模块(ByVal 窗体 As Form, ByVal 按钮 As ToolStripButton)
+        If 窗体.Parent Is Nothing Then
+            窗体.TopLevel = False
+            窗体.FormBorderStyle = FormBorderStyle.None
+            窗体.Dock = DockStyle.Fill
             Panel1主程序.Controls.Add(窗体)
             窗体.Show()
         End If
@@ -290,12 +291,22 @@ Partial Public Class Form1
         改变菜单按钮背景(ToolStripButton1历史单据)
     End Sub
 
+    Private Sub ToolStripButton2打印单据_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton2打印单据.Click
+        显示模块(If(Panel1主程序.Controls.OfType(Of 打印单据).FirstOrDefault(Function(单据) Not 单据.修改), New 打印单据), ToolStripButton2打印单据)
+    End Sub
+
+    ''' <summary>双击历史单据中的一张订单，在 打印单据 中打开它修改。</summary>
+    Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        If e.RowIndex < 0 Then Return
+        显示模块(New 打印单据 With {.修改 = True, .修改订单id = CInt(DataGridView1.Rows(e.RowIndex).Cells("Column1订单id").Value), .F发货单窗体 = Me}, ToolStripButton2打印单据)
+    End Sub
+
     Private Sub ToolStripButton1客户管理_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1客户管理.Click
-        显示模块(Of 客户管理)(ToolStripButton1客户管理)
+        显示模块(If(Panel1主程序.Controls.OfType(Of 客户管理).FirstOrDefault(), New 客户管理), ToolStripButton1客户管理)
     End Sub
 
     Private Sub ToolStripButton1产品管理_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1产品管理.Click
-        显示模块(Of 产品管理)(ToolStripButton1产品管理)
+        显示模块(If(Panel1主程序.Controls.OfType(Of 产品管理).FirstOrDefault(), New 产品管理), ToolStripButton1产品管理)
     End Sub
 
     Private Sub ToolStripButton1公司资料_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1公司资料.Click

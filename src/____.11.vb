@@ -36,7 +36,7 @@ Partial Public Class 打印单据
             ' Each call flips the flag and moves the grid height by the same 105 pixels in
             ' opposite directions, so two calls leave the grid as it was.
             If 是否显示自定义字段 = True Then
-                Button4.Image = My.Resources.下
+                Button1向下滚动.Image = My.Resources.下
                 Panel2自定义字段.Height = 15
                 ' With a height of 15 at Y-20, the panel's bottom sits 5 pixels above the
                 ' statistics panel; the expanded branch instead places a 111-pixel panel flush
@@ -46,7 +46,7 @@ Partial Public Class 打印单据
                 RichTextBox1自定义字段.Visible = False
                 DataGridView1产品列表.Height = DataGridView1产品列表.Height + 105
             Else
-                Button4.Image = My.Resources.上
+                Button1向下滚动.Image = My.Resources.上
                 是否显示自定义字段 = True
                 Panel2自定义字段.Height = 111
                 Panel2自定义字段.Location = New Point(Panel2自定义字段.Location.X, Panel2统计.Location.Y - 111)

@@ -95,8 +95,8 @@ Partial Public Class 打印单据
                 Dim dt As DataTable = 查询表("select * from 订单 where ID=" & 修改订单id)
                 If dt.Rows.Count > 0 Then
                     For Each dr As DataRow In dt.Rows
-                        Dim 客户编码 As String = dr("客户编码").ToString
-                        RichTextBox1自定义字段.Text = dr("自定义字段").ToString
+                        Dim 客户编码 As String = dr("客户id").ToString
+                        RichTextBox1自定义字段.Text = dr("自定义").ToString
                         If dr("打印模板").ToString.Trim <> "" Then
                             TextBox1打印模板.Text = dr("打印模板").ToString
                             If My.Computer.FileSystem.FileExists(默认模板地址 & "\" & TextBox1打印模板.Text.Trim) Then
@@ -149,21 +149,21 @@ Partial Public Class 打印单据
                             TextBox2传真.Text = dt1.Rows(0)("传真").ToString
                             TextBox1送货地址.Text = dt1.Rows(0)("送货地址").ToString
                         End If
-                        Dim 业务员id As String = dr("业务员ID").ToString
-                        Dim dt2 As DataTable = 查询表("select * from 业务员 where ID=" & Long.Parse(业务员id))
+                        Dim 业务员id As String = dr("物流").ToString
+                        Dim dt2 As DataTable = 查询表("select * from 业务员 where ID=" & Val(业务员id))
                         If dt2.Rows.Count > 0 Then
-                            ComboBox1业务员.Text = dt2.Rows(0)("业务员名称").ToString
+                            ComboBox1业务员.Text = dt2.Rows(0)("姓名").ToString
                         End If
-                        TextBox2合同编号.Text = dr("合同编号").ToString.Trim
+                        TextBox2合同编号.Text = dr("合同").ToString.Trim
                         Try
-                            DateTimePicker1送货日期.Value = dr("送货日期")
+                            DateTimePicker1送货日期.Value = CDate(dr("送货日期") & "日")
                         Catch
                         End Try
                         ' In edit mode the list is not refilled from 设置, so the stored value shows
                         ' only as text.
                         ComboBox1结账方式.Items.Clear()
                         ComboBox1结账方式.Text = dr("结账方式").ToString.Trim
-                        TextBox1单号.Text = dr("单号").ToString.Trim
+                        TextBox1单号.Text = dr("编号").ToString.Trim
                         ComboBox1送货车.Text = dr("送货车").ToString.Trim
                         TextBox1备注.Text = dr("备注").ToString.Trim
                         TextBox1备注1.Text = dr("备注1").ToString.Trim
@@ -172,61 +172,23 @@ Partial Public Class 打印单据
                         TextBox1备注4.Text = dr("备注4").ToString.Trim
                         TextBox1备注5.Text = dr("备注5").ToString.Trim
                         TextBox1备注6.Text = dr("备注6").ToString.Trim
-                        TextBox1统计数量.Text = dr("统计数量").ToString
-                        ' Unlike the amounts above, an empty 统计总额 is passed straight to CDbl,
+                        TextBox1统计数量.Text = dr("数量").ToString
+                        ' Unlike the amounts above, an empty 总额 is passed straight to CDbl,
                         ' which throws on it.
-                        TextBox1统计总额.Text = 小数点后两位(CDbl(dr("统计总额").ToString))
+                        TextBox1统计总额.Text = 小数点后两位(CDbl(dr("总额").ToString))
                         Try
                             TextBox1制表日期.Text = dr("制表日期")
                         Catch
                         End Try
                         TextBox1制表人.Text = dr("制表人").ToString.Trim
-                        ComboBox1订单状态.Text = dr("订单状态").ToString
-                        Dim 产品ID As String = dr("产品ID").ToString
-                        ' Every 订单产品 row that shares the order's 产品ID belongs to this order.
-                        Dim dt5 As DataTable = 查询表("select * from 订单产品 where 产品ID=" & Long.Parse(产品ID))
+                        ComboBox1订单状态.Text = dr("状态").ToString
+                        ' Every 详情 row whose 费用ID is the order's id belongs to this order.
+                        Dim dt5 As DataTable = 查询表("select * from 详情 where 费用ID=" & 修改订单id & " order by id")
                         If dt5.Rows.Count > 0 Then
                             For Each dr5 As DataRow In dt5.Rows
-                                Dim cpmc As String = dr5("产品名称").ToString
-                                Dim cppc As String = ""
-                                Dim cksl As String = dr5("产品规格").ToString
-                                Dim cpdw As String = dr5("产品单位").ToString
-
-                                Dim fjcz As String = dr5("附加材质").ToString
-                                Dim gdjf As String = dr5("固定加价").ToString
-                                ' Passing the value through Double before storing it as a string
-                                ' normalises it. For example, "12.50" becomes "12.5".
-                                Dim cpje As String = Convert.ToDouble(dr5("产品单价").ToString)
-                                Dim sl As String = Convert.ToDouble(dr5("数量").ToString)
-                                Dim jine As String = dr5("金额").ToString
-
-                                Dim dg As String = dr5("打印规格").ToString
-                                Dim wkd As String = dr5("完扣料").ToString
-                                Dim zdf As String = dr5("自定义字段").ToString
-                                Dim zdf1 As String = dr5("自定义字段1").ToString
-                                Dim zdf2 As String = dr5("自定义字段2").ToString
-                                Dim zdf3 As String = dr5("自定义字段3").ToString
-                                Dim zdf4 As String = dr5("自定义字段4").ToString
-                                Dim zdf5 As String = dr5("自定义字段5").ToString
-                                Dim beizhu As String = dr5("产品备注").ToString
-                                Dim cpid As String = dr5("ID").ToString
-                                Dim cpbh As String = dr5("产品编号").ToString
-                                Dim bz As String = dr5("包装").ToString
-                                Dim js As String = dr5("件数").ToString
-                                Dim zl As String = dr5("重量").ToString
-                                Dim tjl As String = dr5("体积").ToString
-                                Dim ck As String = dr5("仓库").ToString
-                                Dim ph As String = dr5("批号").ToString
-                                ' Single quotes are doubled for the SQL literal. Only the first
-                                ' matching product supplies the short name, and with no match the
-                                ' short name stays blank.
-                                Dim dt3 As DataTable = 查询表("select * from 产品资料 where 产品名称='" & cpmc.Replace("'", "''") & "'")
-                                If dt3.Rows.Count > 0 Then
-                                    cppc = dt3.Rows(0)("产品简称").ToString
-                                End If
-                                ' The argument order must follow the grid's column order. The
-                                ' first cell is a running number taken from the current RowCount.
-                                DataGridView1产品列表.Rows.Add(DataGridView1产品列表.RowCount + 1, cpmc, cppc, fjcz, cpdw, cpje, gdjf, sl, cksl, ph, jine, zdf4, js, bz, zl, cpid, zdf5, beizhu, cpbh, tjl, ck, dg, wkd, zdf, zdf1, zdf2, zdf3)
+                                ' 详情 holds the lines as the save writes them: 备注1 is the remark, 备注2 the colour and 备注3 the
+                                ' specification. The values follow the grid's column order.
+                                DataGridView1产品列表.Rows.Add(DataGridView1产品列表.RowCount + 1, "", dr5("名称"), dr5("数量"), dr5("单位"), dr5("单价"), "", dr5("金额"), dr5("备注3"), dr5("型号"), dr5("备注1"), "", "", "", dr5("备注2"))
                             Next
                         End If
                     Next
@@ -326,14 +288,14 @@ Partial Public Class 打印单据
                         ' A stored value that is not a boolean makes CBool throw, and the outer
                         ' handler then stops the load.
                         If CBool(ReadIniValue("自定义字段1", a, "", IniPath).ToString) Then
-                            添加右键菜单(a, "显示")
+                            添加右键菜单(a, "√")
                             显示隐藏列(a, True)
                         Else
                             添加右键菜单(a, "")
                             显示隐藏列(a, False)
                         End If
                     Else
-                        添加右键菜单(a, "隐藏列")
+                        添加右键菜单(a, "√")
                         WriteIniValue("自定义字段1", a, True, IniPath)
                         显示隐藏列(a, True)
                     End If

@@ -51,13 +51,13 @@ Partial Public Class 打印单据
             ' equal.
             If sender.ToString.Contains("√") = True Then
                 列名 = 列名.Replace("√", "")
-                WriteIniValue("隐藏列", 列名, False, IniPath)
+                WriteIniValue("自定义字段1", 列名, False, IniPath)
                 显示隐藏列(列名, False)
                 ' Removing the mark here keeps the menu text in step with the column's new
                 ' visibility for the next click.
                 CType(sender, ToolStripMenuItem).Text = 列名
             Else
-                WriteIniValue("隐藏列", 列名, True, IniPath)
+                WriteIniValue("自定义字段1", 列名, True, IniPath)
                 显示隐藏列(列名, True)
                 CType(sender, ToolStripMenuItem).Text = 列名 & "√"
             End If

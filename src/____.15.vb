@@ -9,7 +9,7 @@ Partial Public Class 打印单据
     '新增_点击_产品列表
     Private Sub DataGridView1产品列表_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1产品列表.CellDoubleClick
         Try
-            If Me.DataGridView1产品列表.Columns(e.ColumnIndex).Name = "产品选择" Then
+            If Me.DataGridView1产品列表.Columns(e.ColumnIndex).Name = "名称" Then
                 Dim F As New 选择产品
                 F.Y = MousePosition.Y + 25
                 F.X = Me.Location.X + 21
@@ -19,7 +19,7 @@ Partial Public Class 打印单据
                     Dim PID = F.产品id
                     ' Single quotes in the id are doubled so they cannot end the SQL string
                     ' literal.
-                    Dim DT = 查询表("select * from 产品表 where ID='" & Replace(PID, "'", "''") & "'")
+                    Dim DT = 查询表("select * from 产品表 where 索引='" & Replace(PID, "'", "''") & "'")
                     If DT.Rows.Count > 0 Then
                         ' Writes into the grid's last row, which is kept as a blank trailing row.
                         ' Each product fills that row and then adds a new blank row below. 增加数量
@@ -28,49 +28,17 @@ Partial Public Class 打印单据
                         Dim RC = Me.DataGridView1产品列表.RowCount - 1
                         Dim 增加数量 = RC
                         For Each RW As DataRow In DT.Rows
-                            Dim 型号 As String = RW.Item("型号").ToString
-                            Dim 产品名称 As String = RW.Item("产品名称").ToString
-                            Dim 供货规格 As String = RW.Item("供货规格").ToString
-                            Dim 供货单位 As String = RW.Item("供货单位").ToString
-                            Dim 单位 As String = RW.Item("单位").ToString
-                            Dim 单价 As String = Convert.ToDouble(RW.Item("单价").ToString)
-                            Dim 执行依据 As String = RW.Item("执行依据").ToString
-                            Dim 产品产地 As String = RW.Item("产品产地").ToString
-                            Dim 生产企业 As String = RW.Item("生产企业").ToString
-                            Dim 备案号 As String = RW.Item("备案号").ToString
-                            Dim 注册证号 As String = RW.Item("注册证号").ToString
-                            Dim 批准文号 As String = RW.Item("批准文号").ToString
-                            Dim 灭菌有效期 As String = ""
-                            Me.DataGridView1产品列表.Rows(RC).Cells("型号").Value = RW.Item("型号").ToString
-                            Me.DataGridView1产品列表.Rows(RC).Cells("产品名称").Value = RW.Item("产品名称").ToString
-                            Me.DataGridView1产品列表.Rows(RC).Cells("供货规格").Value = RW.Item("供货规格").ToString
-                            Me.DataGridView1产品列表.Rows(RC).Cells("供货单位").Value = RW.Item("供货单位").ToString
-                            Me.DataGridView1产品列表.Rows(RC).Cells("生产日期").Value = RW.Item("生产日期").ToString
-                            Me.DataGridView1产品列表.Rows(RC).Cells("灭菌批号").Value = RW.Item("灭菌批号").ToString
-                            Me.DataGridView1产品列表.Rows(RC).Cells("有效期至").Value = RW.Item("有效其至").ToString
-                            Me.DataGridView1产品列表.Rows(RC).Cells("单价").Value = RW.Item("单价").ToString
-                            Me.DataGridView1产品列表.Rows(RC).Cells("执行依据").Value = RW.Item("执行依据").ToString
-                            Me.DataGridView1产品列表.Rows(RC).Cells("产品产地").Value = RW.Item("产品产地").ToString
-                            Me.DataGridView1产品列表.Rows(RC).Cells("生产企业").Value = RW.Item("生产企业").ToString
-                            Me.DataGridView1产品列表.Rows(RC).Cells("备案号").Value = RW.Item("备案号").ToString
                             增加数量 += 1
                             Me.DataGridView1产品列表.Rows(RC).Cells("序号").Value = 增加数量
-                            Me.DataGridView1产品列表.Rows(RC).Cells("型号").Value = 型号
-                            Me.DataGridView1产品列表.Rows(RC).Cells("产品名称").Value = 产品名称
-                            Me.DataGridView1产品列表.Rows(RC).Cells("供货规格").Value = 供货规格
-                            Me.DataGridView1产品列表.Rows(RC).Cells("供货单位").Value = 供货单位
-                            Me.DataGridView1产品列表.Rows(RC).Cells("单价").Value = 单价
-                            Me.DataGridView1产品列表.Rows(RC).Cells("执行依据").Value = 执行依据
-                            Me.DataGridView1产品列表.Rows(RC).Cells("产品产地").Value = 产品产地
-                            Me.DataGridView1产品列表.Rows(RC).Cells("生产企业").Value = 生产企业
-                            Me.DataGridView1产品列表.Rows(RC).Cells("备案号").Value = 备案号
-                            Me.DataGridView1产品列表.Rows(RC).Cells("注册证号").Value = 注册证号
-                            Me.DataGridView1产品列表.Rows(RC).Cells("批准文号").Value = 批准文号
-                            Me.DataGridView1产品列表.Rows(RC).Cells("灭菌有效期").Value = 灭菌有效期
+                            ' Every grid column that 产品表 also has gets the product's value; 单价 and 销售价1 take
+                            ' 销售价, and the renamed columns 名称, 条形码 and 颜色 take 产品名称, 条码 and 色泽.
+                            For Each 列 As DataGridViewColumn In Me.DataGridView1产品列表.Columns
+                                Dim 产品列 As String = If(列.Name = "单价" Or 列.Name = "销售价1", "销售价", If(列.Name = "名称", "产品名称", If(列.Name = "条形码", "条码", If(列.Name = "颜色", "色泽", 列.Name))))
+                                If DT.Columns.Contains(产品列) Then Me.DataGridView1产品列表.Rows(RC).Cells(列.Name).Value = RW.Item(产品列).ToString
+                            Next
                             RC += 1
-                            ' The new trailing row holds only the 备注信息 marker. The next product
-                            ' picked writes over it.
-                            Me.DataGridView1产品列表.Rows.Add("", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "备注信息", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "")
+                            ' The new trailing row is blank. The next product picked writes over it.
+                            Me.DataGridView1产品列表.Rows.Add("", "", "", "", "", "", "", "")
                         Next
                     End If
                     Me.DataGridView1产品列表.Focus()
@@ -97,7 +65,7 @@ Partial Public Class 打印单据
                         Exit Sub
                     End If
                 Catch ex As Exception
-                    Me.DataGridView1产品列表.CurrentRow.Cells("产品选择").Value = ""
+                    Me.DataGridView1产品列表.CurrentRow.Cells("名称").Value = ""
                     Me.DataGridView1产品列表.CurrentRow.Cells("序号").Value = ""
                     Me.DataGridView1产品列表.Rows.Remove(Me.DataGridView1产品列表.CurrentRow)
                 End Try
@@ -124,9 +92,9 @@ Partial Public Class 打印单据
                     End Try
                 End If
                 Dim 总价 As Double = 0
-                If Not (Me.DataGridView1产品列表.CurrentRow.Cells("总额").Value Is Nothing OrElse Me.DataGridView1产品列表.CurrentRow.Cells("总额").Value.ToString.Trim = "") Then
+                If Not (Me.DataGridView1产品列表.CurrentRow.Cells("金额").Value Is Nothing OrElse Me.DataGridView1产品列表.CurrentRow.Cells("金额").Value.ToString.Trim = "") Then
                     Try
-                        总价 = Me.DataGridView1产品列表.CurrentRow.Cells("总额").Value
+                        总价 = Me.DataGridView1产品列表.CurrentRow.Cells("金额").Value
                     Catch ex As Exception
 
                     End Try
@@ -155,35 +123,33 @@ Partial Public Class 打印单据
                     Case 3
                         优惠后总额 = 数量 * 总价 * 单价
                 End Select
-                Me.DataGridView1产品列表.CurrentRow.Cells("优惠后总额").Value = 小数点后两位(优惠后总额)
+                Me.DataGridView1产品列表.CurrentRow.Cells("金额").Value = 小数点后两位(优惠后总额)
             End If
 
             Dim A As Double = 0
             hP827c2kf6 = 0
-            ' Only rows with a non-blank 接料领用单位名称 are counted, which keeps helper rows out of the
-            ' sums. A Nothing cell here, or a non-numeric 数量 or 优惠后总额, throws and leaves the text
-            ' boxes unchanged.
+            ' Only rows with a non-blank 名称 are counted, which keeps the blank trailing row out of the
+            ' sums. A Nothing 名称 throws and leaves the text boxes unchanged.
             For SL As Integer = 0 To Me.DataGridView1产品列表.RowCount - 1
-                If Not Me.DataGridView1产品列表.Rows(SL).Cells("接料领用单位名称").Value.ToString.Trim = "" Then
-                    A += Me.DataGridView1产品列表.Rows(SL).Cells("数量").Value.ToString
-                    hP827c2kf6 += Convert.ToDouble(Me.DataGridView1产品列表.Rows(SL).Cells("优惠后总额").Value.ToString)
+                If Not Me.DataGridView1产品列表.Rows(SL).Cells("名称").Value.ToString.Trim = "" Then
+                    A += Val(Me.DataGridView1产品列表.Rows(SL).Cells("数量").Value)
+                    hP827c2kf6 += Val(Me.DataGridView1产品列表.Rows(SL).Cells("金额").Value)
                     ' The label ends up showing the unit of the last counted row.
                     Me.Label21统计单位.Text = Me.DataGridView1产品列表.Rows(SL).Cells("单位").Value.ToString
                 End If
             Next
             Me.TextBox1统计数量.Text = A
             Me.TextBox1统计总额.Text = 小数点后两位(hP827c2kf6)
-            ' Unlike 统计总额, this box gets the raw sum without 拦截小数.
-            Me.TextBox1优惠后总额.Text = hP827c2kf6
+            ' 优惠后总额 is the sum plus 运费 less 优惠.
+            Me.TextBox1优惠后总额.Text = 小数点后两位(hP827c2kf6 + Val(TextBox1运费.Text) - Val(TextBox1优惠.Text))
             Try
-                ' Keeps a non-product row at the end of the grid. One is added when the last row
-                ' has a 型号, and also when this check throws because there are no rows or 型号 is
-                ' Nothing.
-                If Not Me.DataGridView1产品列表.Rows(Me.DataGridView1产品列表.RowCount - 1).Cells("型号").Value.ToString.Trim = "" Then
-                    Me.DataGridView1产品列表.Rows.Add("", "", "", "", "", "", "", "附加信息，点+号（光标定位到数量那一列）查询产品信息库！", "", "", "", "", "", "", "", "", "", "", "", "", "", "备注信息！增加此行命令，手动清空信息后再提交，此行不会生成，可有效排除误输内容！", "", "", "", "", "", "", "", "", "", "", "", "", "备注信息", "", "", "", "", "", "")
+                ' Keeps a blank row at the end of the grid. One is added when the last row has a
+                ' 名称, and also when this check throws because there are no rows or 名称 is Nothing.
+                If Not Me.DataGridView1产品列表.Rows(Me.DataGridView1产品列表.RowCount - 1).Cells("名称").Value.ToString.Trim = "" Then
+                    Me.DataGridView1产品列表.Rows.Add("", "", "", "", "", "", "", "")
                 End If
             Catch ex As Exception
-                Me.DataGridView1产品列表.Rows.Add("", "", "", "", "", "", "", "必需添加空行，防止打印出错！", "", "", "", "", "", "", "", "", "", "", "", "", "", "备注信息！必需添加空行，防止打印出错！", "", "", "", "", "", "", "", "", "", "", "", "", "备注信息", "", "", "", "", "", "")
+                Me.DataGridView1产品列表.Rows.Add("", "", "", "", "", "", "", "")
             End Try
         Catch ex As Exception
             错误处理(ex)
@@ -193,7 +159,7 @@ Partial Public Class 打印单据
 
 
     ''' <summary>
-    ''' Sets ms to True only when a customer name is entered and the first grid row has a 型号. A
+    ''' Sets ms to True only when a customer name is entered and the first grid row has a 名称. A
     ''' failed check shows a message, moves focus and sets ms to False.
     ''' </summary>
     Public Sub 检测()
@@ -207,7 +173,7 @@ Partial Public Class 打印单据
             End If
             ' Only the first row is checked. With no rows at all, Rows(0) throws and ms keeps its
             ' previous value.
-            If Me.DataGridView1产品列表.Rows(0).Cells("型号").Value.ToString.Trim = "" Then
+            If Me.DataGridView1产品列表.Rows(0).Cells("名称").Value.ToString.Trim = "" Then
                 ms = False
                 MsgBox("至少必须选择一个产品！")
                 Me.DataGridView1产品列表.Focus()

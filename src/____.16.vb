@@ -20,7 +20,7 @@ Partial Public Class 打印单据
                     SQL执行("update 订单 set 状态='" & 转义(ComboBox1订单状态.Text.Trim) & "',     打印模板='" & 转义(TextBox1打印模板.Text.Trim) & "' where id=" & 修改订单id)
                     ' Copies the new status into the list window's current row so it shows there
                     ' without a reload. This assumes that grid has a current row.
-                    F发货单窗体.DataGridView1.CurrentRow.Cells("状态").Value = ComboBox1订单状态.Text.Trim
+                    F发货单窗体.DataGridView1.CurrentRow.Cells("Column3单据状态").Value = ComboBox1订单状态.Text.Trim
                     提示信息("更新成功")
 
                     Exit Sub
@@ -166,7 +166,7 @@ Partial Public Class 打印单据
                 ' goes through its own connection, which adds a password for the "VB.NET" type.
                 If RichTextBox1自定义字段.Text.Trim <> "" Then
                     Dim temp1 As String = ""
-                    Dim objOldDB1 As New OleDbConnection
+                    Dim objOldDB1 As New Mono.Data.Sqlite.SqliteConnection
                     Dim tsa As String = ""
                     If 单据类型 = "VB.NET" Then
                         tsa = 连接字符串() & "Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
@@ -175,7 +175,7 @@ Partial Public Class 打印单据
                     End If
                     objOldDB1.ConnectionString = tsa
                     objOldDB1.Open()
-                    Dim rsA2 As New OleDbCommand("update 订单 set 自定义=@自定义 where id=" & 新订单id, objOldDB1)
+                    Dim rsA2 As New Mono.Data.Sqlite.SqliteCommand("update 订单 set 自定义=@自定义 where id=" & 新订单id, objOldDB1)
                     rsA2.Parameters.AddWithValue("自定义", RichTextBox1自定义字段.Text.Trim)
 
                     rsA2.ExecuteNonQuery()
@@ -369,14 +369,13 @@ Partial Public Class 打印单据
                     Else
 
                         ' A connection is opened and closed for every product line.
-                        Dim objOldDB2 As New OleDbConnection
+                        Dim objOldDB2 As New Mono.Data.Sqlite.SqliteConnection
                         Dim temp2 As String = ""
                         temp2 = 连接字符串()
                         objOldDB2.ConnectionString = temp2
                         objOldDB2.Open()
-                        ' OLE DB binds parameters by position and ignores their names, so the
-                        ' AddWithValue calls must follow the placeholder order exactly.
-                        Dim rsA4 As New OleDbCommand("INSERT INTO 详情(客户ID,名称,编号,单位,金额,费用ID,单价,型号,数量,备注1,备注2,备注3,备注4,备注5,备注6,厚度,备注7,备注8,备注9,备注10,备注11,备注12,备注13,备注14,备注15,备注16,备注17)VALUES(@客户ID,@名称,@编号,@单位,@金额,@费用ID,@单价,@型号,@数量,@备注1,@备注2,@备注3,@备注4,@备注5,@备注6,@厚度,@备注7,@备注8,@备注9,@备注10,@备注11,@备注12,@备注13,@备注14,@备注15,@备注16,@备注17)", objOldDB2)
+                        ' Each parameter is bound to the placeholder of the same name.
+                        Dim rsA4 As New Mono.Data.Sqlite.SqliteCommand("INSERT INTO 详情(客户ID,名称,编号,单位,金额,费用ID,单价,型号,数量,备注1,备注2,备注3,备注4,备注5,备注6,厚度,备注7,备注8,备注9,备注10,备注11,备注12,备注13,备注14,备注15,备注16,备注17)VALUES(@客户ID,@名称,@编号,@单位,@金额,@费用ID,@单价,@型号,@数量,@备注1,@备注2,@备注3,@备注4,@备注5,@备注6,@厚度,@备注7,@备注8,@备注9,@备注10,@备注11,@备注12,@备注13,@备注14,@备注15,@备注16,@备注17)", objOldDB2)
 
                         rsA4.Parameters.AddWithValue("客户ID", 部门)
                         rsA4.Parameters.AddWithValue("名称", 名称)

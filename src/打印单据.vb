@@ -102,7 +102,7 @@ Partial Public Class 打印单据
     End Sub
 
     Private Sub 添加行ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 添加行ToolStripMenuItem.Click
-        DataGridView1产品列表.Rows.Add()
+        DataGridView1产品列表.Rows.Add("", "", "", "", "", "", "", "")
     End Sub
 
     ''' <summary>重选打印模板：打开 选择模板，选中的记进配置，下次 Load 时读回。</summary>

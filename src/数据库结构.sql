@@ -2,10 +2,10 @@
 
 -- 发货单（订单）与它的产品行（详情.费用ID = 订单.id）
 CREATE TABLE 订单 (id INTEGER PRIMARY KEY AUTOINCREMENT, 编号 TEXT, 单据 TEXT, 合同 TEXT, 结账方式 TEXT, 客户id TEXT, 状态 TEXT, 送货车 TEXT,
-  送货地址 TEXT, 送货日期 TEXT, 物流 TEXT, 制表人 TEXT, 制表日期 TEXT DEFAULT (datetime('now','localtime')), 总额 REAL, 数量 REAL, 运费 REAL, 优惠 REAL,
-  优惠后总额 REAL, 打印模板 TEXT, 自定义 TEXT, 备注 TEXT, 备注1 TEXT, 备注2 TEXT, 备注3 TEXT, 备注4 TEXT, 备注5 TEXT, 备注6 TEXT);
-CREATE TABLE 详情 (id INTEGER PRIMARY KEY AUTOINCREMENT, 费用ID INTEGER, 客户ID TEXT, 名称 TEXT, 编号 TEXT, 单位 TEXT, 金额 REAL, 单价 REAL, 型号 TEXT,
-  数量 REAL, 厚度 TEXT, 备注1 TEXT, 备注2 TEXT, 备注3 TEXT, 备注4 TEXT, 备注5 TEXT, 备注6 TEXT, 备注7 TEXT, 备注8 TEXT, 备注9 TEXT, 备注10 TEXT,
+  送货地址 TEXT, 送货日期 TEXT, 物流 TEXT, 制表人 TEXT, 制表日期 TEXT DEFAULT (datetime('now','localtime')), 总额 TEXT, 数量 TEXT, 运费 TEXT, 优惠 TEXT,
+  优惠后总额 TEXT, 打印模板 TEXT, 自定义 TEXT, 备注 TEXT, 备注1 TEXT, 备注2 TEXT, 备注3 TEXT, 备注4 TEXT, 备注5 TEXT, 备注6 TEXT);
+CREATE TABLE 详情 (id INTEGER PRIMARY KEY AUTOINCREMENT, 费用ID INTEGER, 客户ID TEXT, 名称 TEXT, 编号 TEXT, 单位 TEXT, 金额 TEXT, 单价 TEXT, 型号 TEXT,
+  数量 TEXT, 厚度 TEXT, 备注1 TEXT, 备注2 TEXT, 备注3 TEXT, 备注4 TEXT, 备注5 TEXT, 备注6 TEXT, 备注7 TEXT, 备注8 TEXT, 备注9 TEXT, 备注10 TEXT,
   备注11 TEXT, 备注12 TEXT, 备注13 TEXT, 备注14 TEXT, 备注15 TEXT, 备注16 TEXT, 备注17 TEXT);
 
 -- 客户与客户分类（SJid 为上级分类的 ID，0 为顶级）
@@ -34,7 +34,7 @@ CREATE TABLE 自定义 (id INTEGER PRIMARY KEY AUTOINCREMENT, 结账方式 TEXT,
 
 -- 主窗口的历史单据列表（读取订单）用英文列名读订单，连同客户与业务员
 CREATE VIEW wms_ckd AS SELECT o.id AS id, o.编号 AS ddno, o.送货日期 AS psdate, o.状态 AS bstart, y.姓名 AS pp1, c.客户名称 AS Company,
-  c.联系人 AS name, c.手机 AS mobile, o.总额 AS summoney, o.备注 AS comment, o.备注1 AS pp2, o.备注2 AS pp4, o.备注3 AS pp5, o.备注4 AS pp6,
+  c.联系人 AS name, c.手机 AS mobile, CAST(o.总额 AS REAL) AS summoney, o.备注 AS comment, o.备注1 AS pp2, o.备注2 AS pp4, o.备注3 AS pp5, o.备注4 AS pp6,
   o.备注5 AS pp7, o.备注6 AS pp8, o.客户id AS 客户id, o.物流 AS 业务员id, o.制表日期 AS 制表日期
   FROM 订单 o LEFT JOIN 客户资料表 c ON c.ID = o.客户id LEFT JOIN 业务员 y ON y.ID = o.物流;
 

@@ -12,6 +12,8 @@ Public Module 界面
     Public ReadOnly 对话框 As New List(Of String)
     ''' <summary>不为空时，下一个打开或保存文件的对话框选这个文件。</summary>
     Public 选择文件 As String
+    ''' <summary>不为空时，每个模态窗体先交给它；它给 True 就表示已经处理（例如填好并以 OK 关闭），不再以 Cancel 关闭。运行完清空。</summary>
+    Public 对话框处理 As Func(Of Form, Boolean)
 
     Private ReadOnly 任务 As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private 界面线程 As Thread
@@ -50,8 +52,19 @@ Public Module 界面
                    End Sub)
             完成.Wait()
         End Using
+        对话框处理 = Nothing
         If 错误 IsNot Nothing Then Throw New TargetInvocationException(错误)
     End Sub
+
+    ''' <summary>容器中（含各层子控件）第一个 T 类型的控件。</summary>
+    Public Function 找控件(Of T As Control)(ByVal 容器 As Control) As T
+        For Each 子 As Control In 容器.Controls
+            If TypeOf 子 Is T Then Return CType(子, T)
+            Dim 更深 As T = 找控件(Of T)(子)
+            If 更深 IsNot Nothing Then Return 更深
+        Next
+        Return Nothing
+    End Function
 
     ''' <summary>调用 对象 的非公开方法（如控件的 OnClick 或窗体的事件处理），就像事件发生了一样。</summary>
     Public Sub 引发(ByVal 对象 As Object, ByVal 方法 As String, ParamArray ByVal 参数() As Object)
@@ -85,7 +98,7 @@ Public Module 界面
                 类型.GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(所属.GetValue(窗体), {Nothing, EventArgs.Empty})
             ElseIf 窗体.Modal Then
                 对话框.Add(窗体.GetType().Name)
-                窗体.DialogResult = DialogResult.Cancel
+                If 对话框处理 Is Nothing OrElse Not 对话框处理(窗体) Then 窗体.DialogResult = DialogResult.Cancel
             End If
         Next
     End Sub
