@@ -76,7 +76,7 @@ Public Class Form2_版面控件设置
             ' line without the other breaks the pairing.
             If ReadIniValue("配置", "客户ID", "", IniPath).ToString() <> "" Then
                 ' The string is converted to Boolean by VB's implicit conversion. "True", "False"
-                ' and numeric text such as "0" convert. Any other non-empty text throws, ShowBox
+                ' and numeric text such as "0" convert. Any other non-empty text throws, 错误处理
                 ' reports it, and every later key in this method is left at its default.
                 CheckBox1客户ID.Checked = ReadIniValue("配置", "客户ID", "", IniPath).ToString()
             End If
@@ -191,7 +191,7 @@ Public Class Form2_版面控件设置
             End If
 
         Catch ex As Exception
-            ShowBox(ex)
+            错误处理(ex)
         End Try
     End Sub
 

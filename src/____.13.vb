@@ -188,7 +188,7 @@ Partial Public Class 打印单据
                             For Each dr5 As DataRow In dt5.Rows
                                 ' 详情 holds the lines as the save writes them: 备注1 is the remark, 备注2 the colour and 备注3 the
                                 ' specification. The values follow the grid's column order.
-                                DataGridView1产品列表.Rows.Add(DataGridView1产品列表.RowCount + 1, "", dr5("名称"), dr5("数量"), dr5("单位"), dr5("单价"), "", dr5("金额"), dr5("备注3"), dr5("型号"), dr5("备注1"), "", "", "", dr5("备注2"))
+                                DataGridView1产品列表.Rows.Add(DataGridView1产品列表.RowCount + 1, "", dr5("名称"), dr5("数量"), dr5("单位"), dr5("单价"), "", dr5("金额"), dr5("备注3"), dr5("型号"), dr5("备注1"), "", "", "", dr5("备注2"), "", "", "", "", "", "", "", "", "", "", "", "")
                             Next
                         End If
                     Next
@@ -199,7 +199,7 @@ Partial Public Class 打印单据
                     TextBox1制表人.Text = 制表人
                 End If
                 ' A new note starts with one blank row for entry.
-                DataGridView1产品列表.Rows.Add("", "", "", "", "", "", "", "")
+                添加空行()
                 ComboBox1送货车.Items.Clear()
                 ComboBox1结账方式.Items.Clear()
                 Dim dt As DataTable = 查询表("select * from 设置")

@@ -38,7 +38,7 @@ Partial Public Class 打印单据
                             Next
                             RC += 1
                             ' The new trailing row is blank. The next product picked writes over it.
-                            Me.DataGridView1产品列表.Rows.Add("", "", "", "", "", "", "", "")
+                            添加空行()
                         Next
                     End If
                     Me.DataGridView1产品列表.Focus()
@@ -146,10 +146,10 @@ Partial Public Class 打印单据
                 ' Keeps a blank row at the end of the grid. One is added when the last row has a
                 ' 名称, and also when this check throws because there are no rows or 名称 is Nothing.
                 If Not Me.DataGridView1产品列表.Rows(Me.DataGridView1产品列表.RowCount - 1).Cells("名称").Value.ToString.Trim = "" Then
-                    Me.DataGridView1产品列表.Rows.Add("", "", "", "", "", "", "", "")
+                    添加空行()
                 End If
             Catch ex As Exception
-                Me.DataGridView1产品列表.Rows.Add("", "", "", "", "", "", "", "")
+                添加空行()
             End Try
         Catch ex As Exception
             错误处理(ex)

@@ -80,8 +80,8 @@ Partial Public Class 打印单据
 
         Try
             检测()
-            ' 检测 sets 已检测; if the check fails, nothing is printed.
-            If Not 已检测 Then Exit Sub
+            ' 检测 sets ms; if the check fails, nothing is printed.
+            If Not ms Then Exit Sub
             打印模板 = TextBox1打印模板.Text
             ' The chosen template is written to the INI file, so the dialog is skipped next time.
             ' If it is cancelled, the template stays empty and falls through to 读取模板内容.
@@ -103,9 +103,15 @@ Partial Public Class 打印单据
                 If Button1保存订单.Enabled And 修改 = False Then
                     保存当前订单("请先保存订单", Button1保存订单)
                 Else
-                    Dim f As New Form2_打印单据
+                    Dim f As New Form2_打印单据 With {.单号 = TextBox1单号.Text, .送货日期 = DateTimePicker1送货日期.Value, .制表日期 = CDate(TextBox1制表日期.Text),
+                        .收货地址 = TextBox1送货地址.Text, .收货人 = TextBox1联系人.Text, .电话 = TextBox1电话.Text, .客户id = TextBox1客户id.Text, .客户编码 = TextBox1客户编码.Text,
+                        .客户名称 = TextBox1客户名称.Text, .联系人 = TextBox1联系人.Text, .手机 = TextBox1手机.Text, .传真 = TextBox2传真.Text, .业务员 = ComboBox1业务员.Text,
+                        .合同编号 = TextBox2合同编号.Text, .结账方式 = ComboBox1结账方式.Text, .送货车 = ComboBox1送货车.Text, .备注 = TextBox1备注.Text, .备注1 = TextBox1备注1.Text,
+                        .备注2 = TextBox1备注2.Text, .备注3 = TextBox1备注3.Text, .备注4 = TextBox1备注4.Text, .备注5 = TextBox1备注5.Text, .备注6 = TextBox1备注6.Text,
+                        .制表人 = TextBox1制表人.Text, .订单状态 = ComboBox1订单状态.Text, .统计数量 = TextBox1统计数量.Text, .统计总额 = TextBox1统计总额.Text,
+                        .运费 = TextBox1运费.Text, .优惠 = TextBox1优惠.Text, .优惠后总额 = TextBox1优惠后总额.Text}
                     f.模板地址 = 默认模板地址 + "\" + 打印模板
-                    f.订单ID = stno
+                    f.订单ID = 当前订单id
                     f.ShowDialog()
                 End If
                 ' Word templates stop here and never reach the spreadsheet path below.
@@ -124,6 +130,7 @@ Partial Public Class 打印单据
                     打印标签_Click(Nothing, Nothing)
                 End If
             Else
+                模板文件名 = 打印模板
                 读取模板内容()
             End If
         Catch ex As Exception

@@ -23,9 +23,8 @@ Partial Public Class 打印单据
         ' run without printing, and it is only logged.
         Try
             If TextBox2excel模板存放路径.Text <> "" Then
-                ' The combined path is written back into the text box, and Open reads it from
-                ' there.
-                TextBox2excel模板存放路径.Text = AppPath + 变量集.即时信息提示(120186) + TextBox2excel模板存放路径.Text
+                ' The workbook lies under the program folder, at the path the text box holds.
+                Dim 工作簿文件 As String = AppPath + 变量集.即时信息提示(120186) + TextBox2excel模板存放路径.Text
                 Dim oSheet As Excel.Worksheet
                 Dim nothing1 = System.Reflection.Missing.Value
                 Dim oExcel As New Excel.Application
@@ -37,7 +36,7 @@ Partial Public Class 打印单据
                 Dim objBook As Excel._Workbook = Nothing
                 ' Missing.Value fills every optional parameter of Workbooks.Open, so Excel uses
                 ' its own defaults for each one.
-                objBook = objBooks.Open(TextBox2excel模板存放路径.Text, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1)
+                objBook = objBooks.Open(工作簿文件, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1)
                 ' Only the first worksheet is filled and printed. Other sheets in the template are
                 ' left untouched.
                 oSheet = objBook.Worksheets(1)

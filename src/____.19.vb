@@ -19,18 +19,12 @@ Partial Public Class 打印单据
             ' non-numeric 统计总额 makes CSng/CDbl throw, and no page is written or printed.
             If 模板文件名 <> "" Then
                 模板内文件内容 = ""
-                模板文件名 = Application.StartupPath & "\Default\模板\" & 模板文件名 '载入模板文件
+                模板文件名 = 默认模板地址 & "\" & 模板文件名 '载入模板文件
                 模板内文件内容 = My.Computer.FileSystem.ReadAllText(模板文件名) '读取模板内文本内容
                 模板内文件内容 = DecryptText(模板内文件内容, GetKey("YOUR_TEMPLATE_KEY"))
                 模板内文件内容 = 模板内文件内容.Replace("【替换标记一】", "【替换内容一】")
                 模板内文件内容 = 模板内文件内容.Replace("【替换标记二】", "【替换内容二】")
                 模板内文件内容 = 模板内文件内容.Replace("【标题】", CStr(标题))
-                模板内文件内容 = 模板内文件内容.Replace("【制表人】", CStr(制表人))
-                模板内文件内容 = 模板内文件内容.Replace("【制表日期】", CStr(制表日期))
-                模板内文件内容 = 模板内文件内容.Replace("【送货车】", CStr(送货车))
-                模板内文件内容 = 模板内文件内容.Replace("【备注】", CStr(备注))
-                模板内文件内容 = 模板内文件内容.Replace("【结算方式】", CStr(结算方式))
-                模板内文件内容 = 模板内文件内容.Replace("【送货日期】", CStr(送货日期))
                 模板内文件内容 = 模板内文件内容.Replace("【传入目录】", CStr(Application.StartupPath & "\Default\" & 传入目录))
                 模板内文件内容 = 模板内文件内容.Replace("【网络目录】", CStr(网络目录))
                 模板内文件内容 = 模板内文件内容.Replace("【下载目录】", CStr(下载目录))
@@ -39,7 +33,6 @@ Partial Public Class 打印单据
                 模板内文件内容 = 模板内文件内容.Replace("【公司邮编】", CStr(公司邮编))
                 模板内文件内容 = 模板内文件内容.Replace("【公司电话】", CStr(公司电话))
                 模板内文件内容 = 模板内文件内容.Replace("【公司手机】", CStr(公司手机))
-                模板内文件内容 = 模板内文件内容.Replace("【标识】", CStr(标识))
                 模板内文件内容 = 模板内文件内容.Replace("【制表人】", Me.TextBox1制表人.Text.Trim())
                 模板内文件内容 = 模板内文件内容.Replace("【制表日期】", Me.TextBox1制表日期.Text.Trim())
                 模板内文件内容 = 模板内文件内容.Replace("【送货车】", Me.ComboBox1送货车.Text)
@@ -49,12 +42,12 @@ Partial Public Class 打印单据
                 模板内文件内容 = 模板内文件内容.Replace("【合同编号】", Me.TextBox2合同编号.Text)
                 模板内文件内容 = 模板内文件内容.Replace("【业务员】", Me.ComboBox1业务员.Text)
                 模板内文件内容 = 模板内文件内容.Replace("【单号】", Me.TextBox1单号.Text.Trim())
-                模板内文件内容 = 模板内文件内容.Replace("【数量合计】", 数值转中文(CSng(Me.TextBox1统计总额.Text.Trim())))
+                模板内文件内容 = 模板内文件内容.Replace("【数量合计】", 数值转中文(CSng(Me.TextBox1统计数量.Text.Trim())))
                 模板内文件内容 = 模板内文件内容.Replace("【总额】", 金额转大写(CDbl(Me.TextBox1统计总额.Text.Trim())))
-                模板内文件内容 = 模板内文件内容.Replace("【运费】", Me.TextBox1统计数量.Text.Trim())
-                模板内文件内容 = 模板内文件内容.Replace("【优惠】", Me.TextBox1运费.Text.Trim())
-                模板内文件内容 = 模板内文件内容.Replace("【优惠后总额】", Me.TextBox1优惠.Text.Trim())
-                模板内文件内容 = 模板内文件内容.Replace("【标识】", Me.TextBox1优惠后总额.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【运费】", Me.TextBox1运费.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【优惠】", Me.TextBox1优惠.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【优惠后总额】", Me.TextBox1优惠后总额.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【标识】", CStr(当前订单id))
                 模板内文件内容 = 模板内文件内容.Replace("【备注1】", Me.TextBox1备注1.Text.Trim())
                 模板内文件内容 = 模板内文件内容.Replace("【备注2】", Me.TextBox1备注2.Text.Trim())
                 模板内文件内容 = 模板内文件内容.Replace("【备注3】", Me.TextBox1备注3.Text.Trim())
@@ -140,43 +133,44 @@ Partial Public Class 打印单据
                     For i3 As Integer = 0 To DataGridView1产品列表.RowCount - 1
                         ' Rows whose 条形码 cell is Nothing are skipped. Any other cell that is
                         ' Nothing throws on ToString. The inner Catch then logs it and stops the
-                        ' remaining rows, while the customer fields below are still filled.
+                        ' remaining rows, while the customer fields below are still filled. Columns
+                        ' the grid does not have give empty text.
                         If Not DataGridView1产品列表.Rows(i3).Cells("条形码").Value Is Nothing Then
                             Dim tjixuhao As String = DataGridView1产品列表.Rows(i3).Cells("序号").Value.ToString.Trim
                             Dim tchandiid As String = DataGridView1产品列表.Rows(i3).Cells("条形码").Value.ToString.Trim
                             Dim txuhao As String = DataGridView1产品列表.Rows(i3).Cells("单位").Value.ToString.Trim
-                            Dim tguigeid As String = DataGridView1产品列表.Rows(i3).Cells("款式").Value.ToString.Trim
+                            Dim tguigeid As String = ""
                             Dim tchengdanshijian As String = DataGridView1产品列表.Rows(i3).Cells("产地").Value.ToString.Trim
-                            Dim tchandiqddd As String = DataGridView1产品列表.Rows(i3).Cells("尺码").Value.ToString.Trim
-                            Dim ttechu As String = DataGridView1产品列表.Rows(i3).Cells("品牌").Value.ToString.Trim
-                            Dim xuqiubeizhu As String = DataGridView1产品列表.Rows(i3).Cells("统计2").Value.ToString.Trim
+                            Dim tchandiqddd As String = ""
+                            Dim ttechu As String = ""
+                            Dim xuqiubeizhu As String = ""
                             Dim tchandiqddbadk As String = DataGridView1产品列表.Rows(i3).Cells("单价").Value.ToString.Trim
                             Dim txuqiushijian As String = DataGridView1产品列表.Rows(i3).Cells("数量").Value.ToString.Trim
-                            Dim txuqiuliang As String = DataGridView1产品列表.Rows(i3).Cells("统计1").Value.ToString.Trim
-                            Dim txuqiuxian As String = DataGridView1产品列表.Rows(i3).Cells("统计3").Value.ToString.Trim
+                            Dim txuqiuliang As String = ""
+                            Dim txuqiuxian As String = ""
                             Dim tfasongshijian As String = DataGridView1产品列表.Rows(i3).Cells("备注").Value.ToString.Trim
-                            Dim txuqiuid As String = DataGridView1产品列表.Rows(i3).Cells("局域网").Value.ToString.Trim
-                            Dim ttouukl As String = DataGridView1产品列表.Rows(i3).Cells("下载目录").Value.ToString
+                            Dim txuqiuid As String = ""
+                            Dim ttouukl As String = ""
                             Dim tchandiname As String = DataGridView1产品列表.Rows(i3).Cells("名称").Value.ToString
                             Dim tguige As String = DataGridView1产品列表.Rows(i3).Cells("规格").Value.ToString
                             Dim tyanse As String = DataGridView1产品列表.Rows(i3).Cells("颜色").Value.ToString
                             Dim tjine As String = DataGridView1产品列表.Rows(i3).Cells("金额").Value.ToString
-                            Dim txiaoji As String = DataGridView1产品列表.Rows(i3).Cells("小计").Value.ToString
-                            Dim tzhekou As String = DataGridView1产品列表.Rows(i3).Cells("折扣").Value.ToString
+                            Dim txiaoji As String = ""
+                            Dim tzhekou As String = ""
                             Dim tzhongliang As String = DataGridView1产品列表.Rows(i3).Cells("重量").Value.ToString
-                            Dim ttiji As String = DataGridView1产品列表.Rows(i3).Cells("体积").Value.ToString
-                            Dim tjianshu As String = DataGridView1产品列表.Rows(i3).Cells("件数").Value.ToString
-                            Dim tpihao As String = DataGridView1产品列表.Rows(i3).Cells("批号").Value.ToString
+                            Dim ttiji As String = ""
+                            Dim tjianshu As String = ""
+                            Dim tpihao As String = ""
 
                             ' A blank 统计2 becomes &nbsp; so its HTML cell still renders.
                             If xuqiubeizhu.Trim = "" Then
                                 xuqiubeizhu = "&nbsp;"
                             End If
-                            ' A blank barcode ends the fill, and later rows are not printed.
+                            ' A blank 名称 (the trailing row) ends the fill, and later rows are not printed.
                             ' Otherwise each value is written in front of its column marker, and
                             ' the marker is kept so the next row's value can follow it. Every
                             ' occurrence of a marker in the page gets the value.
-                            If tchandiid = "" Then
+                            If tchandiname.Trim = "" Then
                                 tchandiid = "&nbsp;"
                                 Exit For
                             End If
@@ -226,7 +220,7 @@ Partial Public Class 打印单据
                             End If
 
 
-                            If DataGridView1产品列表.Rows(i3 + 1).Cells("条形码").Value.ToString.Trim() <> "" Then
+                            If DataGridView1产品列表.Rows(i3 + 1).Cells("名称").Value.ToString.Trim() <> "" Then
                                 If i3 >= (Me.DataGridView1产品列表.RowCount - 1) Then
                                 Else
 
@@ -326,16 +320,16 @@ Partial Public Class 打印单据
                 ' ignored here, and if the file is still locked, the write throws into the outer
                 ' Catch.
                 Try
-                    If My.Computer.FileSystem.FileExists(AppPath & "\Default\模板\当前打印模板.html") Then
-                        System.IO.File.Delete(AppPath & "\Default\模板\当前打印模板.html")
+                    If My.Computer.FileSystem.FileExists(默认模板地址 & "\当前打印模板.html") Then
+                        System.IO.File.Delete(默认模板地址 & "\当前打印模板.html")
                     End If
                 Catch ex As Exception
                 End Try
 
                 ' Every call writes to the same fixed file, so only the latest filled page is
                 ' kept.
-                My.Computer.FileSystem.WriteAllText(AppPath & "\Default\模板\当前打印模板.html", 模板内文件内容, False)
-                WebBrowser1打印.Navigate(AppPath & "\Default\模板\当前打印模板.html")
+                My.Computer.FileSystem.WriteAllText(默认模板地址 & "\当前打印模板.html", 模板内文件内容, False)
+                WebBrowser1打印.Navigate(默认模板地址 & "\当前打印模板.html")
                 ' Navigate returns before the page has loaded, so printing is left to this timer,
                 ' started with a 500 ms interval.
                 Timer1确定打印.Interval = 500

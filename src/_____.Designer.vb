@@ -26,6 +26,7 @@ Partial Class 自定义标签
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Button1重新读取标签 = New System.Windows.Forms.Button()
+        Me.Button1添加标签 = New System.Windows.Forms.Button()
         Me.Button1确定保存 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
@@ -51,12 +52,20 @@ Partial Class 自定义标签
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Panel2.Controls.Add(Me.Label1)
         Me.Panel2.Controls.Add(Me.Button1重新读取标签)
+        Me.Panel2.Controls.Add(Me.Button1添加标签)
         Me.Panel2.Controls.Add(Me.Button1确定保存)
         Me.Panel2.Controls.Add(Me.Button2)
         Me.Panel2.Location = New System.Drawing.Point(12, 407)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(796, 27)
         Me.Panel2.TabIndex = 3
+        '
+        'Button1添加标签
+        '
+        Me.Button1添加标签.Location = New System.Drawing.Point(316, 3)
+        Me.Button1添加标签.Name = "Button1添加标签"
+        Me.Button1添加标签.Size = New System.Drawing.Size(100, 23)
+        Me.Button1添加标签.Text = "添加标签(&N)"
         '
         'Button1重新读取标签
         '
@@ -150,5 +159,6 @@ Partial Class 自定义标签
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Button1重新读取标签 As System.Windows.Forms.Button
+    Friend WithEvents Button1添加标签 As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
 End Class

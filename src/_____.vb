@@ -6,13 +6,18 @@ Public Class 自定义标签
             '直接关闭窗体
             Me.Close()
         Catch ex As Exception
-            WriteErr(ex)
+            WriteErrorLog(ex)
         End Try
     End Sub
 
 
     Private Sub Button1重新读取标签_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1重新读取标签.Click
         Try
+            ' The saved label file is read again; without one, the syntax help is shown.
+            If System.IO.File.Exists(Application.StartupPath & "\自定义打印模板\" & 当前选择打印模板 & ".txt") Then
+                RichTextBox1.Text = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\自定义打印模板\" & 当前选择打印模板 & ".txt")
+                Exit Sub
+            End If
             RichTextBox1.AppendText("#自定义标签说明#" & vbCrLf)
             RichTextBox1.AppendText("格式: {:if:逻辑|分支1|真值1|...}[~真值N]{:}" & vbCrLf)
             RichTextBox1.AppendText("1、{:if:val1|val2|left}Yes{:}" & vbCrLf)
@@ -106,7 +111,7 @@ Public Class 自定义标签
             RichTextBox1.AppendText("(改进版)：输入长度自定义" & vbCrLf)
             RichTextBox1.AppendText("(改进版)：输入长度自定义" & vbCrLf)
         Catch ex As Exception
-            WriteErr(ex)
+            WriteErrorLog(ex)
         End Try
     End Sub
 
@@ -115,11 +120,12 @@ Public Class 自定义标签
             If System.IO.File.Exists(Application.StartupPath & "\自定义打印模板\" & 当前选择打印模板 & ".txt") Then
                 If MsgBox("该模板文件已存在，确定覆盖该模板保存?", MsgBoxStyle.YesNo, "自定义打印模板") <> MsgBoxResult.Yes Then Exit Sub
             End If
+            System.IO.Directory.CreateDirectory(Application.StartupPath & "\自定义打印模板")
             My.Computer.FileSystem.WriteAllText(Application.StartupPath & "\自定义打印模板\" & 当前选择打印模板 & ".txt", RichTextBox1.Text.Trim, False)
-            ShowMsg("保存成功.")
+            提示信息("保存成功.")
 
         Catch ex As Exception
-            WriteErr(ex)
+            WriteErrorLog(ex)
         End Try
     End Sub
 
@@ -127,7 +133,7 @@ Public Class 自定义标签
         Try
             RichTextBox1.SelectedText = "<左边样式>"
         Catch ex As Exception
-            WriteErr(ex)
+            WriteErrorLog(ex)
         End Try
     End Sub
 
@@ -135,7 +141,7 @@ Public Class 自定义标签
         Try
             RichTextBox1.SelectedText = "<左边样式>"
         Catch ex As Exception
-            WriteErr(ex)
+            WriteErrorLog(ex)
         End Try
     End Sub
 
@@ -148,8 +154,20 @@ Public Class 自定义标签
                 Button1重新读取标签_Click(Nothing, Nothing)
             End If
         Catch ex As Exception
-            WriteErr(ex)
+            WriteErrorLog(ex)
         End Try
 
+    End Sub
+
+    ''' <summary>用 添加标签 定义一个标签（名称与邦定的数据），在光标处插入 "名称=数据" 一行；已有的名称不会再用。</summary>
+    Private Sub Button1添加标签_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1添加标签.Click
+        Try
+            Dim 添加 As New 添加标签
+            添加.ListBox1现有标签.Items.AddRange(RichTextBox1.Lines.Where(Function(行) 行.Contains("=")).Select(Function(行) 行.Split("="c)(0).Trim).ToArray())
+            If 添加.ShowDialog() <> DialogResult.OK Then Exit Sub
+            RichTextBox1.SelectedText = 添加.标签名称 & "=" & 添加.标签邦定数据 & vbCrLf
+        Catch ex As Exception
+            WriteErrorLog(ex)
+        End Try
     End Sub
 End Class

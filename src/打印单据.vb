@@ -37,6 +37,11 @@ Partial Public Class 打印单据
         Next
     End Sub
 
+    ''' <summary>在产品列表末尾加一行，各格都是空文字。</summary>
+    Sub 添加空行()
+        DataGridView1产品列表.Rows.Add(Enumerable.Repeat(CObj(""), DataGridView1产品列表.ColumnCount).ToArray())
+    End Sub
+
     ''' <summary>藏起只在打印时用的控件。</summary>
     Sub 报表隐藏()
         WebBrowser1打印.Visible = False
@@ -102,7 +107,33 @@ Partial Public Class 打印单据
     End Sub
 
     Private Sub 添加行ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 添加行ToolStripMenuItem.Click
-        DataGridView1产品列表.Rows.Add("", "", "", "", "", "", "", "")
+        添加空行()
+    End Sub
+
+    ''' <summary>保存并打印：新单据先保存（同 保存订单），存好或是修改的单据再按模板打印。</summary>
+    Private Sub Button1确定打印_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1确定打印.Click
+        If Button1保存订单.Enabled Then 保存订单_Click1(sender, e)
+        If Not Button1保存订单.Enabled OrElse 修改 Then 显示标签打印预览(sender, e)
+    End Sub
+
+    ''' <summary>HTML 模板写好并在 WebBrowser1打印 中打开后，打印这一页。</summary>
+    Private Sub Timer1确定打印_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1确定打印.Tick
+        Timer1确定打印.Enabled = False
+        Try
+            WebBrowser1打印.Print()
+        Catch ex As Exception
+            WriteErrorLog(ex)
+        End Try
+    End Sub
+
+    Private Sub Button1版面控件设置_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1版面控件设置.Click
+        Dim 设置 As New Form2_版面控件设置
+        If 设置.ShowDialog() = DialogResult.OK Then 控件显示隐藏()
+    End Sub
+
+    Private Sub Button1邦定自定义标签_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1邦定自定义标签.Click
+        Dim 标签 As New 自定义标签 With {.当前选择打印模板 = TextBox1打印模板.Text.Trim}
+        标签.ShowDialog()
     End Sub
 
     ''' <summary>重选打印模板：打开 选择模板，选中的记进配置，下次 Load 时读回。</summary>

@@ -236,29 +236,21 @@ Public Module 通用函数
 
     Private Function 整数转中文(ByVal 数 As Long, ByVal 数字 As String, ByVal 小单位 As String) As String
         If 数 = 0 Then Return 数字(0)
+        Dim 位单位 As String() = {"", 小单位(0), 小单位(1), 小单位(2)}
         Dim 节单位 As String() = {"", "万", "亿", "万亿"}
-        Dim 结果 As String = "", 需补零 As Boolean = False
-        For 节 As Integer = 0 To 3
-            Dim 节值 As Long = 数 Mod 10000
-            数 \= 10000
-            Dim 节文字 As String = ""
-            For 位 As Integer = 0 To 3
-                Dim d As Integer = CInt((节值 \ CLng(10 ^ 位)) Mod 10)
-                If d > 0 Then
-                    节文字 = 数字(d) & If(位 = 0, "", 小单位(位 - 1).ToString) & 节文字
-                ElseIf 节文字 <> "" AndAlso Not 节文字.StartsWith(数字(0)) Then
-                    节文字 = 数字(0) & 节文字
-                End If
-            Next
-            If 节值 > 0 Then
-                结果 = 节文字 & 节单位(节) & If(需补零 AndAlso Not 结果.StartsWith(数字(0)), 数字(0), "") & 结果
-                需补零 = 节值 < 1000
-            ElseIf 结果 <> "" Then
-                需补零 = True
+        Dim 文字 As String = 数.ToString, 结果 As New Text.StringBuilder, 要补零 As Boolean = False
+        For i As Integer = 0 To 文字.Length - 1
+            Dim 位 As Integer = 文字.Length - 1 - i, d As Integer = AscW(文字(i)) - 48
+            If d = 0 Then
+                要补零 = True
+            Else
+                If 要补零 Then 结果.Append(数字(0))
+                要补零 = False
+                结果.Append(数字(d)).Append(位单位(位 Mod 4))
             End If
-            If 数 = 0 Then Exit For
+            If 位 Mod 4 = 0 AndAlso 位 > 0 AndAlso (数 \ CLng(10 ^ 位)) Mod 10000 > 0 Then 结果.Append(节单位(位 \ 4))
         Next
-        Return 结果
+        Return 结果.ToString
     End Function
 
     ''' <summary>金额按 格式 写出，如 格式 "#,##0.00"。</summary>

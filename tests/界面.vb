@@ -84,8 +84,11 @@ Public Module 界面
         Loop
     End Sub
 
+    Private ReadOnly 已交给处理 As New HashSet(Of Form)
+
     Private Sub 回答消息框(ByVal 答复 As DialogResult)
         For Each 窗体 As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If 已交给处理.Contains(窗体) AndAlso 窗体.Modal Then Continue For
             Dim 文字 As FieldInfo = 窗体.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Dim 所属 As FieldInfo = 窗体.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)
             If 文字 IsNot Nothing AndAlso 窗体.Visible Then
@@ -98,7 +101,13 @@ Public Module 界面
                 类型.GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(所属.GetValue(窗体), {Nothing, EventArgs.Empty})
             ElseIf 窗体.Modal Then
                 对话框.Add(窗体.GetType().Name)
-                If 对话框处理 Is Nothing OrElse Not 对话框处理(窗体) Then 窗体.DialogResult = DialogResult.Cancel
+                已交给处理.Add(窗体)
+                ' 在定时器之外处理，这样处理中再弹出的消息框也能由下一次定时器回答。
+                Dim 处理 As Func(Of Form, Boolean) = 对话框处理
+                Dim 这个 As Form = 窗体
+                窗体.BeginInvoke(New MethodInvoker(Sub()
+                                                     If 处理 Is Nothing OrElse Not 处理(这个) Then 这个.DialogResult = DialogResult.Cancel
+                                                 End Sub))
             End If
         Next
     End Sub
