@@ -309,6 +309,11 @@ Partial Public Class Form1
         显示模块(If(Panel1主程序.Controls.OfType(Of 产品管理).FirstOrDefault(), New 产品管理), ToolStripButton1产品管理)
     End Sub
 
+    Private Sub ToolStripButton1模板设置_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1模板设置.Click
+        Dim 窗口 As New 模板中心form
+        窗口.ShowDialog()
+    End Sub
+
     Private Sub ToolStripButton1公司资料_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1公司资料.Click
         Dim 窗口 As New 公司资料
         窗口.ShowDialog()

@@ -1,7 +1,12 @@
 Partial Public Class 修改模板
     Inherits System.Windows.Forms.Form
 
-    Private 右边分割按钮 As System.Windows.Forms.Button
+    ''' <summary>收起、展开右边标签栏的按钮，就是 Load 放好的 kf。</summary>
+    Private ReadOnly Property 右边分割按钮 As System.Windows.Forms.Button
+        Get
+            Return kf
+        End Get
+    End Property
 
     ''' <summary>
     ''' When True, the next call to 左边分割 only repositions the button without resizing; every call
@@ -36,7 +41,7 @@ Partial Public Class 修改模板
             Me.是否缩小左分割 = False
 
         Catch ex As Exception
-            Me_Error(ex)
+            错误处理(ex)
         End Try
     End Sub
 
@@ -62,7 +67,7 @@ Partial Public Class 修改模板
     ''' </summary>
     Public Sub 读取公司资料()
         Try
-            Dim 表 As DataTable = 从数据库中读取相应的一个表("Kcxt")
+            Dim 表 As DataTable = 查询表("select * from Kcxt")
             ' With no rows, every field keeps its previous value, which is Nothing before the
             ' first successful load.
             If 表.Rows.Count > 0 Then
@@ -88,7 +93,7 @@ Partial Public Class 修改模板
                 Me.手机_ = 表.Rows(0).Item("手机").ToString
             End If
         Catch ex As Exception
-            Me_Error(ex)
+            错误处理(ex)
         End Try
     End Sub
 End Class

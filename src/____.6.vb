@@ -1,7 +1,7 @@
 Partial Public Class 修改模板
     Inherits System.Windows.Forms.Form
 
-    Private kf As Button
+    Private kf As New Button
     Private OuBdlpLilH As Boolean
     Public kg As Boolean
     Private FcGdxihceu As Object
@@ -30,7 +30,7 @@ Partial Public Class 修改模板
             ' the splitter at 850.
             SplitContainer1.SplitterDistance = Me.Width - 350
             kf.Visible = True
-            kf.Text = "收起"
+            kf.Text = "≡"
             kf.Tag = "收起"
             ' Puts the 16×100 toggle button 12 px left of Panel2 and centres it vertically. With a
             ' Panel2 height of 600, the top is 600/2 − 50 = 250.
@@ -56,11 +56,11 @@ Partial Public Class 修改模板
                 If 模板地址.Trim <> "" Then
                     Dim 模板内容 As String = ""
                     Dim 模板原文 As String = ""
-                    模板内容 = My.Computer.FileSystem.ReadAllText(Application.StartupPath + "\模板\" + 模板地址)
+                    模板内容 = My.Computer.FileSystem.ReadAllText(默认模板地址 + "\" + 模板地址)
                     ' Only non-blank file content goes through f1PjHdS2c. An empty file stays
                     ' empty.
                     If 模板内容.Trim <> "" Then
-                        模板内容 = f1PjHdS2c(模板内容, ia6RrlsQN("9)7F2B02")) '自定义加密
+                        模板内容 = DecryptText(模板内容, GetKey("9)7F2B02")) '自定义加密
                     End If
                     模板原文 = 模板内容
 
@@ -84,7 +84,7 @@ Partial Public Class 修改模板
                     ' Each pass takes the text between "#自定义时间" and the next "#" and replaces the
                     ' whole token with the current time. The loop ends only once no token is left.
                     Do While 模板内容.Contains("#自定义时间")
-                        Dim 时间格式 As String = fz("#自定义时间", "#", 模板内容)
+                        Dim 时间格式 As String = GetBetween("#自定义时间", "#", 模板内容)
                         Dim 时间文本 As String = 时间格式
 
                         时间文本 = 时间文本.Replace("$年", Now.Year)
@@ -106,7 +106,7 @@ Partial Public Class 修改模板
                 TabControl1.SelectedTab = TabPage2
             End If
         Catch ex As Exception
-            Xcc3DDivN(ex)
+            错误处理(ex)
         End Try
     End Sub
 
@@ -134,7 +134,7 @@ Partial Public Class 修改模板
             预览内容 = 预览内容.Replace(CW5u3k0tZP, m0GdAeCsKS)
             预览内容 = 预览内容.Replace(CrJPoMseeX, Za9doNm6p7)
             Do While 预览内容.Contains("#自定义时间")
-                Dim 时间格式 As String = fz("#自定义时间", "#", 预览内容)
+                Dim 时间格式 As String = GetBetween("#自定义时间", "#", 预览内容)
                 Dim 时间文本 As String = 时间格式
 
                 时间文本 = 时间文本.Replace("$年", Now.Year)
@@ -150,7 +150,7 @@ Partial Public Class 修改模板
             预览内容 = 预览内容.Replace(CQKFaNflBP, Now.DayOfWeek)
             WebBrowser1.DocumentText = 预览内容
         Catch ex As Exception
-            Xcc3DDivN(ex)
+            错误处理(ex)
         End Try
     End Sub
 
@@ -185,7 +185,7 @@ Partial Public Class 修改模板
             RichTextBox1.Text = RichTextBox1.Text.Insert(插入位置, 插入文本)
             RichTextBox1.Select(插入位置 + 插入文本.Length + 光标偏移, 0)
         Catch ex As Exception
-            Xcc3DDivN(ex)
+            错误处理(ex)
         End Try
     End Sub
 
@@ -198,10 +198,11 @@ Partial Public Class 修改模板
                 Exit Sub
             End If
             ' Backslashes are removed so the name cannot point into a subfolder, and ".txt" is
-            ' always appended.
-            Dim filename As String = TextBox1模板名称.Text.Trim.Replace("\", "") & ".txt"
-            If TZadR5d3Du = f1PjHdS2c(BF7DsOMBrb, ia6RrlsQN(nCL8EUsOLv)) Then
-                If e6idGmM6LX <> f1PjHdS2c(BAAd35bHmH, ia6RrlsQN(Bu4dxqJgyl)) Then
+            ' appended unless the name (an edited template's file name) already has it.
+            Dim filename As String = TextBox1模板名称.Text.Trim.Replace("\", "")
+            If Not filename.EndsWith(".txt") Then filename &= ".txt"
+            If TZadR5d3Du = DecryptText(BF7DsOMBrb, GetKey(nCL8EUsOLv)) Then
+                If e6idGmM6LX <> DecryptText(BAAd35bHmH, GetKey(Bu4dxqJgyl)) Then
                     ' When these comparisons match, the registration dialog is shown and nothing
                     ' is saved.
                     Dim 注册窗口 As New 程序注册()
@@ -219,13 +220,13 @@ Partial Public Class 修改模板
             ' Surrounding whitespace is trimmed before the content is passed to MxxSsdnYS and
             ' written.
             Dim 模板内容 As String = RichTextBox1.Text.Trim
-            模板内容 = MxxSsdnYS(模板内容, ia6RrlsQN(nFnbuqbotz))
+            模板内容 = EncryptText(模板内容, GetKey(nFnbuqbotz))
             '//判读有没有被修改，防止破解，以防止客户要把软件交给其它没有权限的员工
-            If TZadR5d3Du = f1PjHdS2c(BFDsid2uEi, ia6RrlsQN(BvjsJICnia)) Then
+            If TZadR5d3Du = DecryptText(BFDsid2uEi, GetKey(BvjsJICnia)) Then
                 ' Under this condition, the written file holds this value instead of the editor
                 ' text.
-                If e6idGmM6LX <> f1PjHdS2c(BHSsnPoIZH, ia6RrlsQN(BxAsMU9Ojd)) Then
-                    模板内容 = f1PjHdS2c(BHSsnPoIZH, ia6RrlsQN(BxAsMU9Ojd))
+                If e6idGmM6LX <> DecryptText(BHSsnPoIZH, GetKey(BxAsMU9Ojd)) Then
+                    模板内容 = DecryptText(BHSsnPoIZH, GetKey(BxAsMU9Ojd))
                 End If
             End If
 
@@ -235,18 +236,20 @@ Partial Public Class 修改模板
                 模板内容 = ""
             End If
             ' With append set to False, an existing file of the same name is overwritten.
-            My.Computer.FileSystem.WriteAllText(Application.StartupPath & "\模板\" & filename, 模板内容, False)
+            My.Computer.FileSystem.WriteAllText(默认模板地址 & "\" & filename, 模板内容, False)
             ' Only new templates record 新添加模板名称 and return DialogResult.OK.
             If kg = False Then
-                Dim 模板中心 As New 模板中心form()
-                模板中心.ListBox1模板列表.Items.Add(filename)
+                ' The new name goes into the list of the template centre that is open.
+                For Each 模板中心 As 模板中心form In Application.OpenForms.OfType(Of 模板中心form)()
+                    模板中心.ListBox1模板列表.Items.Add(filename)
+                Next
                 新添加模板名称 = filename
                 Me.DialogResult = Windows.Forms.DialogResult.OK
             End If
-            MSttdN6Tm("模板保存成功！")
+            提示信息("模板保存成功！")
             Me.Close()
         Catch ex As Exception
-            Xcc3DDivN(ex)
+            错误处理(ex)
         End Try
     End Sub
 
@@ -260,20 +263,20 @@ Partial Public Class 修改模板
 
     Private Sub 修改模板_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         Try
-            OuBdlpLilH = True '一定要先改变这个标识才能正确分割，否则会导致缩放不正确
+            是否缩小左分割 = True '一定要先改变这个标识才能正确分割，否则会导致缩放不正确
             左边分割()
             Me.Refresh()
         Catch ex As Exception
-            Xcc3DDivN(ex)
+            错误处理(ex)
         End Try
     End Sub
 
     Private Sub SplitContainer1_SplitterMoved(ByVal sender As Object, ByVal e As System.Windows.Forms.SplitterEventArgs) Handles SplitContainer1.SplitterMoved
         Try
-            OuBdlpLilH = True '一定要先改变这个标识才能正确分割，否则会导致缩放不正确
+            是否缩小左分割 = True '一定要先改变这个标识才能正确分割，否则会导致缩放不正确
             左边分割()
         Catch ex As Exception
-            Xcc3DDivN(ex)
+            错误处理(ex)
         End Try
     End Sub
 

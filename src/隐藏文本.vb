@@ -44,3 +44,11 @@ Public Module 文件操作和软件设置
     Public ReadOnly 关键字与突破_按息 As String = ""
     Public ReadOnly 关键字与突破_发生 As String = ""
 End Module
+
+''' <summary>修改模板的打乱了名字的常量（模板标记、密钥名、注册比较值）。</summary>
+Public Module 修改模板常量
+    Public Const BAAd35bHmH As String = "", BF7DsOMBrb As String = "", BFDsid2uEi As String = "", BHSsnPoIZH As String = "", Bu4dxqJgyl As String = "", BvjsJICnia As String = "", BxAsMU9Ojd As String = ""
+    Public Const C1vHhEOIIw As String = "", C3xvCMmlkr As String = "", C78GTxVhn8 As String = "", C7BR1plIUC As String = "", CB1ktkVuLM As String = "", CFGqDyYf9d As String = "", CG1ddeEZbg As String = ""
+    Public Const CJIXwjVGtc As String = "", CQKFaNflBP As String = "", CW5u3k0tZP As String = "", CWxdJNZa0D As String = "", CdB1Vu62x9 As String = "", CkTJD2dIQr As String = "", CoQcBl917F As String = ""
+    Public Const CpykGW1v4g As String = "", CrJPoMseeX As String = "", Czxj3bA0Bj As String = "", TZadR5d3Du As String = "", e6idGmM6LX As String = "", nCL8EUsOLv As String = "", nFnbuqbotz As String = ""
+End Module
