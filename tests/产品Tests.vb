@@ -201,4 +201,16 @@ Public Class 产品Tests
         Assert.Equal(0, 查询表("select * from 产品表 where 产品名称='重复'").Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub 搜索与读取产品_走到隐藏的产品查询处停下()
+        Dim 窗口 As 产品管理 = 打开产品管理()
+        界面.运行(Sub()
+                    窗口.TextBox1关键词.Text = "钢"
+                    界面.引发(窗口.TextBox1关键词, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                    界面.引发(窗口.Button1读取所有产品, "OnClick", EventArgs.Empty)
+                End Sub)
+        Assert.Equal(3, 界面.消息.Count)
+        Assert.Equal(0, 窗口.DataGridView1产品列表.RowCount)
+    End Sub
+
 End Class

@@ -161,4 +161,16 @@ Public Class 客户Tests
         Assert.Equal(文件, 再开.TextBox1EXCEL文件地址.Text)
     End Sub
 
+    <Fact>
+    Public Sub 搜索与读取客户_走到隐藏的客户查询处停下()
+        Dim 窗口 As 客户管理 = 打开客户管理()
+        界面.运行(Sub()
+                    窗口.TextBox1关键词.Text = "张"
+                    界面.引发(窗口.TextBox1关键词, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                    界面.引发(窗口.Button1读取所有客户, "OnClick", EventArgs.Empty)
+                End Sub)
+        Assert.Equal(3, 界面.消息.Count)
+        Assert.Equal(0, 窗口.DataGridView1客户列表.RowCount)
+    End Sub
+
 End Class
