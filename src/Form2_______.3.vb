@@ -360,10 +360,7 @@ Partial Public Class Form2_批量导入产品
                     值("所属分类") = CType(ComboBox所属分类.SelectedItem, 下拉项目).文字
                     Return 值
                 End Function, "产品名称", 查重, Function() 是否停止批量导入,
-                Sub(行号, 导入, 跳过) Invoke(New MethodInvoker(Sub()
-                                                                ProgressBar1.Value = Math.Min(行号, ProgressBar1.Maximum)
-                                                                Label25导入状态.Text = "已导入 " & 导入 & " 条，跳过重复 " & 跳过 & " 条"
-                                                            End Sub)))
+                ProgressBar1, Label25导入状态)
         Catch ex As Exception
             WriteErrorLog(ex)
         End Try

@@ -268,10 +268,7 @@ Partial Public Class Form2_批量导入客户
                     值("业务员ID") = If(TypeOf ComboBox所属业务员.SelectedItem Is 下拉项目, CType(ComboBox所属业务员.SelectedItem, 下拉项目).值, "0")
                     Return 值
                 End Function, "客户名称", 查重, Function() 程序已经停止,
-                Sub(行号, 导入, 跳过) Invoke(New MethodInvoker(Sub()
-                                                                ProgressBar1.Value = Math.Min(行号, ProgressBar1.Maximum)
-                                                                Label25导入状态.Text = "已导入 " & 导入 & " 条，跳过重复 " & 跳过 & " 条"
-                                                            End Sub)))
+                ProgressBar1, Label25导入状态)
         Catch ex As Exception
             WriteErrorLog(ex)
         End Try

@@ -54,11 +54,11 @@ Public Module 表格文件
 
     ''' <summary>
     ''' 批量导入的共同部分：把 表 的每一行经 取值 变成 目标表 的一行插入，名称列 为空的行不导入，
-    ''' 查重 中有一列的值已在 目标表 中的行跳过。每行之后调用 进度(行号, 导入数, 跳过数)；停止() 为真时停下。
+    ''' 查重 中有一列的值已在 目标表 中的行跳过。每行之后在界面线程上更新 进度条 与 状态；停止() 为真时停下。
     ''' 给出 {导入数, 跳过数}。
     ''' </summary>
     Public Function 导入表格行(ByVal 表 As DataTable, ByVal 目标表 As String, ByVal 取值 As Func(Of DataRow, Dictionary(Of String, String)), ByVal 名称列 As String,
-                          ByVal 查重 As List(Of String), ByVal 停止 As Func(Of Boolean), ByVal 进度 As Action(Of Integer, Integer, Integer)) As Integer()
+                          ByVal 查重 As List(Of String), ByVal 停止 As Func(Of Boolean), ByVal 进度条 As ProgressBar, ByVal 状态 As Label) As Integer()
         Dim 导入 As Integer = 0, 跳过 As Integer = 0
         For 行号 As Integer = 0 To 表.Rows.Count - 1
             If 停止() Then Exit For
@@ -69,7 +69,11 @@ Public Module 表格文件
                 SQL执行("insert into " & 目标表 & "(" & String.Join(",", 值.Keys) & ") values(" & String.Join(",", 值.Keys.Select(Function(列, i) "@p" & i)) & ")", 值.Values.Cast(Of Object).ToArray())
                 导入 += 1
             End If
-            进度(行号, 导入, 跳过)
+            Dim 已过 As Integer = 行号, 已导入 As Integer = 导入, 已跳过 As Integer = 跳过
+            进度条.Invoke(New MethodInvoker(Sub()
+                                             进度条.Value = Math.Min(已过, 进度条.Maximum)
+                                             状态.Text = "已导入 " & 已导入 & " 条，跳过重复 " & 已跳过 & " 条"
+                                         End Sub))
         Next
         Return {导入, 跳过}
     End Function
