@@ -20,8 +20,7 @@ Public Class 模板中心form
 
     Private Sub 刷新列表(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ListBox1模板列表.Items.Clear()
-        IO.Directory.CreateDirectory(默认模板地址)
-        ListBox1模板列表.Items.AddRange(IO.Directory.GetFiles(默认模板地址).Select(AddressOf IO.Path.GetFileName).Where(Function(名) 名 <> "当前打印模板.html").OrderBy(Function(名) 名).ToArray())
+        ListBox1模板列表.Items.AddRange(列出模板())
     End Sub
 
     Private Sub Button1新建模板_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1新建模板.Click

@@ -88,8 +88,7 @@ Public Class 选择模板
         列出 = Function(词)
                  Dim 表 As New DataTable
                  表.Columns.Add("模板")
-                 IO.Directory.CreateDirectory(默认模板地址)
-                 For Each 文件 As String In IO.Directory.GetFiles(默认模板地址).Select(AddressOf IO.Path.GetFileName).Where(Function(名) 名.Contains(词) AndAlso 名 <> "当前打印模板.html").OrderBy(Function(名) 名)
+                 For Each 文件 As String In 列出模板().Where(Function(名) 名.Contains(词))
                      表.Rows.Add(文件)
                  Next
                  Return 表

@@ -188,6 +188,12 @@ Public Module 通用函数
         End Get
     End Property
 
+    ''' <summary>模板文件夹中的模板文件名（不含打印时写出的 当前打印模板.html），按名称排好。</summary>
+    Public Function 列出模板() As String()
+        IO.Directory.CreateDirectory(默认模板地址)
+        Return IO.Directory.GetFiles(默认模板地址).Select(AddressOf IO.Path.GetFileName).Where(Function(名) 名 <> "当前打印模板.html").OrderBy(Function(名) 名).ToArray()
+    End Function
+
     ''' <summary>制表人（填单的人）的默认名字；为空时用表单上的。</summary>
     Public 制表人 As String = ""
 
