@@ -136,7 +136,7 @@ Partial Public Class 打印单据
                             TextBox1优惠后总额.Text = 小数点后两位(Convert.ToDouble(dr("优惠后总额").ToString))
                         End If
                         TextBox1客户id.Text = 客户编码
-                        ' The order's 客户编码 column holds the 客户资料 row ID. The textbox above keeps
+                        ' The order's 客户id column holds the 客户资料 row ID. The textbox above keeps
                         ' that ID, and the readable code comes from 客户资料. An empty or non-numeric
                         ' value makes Long.Parse throw, which ends the load in the outer handler.
                         Dim dt1 As DataTable = 查询表("select * from 客户资料 where ID=" & Long.Parse(客户编码))
