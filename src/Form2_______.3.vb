@@ -317,10 +317,7 @@ Partial Public Class Form2_批量导入产品
 
     ''' <summary>按上次导入时保存的选择，重新选中各下拉框的表格列。</summary>
     Private Sub 读取列记录()
-        For Each 项 In 列对应()
-            Dim 选择 As String = ReadIniValue(str组, 项.Key, "", IniPath)
-            If 项.Value.Items.Contains(选择) Then 项.Value.Text = 选择
-        Next
+        读回列对应(str组, 列对应())
     End Sub
 
     ''' <summary>
@@ -342,9 +339,7 @@ Partial Public Class Form2_批量导入产品
         Dim 结果 As Integer() = {0, 0}
         Try
             Dim 对应 As Dictionary(Of String, ComboBox) = 列对应()
-            For Each 项 In 对应
-                WriteIniValue(str组, 项.Key, 项.Value.Text, IniPath)
-            Next
+            记下列对应(str组, 对应)
             For Each 控件 As Control In {CheckBox1批量导入判断_条码, CheckBox1批量导入判断_拼音编码, CheckBox1批量导入判断_商品名称, TextBox1EXCEL文件地址, TextBox1产品图片前缀, TextBox1产品图片后缀}
                 WriteIniValue(str组, 控件.Name, If(TypeOf 控件 Is CheckBox, CStr(CType(控件, CheckBox).Checked), 控件.Text), IniPath)
             Next

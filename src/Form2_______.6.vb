@@ -234,10 +234,7 @@ Partial Public Class Form2_批量导入客户
 
     ''' <summary>按上次导入时保存的选择，为各列下拉框重新选中表格列。</summary>
     Private Sub 读取列记录()
-        For Each 项 In 列对应()
-            Dim 列名 As String = ReadIniValue("(批量导入客户列的设置)", 项.Key, "", IniPath)
-            If 项.Value.Items.Contains(列名) Then 项.Value.Text = 列名
-        Next
+        读回列对应("(批量导入客户列的设置)", 列对应())
     End Sub
 
     ''' <summary>
@@ -248,9 +245,7 @@ Partial Public Class Form2_批量导入客户
         Dim 结果 As Integer() = {0, 0}
         Try
             Dim 对应 As Dictionary(Of String, ComboBox) = 列对应()
-            For Each 项 In 对应
-                WriteIniValue("(批量导入客户列的设置)", 项.Key, 项.Value.Text, IniPath)
-            Next
+            记下列对应("(批量导入客户列的设置)", 对应)
             WriteIniValue("(批量导入客户列的设置)", "键判断客户名称重复", CheckBox1批量导入判断_客户名称.Checked, IniPath)
             WriteIniValue("(批量导入客户列的设置)", "键判断联系人重复", CheckBox1批量导入判断_联系人.Checked, IniPath)
             WriteIniValue("(批量导入客户列的设置)", "键判断电话重复", CheckBox1批量导入判断_电话.Checked, IniPath)

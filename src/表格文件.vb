@@ -78,6 +78,21 @@ Public Module 表格文件
         Return {导入, 跳过}
     End Function
 
+    ''' <summary>把批量导入各列下拉框的选择记进配置的 节。</summary>
+    Public Sub 记下列对应(ByVal 节 As String, ByVal 对应 As Dictionary(Of String, ComboBox))
+        For Each 项 In 对应
+            WriteIniValue(节, 项.Key, 项.Value.Text, IniPath)
+        Next
+    End Sub
+
+    ''' <summary>按配置的 节 中记下的选择，为各列下拉框重新选中表格列（表格中没有的不选）。</summary>
+    Public Sub 读回列对应(ByVal 节 As String, ByVal 对应 As Dictionary(Of String, ComboBox))
+        For Each 项 In 对应
+            Dim 选择 As String = ReadIniValue(节, 项.Key, "", IniPath)
+            If 项.Value.Items.Contains(选择) Then 项.Value.Text = 选择
+        Next
+    End Sub
+
     ''' <summary>把文件中的工作表列进下拉框，选中第一个。</summary>
     Public Sub 列出工作表(ByVal 下拉框 As ComboBox, ByVal 文件 As String)
         下拉框.Items.Clear()
