@@ -196,9 +196,9 @@ Public Class Form2_打印单据
                 report.ControlByName("公司联系手机>").AsMemoBox.Text = 公司联系手机
             End If
             If report.ControlByName("公司图片>") IsNot Nothing Then
-                ' The image path is relative to the program folder. When 图片地址 is empty the path
-                ' ends at the images folder itself.
-                report.ControlByName("公司图片>").AsPictureBox.ImageFile = AppPath & "\images\" & 图片地址
+                ' The logo is in the Temp folder, where 公司资料 copies it. When 图片地址 is empty the
+                ' path ends at that folder itself.
+                report.ControlByName("公司图片>").AsPictureBox.ImageFile = AppPath & "\Temp\" & 图片地址
             End If
             If report.ControlByName("优惠后总额>") IsNot Nothing Then
                 report.ControlByName("优惠后总额>").AsMemoBox.Text = 优惠后总额

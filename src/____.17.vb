@@ -42,7 +42,7 @@ Partial Public Class 打印单据
                 商标 = datb.Rows(0)("商标").ToString
                 Dim temp = datb.Rows(0)("商标").ToString
                 temp设置商标 = temp
-                PictureBox1商标.ImageLocation = Application.StartupPath & "\商标\" & temp
+                PictureBox1商标.ImageLocation = Application.StartupPath & "\Temp\" & temp
                 公司名称2 = datb.Rows(0)("简称").ToString
                 公司传真 = datb.Rows(0)("Tel").ToString
                 公司主题 = datb.Rows(0)("主题").ToString

@@ -32,7 +32,7 @@ Partial Public Class 打印单据
                 模板内文件内容 = 模板内文件内容.Replace("【公司地址】", CStr(公司地址))
                 模板内文件内容 = 模板内文件内容.Replace("【公司邮编】", CStr(公司邮编))
                 模板内文件内容 = 模板内文件内容.Replace("【公司电话】", CStr(公司电话))
-                模板内文件内容 = 模板内文件内容.Replace("【公司手机】", CStr(公司手机))
+                模板内文件内容 = 模板内文件内容.Replace("【公司手机】", CStr(公司手机1))
                 模板内文件内容 = 模板内文件内容.Replace("【制表人】", Me.TextBox1制表人.Text.Trim())
                 模板内文件内容 = 模板内文件内容.Replace("【制表日期】", Me.TextBox1制表日期.Text.Trim())
                 模板内文件内容 = 模板内文件内容.Replace("【送货车】", Me.ComboBox1送货车.Text)
@@ -167,38 +167,38 @@ Partial Public Class 打印单据
                                 xuqiubeizhu = "&nbsp;"
                             End If
                             ' A blank 名称 (the trailing row) ends the fill, and later rows are not printed.
-                            ' Otherwise each value is written in front of its column marker, and
-                            ' the marker is kept so the next row's value can follow it. Every
+                            ' Otherwise each value takes the place of its column marker; the next
+                            ' row's markers come from the fresh row copy put in below. Every
                             ' occurrence of a marker in the page gets the value.
                             If tchandiname.Trim = "" Then
                                 tchandiid = "&nbsp;"
                                 Exit For
                             End If
-                            模板内文件内容 = 模板内文件内容.Replace("<!--下载目录-->", ttouukl.Trim() & "<!--下载目录-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--名称-->", tchandiname.Trim() & "<!--名称-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--规格-->", tguige.Trim() & "<!--规格-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--颜色-->", tyanse.Trim() & "<!--颜色-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--金额-->", tjine.Trim() & "<!--金额-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--小计-->", txiaoji.Trim() & "<!--小计-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--折扣-->", tzhekou.Trim() & "<!--折扣-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--重量-->", tzhongliang.Trim() & "<!--重量-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--体积-->", ttiji.Trim() & "<!--体积-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--件数-->", tjianshu.Trim() & "<!--件数-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--批号-->", tpihao.Trim() & "<!--批号-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--序号-->", tjixuhao.Trim() & "<!--序号-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--条形码-->", tchandiid.Trim() & "<!--条形码-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--单位-->", txuhao.Trim() & "<!--单位-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--款式-->", tguigeid.Trim() & "<!--款式-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--产地-->", tchengdanshijian.Trim() & "<!--产地-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--尺码-->", tchandiqddd.Trim() & "<!--尺码-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--品牌-->", ttechu.Trim() & "<!--品牌-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--统计2-->", xuqiubeizhu.Trim() & "<!--统计2-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--单价-->", tchandiqddbadk.Trim() & "<!--单价-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--数量-->", txuqiushijian.Trim() & "<!--数量-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--统计1-->", txuqiuliang.Trim() & "<!--统计1-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--统计3-->", txuqiuxian.Trim() & "<!--统计3-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--备注编程-->", tfasongshijian.Trim() & "<!--备注编程-->")
-                            模板内文件内容 = 模板内文件内容.Replace("<!--局域网-->", txuqiuid.Trim() & "<!--局域网-->")
+                            模板内文件内容 = 模板内文件内容.Replace("<!--下载目录-->", ttouukl.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--名称-->", tchandiname.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--规格-->", tguige.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--颜色-->", tyanse.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--金额-->", tjine.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--小计-->", txiaoji.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--折扣-->", tzhekou.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--重量-->", tzhongliang.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--体积-->", ttiji.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--件数-->", tjianshu.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--批号-->", tpihao.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--序号-->", tjixuhao.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--条形码-->", tchandiid.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--单位-->", txuhao.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--款式-->", tguigeid.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--产地-->", tchengdanshijian.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--尺码-->", tchandiqddd.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--品牌-->", ttechu.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--统计2-->", xuqiubeizhu.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--单价-->", tchandiqddbadk.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--数量-->", txuqiushijian.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--统计1-->", txuqiuliang.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--统计3-->", txuqiuxian.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--备注编程-->", tfasongshijian.Trim())
+                            模板内文件内容 = 模板内文件内容.Replace("<!--局域网-->", txuqiuid.Trim())
                             '*************************************表二
                             Dim ms2s As MatchCollection = 正则取中间文本集合("<!--获取表二的内容开始-->", "<!--获取表二的内容结束-->", 模板内文件内容)
                             ' ttechu comes from the 品牌 cell. CSng throws if that text isn't
@@ -220,11 +220,11 @@ Partial Public Class 打印单据
                             End If
 
 
-                            If DataGridView1产品列表.Rows(i3 + 1).Cells("名称").Value.ToString.Trim() <> "" Then
+                            If i3 < (Me.DataGridView1产品列表.RowCount - 1) AndAlso DataGridView1产品列表.Rows(i3 + 1).Cells("名称").Value.ToString.Trim() <> "" Then
                                 If i3 >= (Me.DataGridView1产品列表.RowCount - 1) Then
                                 Else
 
-                                    ' When the next row has a barcode, the block numbered i3+1 is
+                                    ' When there is a next row with a 名称, the block numbered i3+1 is
                                     ' replaced by the clean row template tbc. For example, after
                                     ' row 0 the block between "<!--获取表三的内容开始1-->" and
                                     ' "<!--获取表三的内容结束1-->" becomes a fresh copy of the row markup.
@@ -245,28 +245,28 @@ Partial Public Class 打印单据
                 End Try
                 '读取动态标签
                 '*************************************************************
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段送货地址】", Me.TextBox1送货地址.Text.Trim() & "【动态字段送货地址】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户名称】", Me.TextBox1客户名称.Text.Trim() & "【动态字段客户名称】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户编码】", Me.TextBox1客户编码.Text.Trim() & "【动态字段客户编码】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户id】", Me.TextBox1客户id.Text.Trim() & "【动态字段客户id】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段联系人】", Me.TextBox1联系人.Text.Trim() & "【动态字段联系人】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段手机】", Me.TextBox1手机.Text.Trim() & "【动态字段手机】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段电话】", Me.TextBox1电话.Text.Trim() & "【动态字段电话】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段传真】", Me.TextBox2传真.Text.Trim() & "【动态字段传真】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户QQ】", Me.TextBox1客户QQ.Text.Trim() & "【动态字段客户QQ】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户邮箱】", Me.TextBox1客户邮箱.Text.Trim() & "【动态字段客户邮箱】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户网站】", Me.TextBox1客户网站.Text.Trim() & "【动态字段客户网站】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户法人代表】", Me.TextBox1客户法人代表.Text.Trim() & "【动态字段客户法人代表】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户开户银行】", Me.TextBox1客户开户银行.Text.Trim() & "【动态字段客户开户银行】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户银行帐号】", Me.TextBox1客户银行帐号.Text.Trim() & "【动态字段客户银行帐号】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户银行开户名称】", Me.TextBox1客户银行开户名称.Text.Trim() & "【动态字段客户银行开户名称】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户注册资金】", Me.TextBox1客户注册资金.Text.Trim() & "【动态字段客户注册资金】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户自定义1】", Me.TextBox1客户自定义1.Text.Trim() & "【动态字段客户自定义1】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户自定义2】", Me.TextBox1客户自定义2.Text.Trim() & "【动态字段客户自定义2】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户自定义3】", Me.TextBox1客户自定义3.Text.Trim() & "【动态字段客户自定义3】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户自定义4】", Me.TextBox1客户自定义4.Text.Trim() & "【动态字段客户自定义4】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户自定义5】", Me.TextBox1客户自定义5.Text.Trim() & "【动态字段客户自定义5】")
-                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户自定义6】", Me.TextBox1客户自定义6.Text.Trim() & "【动态字段客户自定义6】")
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段送货地址】", Me.TextBox1送货地址.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户名称】", Me.TextBox1客户名称.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户编码】", Me.TextBox1客户编码.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户id】", Me.TextBox1客户id.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段联系人】", Me.TextBox1联系人.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段手机】", Me.TextBox1手机.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段电话】", Me.TextBox1电话.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段传真】", Me.TextBox2传真.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户QQ】", Me.TextBox1客户QQ.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户邮箱】", Me.TextBox1客户邮箱.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户网站】", Me.TextBox1客户网站.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户法人代表】", Me.TextBox1客户法人代表.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户开户银行】", Me.TextBox1客户开户银行.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户银行帐号】", Me.TextBox1客户银行帐号.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户银行开户名称】", Me.TextBox1客户银行开户名称.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户注册资金】", Me.TextBox1客户注册资金.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户自定义1】", Me.TextBox1客户自定义1.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户自定义2】", Me.TextBox1客户自定义2.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户自定义3】", Me.TextBox1客户自定义3.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户自定义4】", Me.TextBox1客户自定义4.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户自定义5】", Me.TextBox1客户自定义5.Text.Trim())
+                模板内文件内容 = 模板内文件内容.Replace("【动态字段客户自定义6】", Me.TextBox1客户自定义6.Text.Trim())
                 '*************************************************************
                 打印缩放值 = Me.TextBox1打印尺寸宽.Text.Trim
 

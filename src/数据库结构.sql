@@ -59,8 +59,8 @@ CREATE VIEW 一般帐套 AS SELECT 公司全称 AS FullName, 电话 AS MoveTel, 
   '' AS 主题, 网站 AS 邮编, mobile AS 手机2, Email AS 邮箱, qq AS QQ, '' AS Weichat, 傅真 AS Fax, mobile AS MobileNo FROM companydata;
 CREATE VIEW Kcxt AS SELECT 公司全称 AS 公司名称, 公司简称, 英文名 AS 公司名称2, 地址 AS 公司地址, 电话 AS 公司电话1, qq AS 公司QQ, mobile AS 公司电话2,
   公司商标 AS LOGO, '' AS QQ图片, '' AS 微信二维码, 公司商标 AS BMPLOGO, 公司全称 AS 横格1框打印抬头, '' AS 打印条码, '' AS 加条码水印, 法人 AS 联系人, mobile AS 手机 FROM companydata;
-CREATE VIEW SystemSetting AS SELECT 1 AS ID, 公司全称 AS CompanyName, 法人 AS BusinessMan, 电话 AS CompanyTel1, Email, 地址 AS Address, 公司商标 AS ImageAddress,
-  '' AS ZipCode, 电话 AS CompanyTel, mobile AS CompanyTel2, 开户银行 AS Bank1, '' AS Bank2, '' AS Bank3, 银行帐户 AS BankNo1, '' AS BankNo2, '' AS BankNo3, 网站 AS Content FROM companydata;
+CREATE VIEW SystemSetting AS SELECT 1 AS ID, 公司全称 AS CompanyName, 法人 AS BusinessMan, 傅真 AS CompanyTel1, Email, 地址 AS Address, 公司商标 AS ImageAddress,
+  '' AS ZipCode, 电话 AS CompanyTel, 银行帐户 AS CompanyTel2, 开户银行 AS Bank1, '' AS Bank2, '' AS Bank3, 网站 AS BankNo1, '' AS BankNo2, '' AS BankNo3, mobile AS Content FROM companydata;
 
 -- 打印单据读结账方式、送货车列表（设置）、客户（客户资料）、业务员（用户资料表、权限表）的地方
 CREATE VIEW 设置 AS SELECT 结账方式, 送货车 FROM 自定义;

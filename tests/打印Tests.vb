@@ -18,9 +18,13 @@ Public Class 打印Tests
 
     <Fact>
     Public Sub HTML模板_保存并打印_解密填好标记写出当前打印模板_定时器打印一次后停下()
-        SQL执行("update companydata set 公司全称='打印公司'")
+        SQL执行("update companydata set 公司全称='打印公司', mobile='13800000000'")
         Dim 窗口 As 打印单据 = 填好的单据("默认发货单.html", "DY-001")
+        Dim 第二个 As Integer = 打印单据Tests.新产品("直尺", "4")
         界面.运行(Sub()
+                    打印单据Tests.选中(第二个)
+                    界面.引发(窗口.DataGridView1产品列表, "OnCellDoubleClick", New DataGridViewCellEventArgs(窗口.DataGridView1产品列表.Columns("名称").Index, 1))
+                    打印单据Tests.编辑单元格(窗口, 1, "数量", "2")
                     界面.引发(窗口.Button1确定打印, "OnClick", EventArgs.Empty)
                     界面.等待(Function() Not 窗口.Timer1确定打印.Enabled)
                 End Sub)
@@ -30,14 +34,24 @@ Public Class 打印Tests
         Dim 页 As String = File.ReadAllText(Path.Combine(默认模板地址, "当前打印模板.html"))
         Assert.Contains("打印公司 送货单", 页)
         Assert.Contains("单号：DY-001", 页)
-        Assert.Contains("打印客户【动态字段客户名称】", 页)
-        Assert.Contains("<td>钢笔<!--名称--></td>", 页)
-        Assert.Contains("<td>36.00<!--金额--></td>", 页)
-        Assert.Contains("数量合计：三　", 页)
-        Assert.Contains("金额合计：叁拾陆元整", 页)
-        Assert.Contains("运费：5　优惠：2　优惠后总额：39.00", 页)
+        Assert.Contains("客户：打印客户　", 页)
+        Assert.Contains("手机：13800000000</p>", 页)
+        Assert.Matches("<td>钢笔</td>.*<td>3</td><td>12(\.00)?</td><td>36\.00</td>", 页)
+        Assert.Matches("<td>直尺</td>.*<td>2</td><td>4(\.00)?</td><td>8\.00</td>", 页)
+        Assert.Contains("数量合计：五　", 页)
+        Assert.Contains("金额合计：肆拾肆元整", 页)
+        Assert.Contains("运费：5　优惠：2　优惠后总额：47.00", 页)
         Assert.Contains("制表人：系统管理员", 页)
-        Assert.DoesNotContain("【", 页.Replace("【动态字段", ""))
+        Assert.DoesNotContain("【", 页)
+        Dim 日志 As String = Path.Combine(AppPath, "错误日志.txt")
+        Dim 先前 As Integer = If(File.Exists(日志), File.ReadAllLines(日志).Length, 0)
+        Dim 修改 As 打印单据 = 打印单据Tests.打开单据(CInt(查询表("select id from 订单 where 编号='DY-001'").Rows(0)(0)))
+        界面.运行(Sub()
+                    界面.引发(修改.Button1确定打印, "OnClick", EventArgs.Empty)
+                    界面.等待(Function() Not 修改.Timer1确定打印.Enabled)
+                End Sub)
+        Assert.Matches("<td>直尺</td>.*<td>8\.00</td>", File.ReadAllText(Path.Combine(默认模板地址, "当前打印模板.html")))
+        Assert.DoesNotContain("ArgumentOutOfRange", String.Join(vbLf, File.ReadAllLines(日志).Skip(先前)))
     End Sub
 
     <Fact>
@@ -62,8 +76,9 @@ Public Class 打印Tests
 
     <Fact>
     Public Sub GridReport模板_显示单据与公司资料_打印写出报表_设计器读写报表文件()
-        SQL执行("update companydata set 公司全称='报表公司', 电话='021-1'")
-        File.WriteAllText(Path.Combine(默认模板地址, "送货.doc"), "文本 单号>" & vbCrLf & "文本 客户名称>" & vbCrLf & "文本 公司名称>" & vbCrLf & "文本 公司电话" & vbCrLf & "参数 是否显示空白行")
+        SQL执行("update companydata set 公司全称='报表公司', 电话='021-1', 傅真='021-2', 网站='bb.cn', mobile='139', 银行帐户='62', 公司商标='标志.png'")
+        File.WriteAllText(Path.Combine(默认模板地址, "送货.doc"), "文本 单号>" & vbCrLf & "文本 客户名称>" & vbCrLf & "文本 公司名称>" & vbCrLf & "文本 公司电话" & vbCrLf & "参数 是否显示空白行" & vbCrLf &
+                          "文本 公司传真>" & vbCrLf & "文本 公司网址>" & vbCrLf & "文本 公司联系手机>" & vbCrLf & "文本 公司建行账号>" & vbCrLf & "图片 公司图片>")
         Dim 窗口 As 打印单据 = 填好的单据("送货.doc", "DY-003")
         Dim 预览 As String = "", 输出 As String() = {}
         界面.运行(Sub()
@@ -84,6 +99,9 @@ Public Class 打印Tests
         Assert.Contains("公司名称>=报表公司", 预览)
         Assert.Contains("公司电话=021-1", 预览)
         Assert.Contains("是否显示空白行=" & id, 预览)
+        Assert.Contains("公司传真>=021-2" & vbCrLf & "公司网址>=bb.cn" & vbCrLf & "公司联系手机>=139" & vbCrLf & "公司建行账号>=62", 预览)
+        Assert.Contains("公司图片>=" & AppPath & "\Temp\标志.png", 预览)
+        Assert.Equal(AppPath & "\Temp\标志.png", 窗口.PictureBox1商标.ImageLocation)
         Assert.Single(输出)
         Assert.Equal(预览, File.ReadAllText(输出(0)))
         Dim 设计 As Form2_设计模板 = Nothing
@@ -91,11 +109,11 @@ Public Class 打印Tests
                     设计 = New Form2_设计模板 With {.模板地址 = Path.Combine(默认模板地址, "送货.doc")}
                     设计.Show()
                     Dim 定义 As TextBox = 界面.找控件(Of TextBox)(设计)
-                    定义.Text &= vbCrLf & "图片 公司图片>"
+                    定义.Text &= vbCrLf & "文本 备注>"
                     界面.引发(设计.Controls.Find("Button1保存模板", True)(0), "OnClick", EventArgs.Empty)
                 End Sub)
         Assert.Equal({"模板已保存"}, 界面.消息)
-        Assert.Contains("图片 公司图片>", File.ReadAllText(Path.Combine(默认模板地址, "送货.doc")))
+        Assert.Contains("文本 备注>", File.ReadAllText(Path.Combine(默认模板地址, "送货.doc")))
     End Sub
 
     <Fact>
