@@ -303,14 +303,10 @@ Partial Public Class 打印单据
             Next
             Try
                 If My.Computer.FileSystem.FileExists(IniPath) Then
-                    For i As Integer = 0 To DataGridView1产品列表.ColumnCount - 1
-                        ' Order is keyed by column Name, not header text, so renamed headers keep
-                        ' their position. An out-of-range index throws, is reported, and leaves
-                        ' the remaining columns unordered.
-                        If ReadIniValue("排序", DataGridView1产品列表.Columns(i).Name, "", IniPath).ToString <> "" Then
-                            DataGridView1产品列表.Columns(i).DisplayIndex = ReadIniValue("排序", DataGridView1产品列表.Columns(i).Name, "", IniPath).ToString
-                        End If
-                    Next
+                    ' Order is keyed by column Name, not header text, so renamed headers keep
+                    ' their position. An out-of-range index throws, is reported, and leaves
+                    ' the remaining columns unordered.
+                    排列产品列()
                 End If
             Catch ex As Exception
                 错误处理(ex)

@@ -151,9 +151,9 @@ Partial Public Class 打印单据
                         If 数据表格2.Rows.Count > 0 Then
                             For Each item As DataRow In 数据表格2.Rows
                                 Try
-                                    ' An entry that fails to add is skipped silently, so one bad
-                                    ' row does not stop the list.
-                                    ComboBox1业务员.Items.Add(New 下拉项目(item!用户ID.ToString, item!用户名称.ToString))
+                                    ' A combo bound to the 业务员 table already lists them. An entry
+                                    ' that fails to add is skipped silently, so one bad row does not stop the list.
+                                    If ComboBox1业务员.DataSource Is Nothing Then ComboBox1业务员.Items.Add(New 下拉项目(item!用户ID.ToString, item!用户名称.ToString))
                                 Catch ex As Exception
 
                                 End Try
@@ -164,8 +164,8 @@ Partial Public Class 打印单据
                                 End If
                             Next
 
-                            ' If no row matched, this sets an empty text.
-                            ComboBox1业务员.Text = 获取的业务人员
+                            ' If no row matched, nothing is selected.
+                            ComboBox1业务员.SelectedIndex = ComboBox1业务员.FindStringExact(获取的业务人员)
                         End If
                     Catch ex As Exception
                         错误处理(ex)

@@ -107,8 +107,8 @@ Partial Public Class 打印单据
             If TextBox1单号.Text = "" Then
                 Dim tdsa = Date.Now
                 ' yyMMddHHmm is followed by count+1. With 12 existing rows, ten time digits are
-                ' followed by "13". Two saves in the same minute with the same count give the same
-                ' number.
+                ' followed by "13". Each saved note adds to the count, so two saves in the same
+                ' minute get different numbers.
                 Dim 单号 = String.Format("{0:yy}{0:MM}{0:dd}{0:HH}{0:mm}", tdsa) & tab.Rows.Count + 1
                 TextBox1单号.Text = TextBox1单号前缀.Text.Trim & 单号
             End If
@@ -151,10 +151,10 @@ Partial Public Class 打印单据
             ' Both branches send the same INSERT. Quotes and double quotes are removed from the
             ' address rather than escaped, and "元" is stripped from the total.
             If 单据类型 = "VB.NET" Then
-                新订单id = 插入返回id("INSERT INTO 订单(备注,编号,合同,结账方式,客户id,状态,送货车,送货地址,送货日期,物流,制表人,制表日期,总额,数量,运费,优惠,优惠后总额,打印模板,备注1,备注2,备注3,备注4,备注5,备注6)VALUES('" & 转义(备注) & "','" & 转义(单号1) & "','" & 转义(合同编号) & "','" & 转义(结账方式) & "','" & 转义(客户id) & "','" & 转义(订单状态) & "','" & 转义(送货车) & "','" & 送货地址.Replace("'", "").Replace("""", "") & "','" & 送货日期 _
+                新订单id = 插入返回id("INSERT INTO 订单(单据,备注,编号,合同,结账方式,客户id,状态,送货车,送货地址,送货日期,物流,制表人,制表日期,总额,数量,运费,优惠,优惠后总额,打印模板,备注1,备注2,备注3,备注4,备注5,备注6)VALUES('" & 表 & "','" & 转义(备注) & "','" & 转义(单号1) & "','" & 转义(合同编号) & "','" & 转义(结账方式) & "','" & 转义(客户id) & "','" & 转义(订单状态) & "','" & 转义(送货车) & "','" & 送货地址.Replace("'", "").Replace("""", "") & "','" & 送货日期 _
                                     & "','" & 转义(业务员) & "','" & 转义(制表人) & "','" & 转义(制表日期) & "','" & 转义(统计总额.Replace("元", "")) & "','" & 转义(统计数量) & "','" & 转义(运费) & "','" & 转义(优惠) & "','" & 转义(优惠后总额) & "','" & 转义(TextBox1打印模板.Text.Trim) & "','" & 转义(备注1) & "','" & 转义(备注2) & "','" & 转义(备注3) & "','" & 转义(备注4) & "','" & 转义(备注5) & "','" & 转义(备注6) & "')")
             Else
-                新订单id = 插入返回id("INSERT INTO 订单(备注,编号,合同,结账方式,客户id,状态,送货车,送货地址,送货日期,物流,制表人,制表日期,总额,数量,运费,优惠,优惠后总额,打印模板,备注1,备注2,备注3,备注4,备注5,备注6)VALUES('" & 转义(备注) & "','" & 转义(单号1) & "','" & 转义(合同编号) & "','" & 转义(结账方式) & "','" & 转义(客户id) & "','" & 转义(订单状态) & "','" & 转义(送货车) & "','" & 送货地址.Replace("'", "").Replace("""", "") & "','" & 送货日期 _
+                新订单id = 插入返回id("INSERT INTO 订单(单据,备注,编号,合同,结账方式,客户id,状态,送货车,送货地址,送货日期,物流,制表人,制表日期,总额,数量,运费,优惠,优惠后总额,打印模板,备注1,备注2,备注3,备注4,备注5,备注6)VALUES('" & 表 & "','" & 转义(备注) & "','" & 转义(单号1) & "','" & 转义(合同编号) & "','" & 转义(结账方式) & "','" & 转义(客户id) & "','" & 转义(订单状态) & "','" & 转义(送货车) & "','" & 送货地址.Replace("'", "").Replace("""", "") & "','" & 送货日期 _
                                    & "','" & 转义(业务员) & "','" & 转义(制表人) & "','" & 转义(制表日期) & "','" & 转义(统计总额.Replace("元", "")) & "','" & 转义(统计数量) & "','" & 转义(运费) & "','" & 转义(优惠) & "','" & 转义(优惠后总额) & "','" & 转义(TextBox1打印模板.Text.Trim) & "','" & 转义(备注1) & "','" & 转义(备注2) & "','" & 转义(备注3) & "','" & 转义(备注4) & "','" & 转义(备注5) & "','" & 转义(备注6) & "')")
             End If
             ' The custom field and product lines are written only when the insert returned a

@@ -37,6 +37,18 @@ Partial Public Class 打印单据
         Next
     End Sub
 
+    ''' <summary>
+    ''' 按配置 [排序] 中各列的位置排列产品列，位置从小到大逐列设 DisplayIndex。Mono 设 DisplayIndex 后按它重排，
+    ''' 这一列可能排在该位置原有的那一列之后；那时把那一列移到这一列之后。
+    ''' </summary>
+    Sub 排列产品列()
+        For Each 列 As DataGridViewColumn In DataGridView1产品列表.Columns.Cast(Of DataGridViewColumn).Where(Function(c) ReadIniValue("排序", c.Name, "", IniPath) <> "").OrderBy(Function(c) CInt(ReadIniValue("排序", c.Name, "", IniPath))).ToList()
+            Dim 位置 As Integer = CInt(ReadIniValue("排序", 列.Name, "", IniPath))
+            列.DisplayIndex = 位置
+            If 列.DisplayIndex <> 位置 Then DataGridView1产品列表.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DisplayIndex = 位置).DisplayIndex = 位置 + 2
+        Next
+    End Sub
+
     ''' <summary>在产品列表末尾加一行，各格都是空文字。</summary>
     Sub 添加空行()
         DataGridView1产品列表.Rows.Add(Enumerable.Repeat(CObj(""), DataGridView1产品列表.ColumnCount).ToArray())
@@ -102,6 +114,10 @@ Partial Public Class 打印单据
         If 打印单据程序启动完 Then WriteIniValue("公司", "单号前缀", TextBox1单号前缀.Text.Trim, IniPath)
     End Sub
 
+    Private Sub ComboBox1计算公式_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBox1计算公式.SelectedIndexChanged
+        If 打印单据程序启动完 Then WriteIniValue("计算方式", "计算公式", ComboBox1计算公式.SelectedIndex, IniPath)
+    End Sub
+
     Private Sub 删除选中行ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 删除选中行ToolStripMenuItem.Click
         If DataGridView1产品列表.CurrentRow IsNot Nothing AndAlso DataGridView1产品列表.CurrentRow.Index < DataGridView1产品列表.RowCount - 1 Then DataGridView1产品列表.Rows.Remove(DataGridView1产品列表.CurrentRow)
     End Sub
@@ -153,8 +169,9 @@ Partial Public Class 打印单据
             If 列表 = "" Then Return
             下拉框.Items.Clear()
             下拉框.Items.AddRange(列表.Split({"|"c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(项) 项.Trim).Where(Function(项) 项 <> "").ToArray())
-            Dim 结账 As String = String.Join("|", ComboBox1结账方式.Items.Cast(Of Object)) & "|", 车 As String = String.Join("|", ComboBox1送货车.Items.Cast(Of Object)) & "|"
-            If SQL执行("update 自定义 set 结账方式=@p0, 送货车=@p1", 结账, 车) = 0 Then SQL执行("insert into 自定义(结账方式,送货车) values(@p0,@p1)", 结账, 车)
+            ' 只写编辑的这一列：修改单据时另一个列表没有读进来。
+            Dim 列 As String = If(sender Is Button1结账方式管理, "结账方式", "送货车"), 值 As String = String.Join("|", 下拉框.Items.Cast(Of Object)) & "|"
+            If SQL执行("update 自定义 set " & 列 & "=@p0", 值) = 0 Then SQL执行("insert into 自定义(" & 列 & ") values(@p0)", 值)
         Catch ex As Exception
             错误处理(ex)
         End Try
@@ -182,9 +199,7 @@ Partial Public Class 打印单据
                     WriteIniValue("排序", 行.Cells("列").Value, 行.Cells("排序").Value, IniPath)
                 Next
                 重命名列()
-                For Each 行 As DataGridViewRow In 表.Rows.Cast(Of DataGridViewRow).OrderBy(Function(r) CInt(r.Cells("排序").Value))
-                    DataGridView1产品列表.Columns(CStr(行.Cells("列").Value)).DisplayIndex = CInt(行.Cells("排序").Value)
-                Next
+                排列产品列()
             End Using
         Catch ex As Exception
             错误处理(ex)

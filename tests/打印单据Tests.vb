@@ -70,7 +70,7 @@ Public Class 打印单据Tests
     End Sub
 
     <Fact>
-    Public Sub 选客户_从列表选与输入id回车_业务员随客户()
+    Public Sub 选客户_从列表选与输入id回车_业务员随客户_没有业务员的客户不选业务员()
         Dim 业务员 As Integer = 插入返回id("INSERT INTO 业务员(姓名) VALUES('随客户业务员')")
         Dim 客户 As Integer = 插入返回id("INSERT INTO 客户资料表(客户名称,联系人,业务员ID,自定义1) VALUES('选来的客户','赵六','" & 业务员 & "','甲')")
         Dim 窗口 As 打印单据 = 打开单据()
@@ -88,6 +88,9 @@ Public Class 打印单据Tests
                 End Sub)
         Assert.Equal("输入的客户", 窗口.TextBox1客户名称.Text)
         Assert.Equal("南京路8号", 窗口.TextBox1送货地址.Text)
+        Assert.Empty(界面.消息)
+        Assert.Equal(-1, 窗口.ComboBox1业务员.SelectedIndex)
+        Assert.Null(窗口.ComboBox1业务员.SelectedValue)
     End Sub
 
     <Fact>
@@ -142,8 +145,21 @@ Public Class 打印单据Tests
     End Sub
 
     <Fact>
-    Public Sub 结账方式与送货车列表_编辑后存进自定义表_新单据读回()
-        Dim 窗口 As 打印单据 = 打开单据()
+    Public Sub 同一分钟保存两张单据_单号不同()
+        Dim 客户 As Integer = 新客户("单号客户"), 产品 As Integer = 新产品("订书机", "9")
+        Dim 单号 As New List(Of String)
+        For i As Integer = 1 To 2
+            Dim 窗口 As 打印单据 = 填好的单据(客户, 产品, "1")
+            界面.运行(Sub() 界面.引发(窗口.Button1保存订单, "OnClick", EventArgs.Empty))
+            单号.Add(窗口.TextBox1单号.Text)
+        Next
+        Assert.NotEqual(单号(0), 单号(1))
+    End Sub
+
+    <Fact>
+    Public Sub 结账方式与送货车列表_编辑后存进自定义表_新单据读回_修改单据时只写编辑的列表()
+        SQL执行("update 自定义 set 送货车='一号车|'")
+        Dim 窗口 As 打印单据 = 打开单据(插入返回id("INSERT INTO 订单(编号,客户id) VALUES('LB-1','0')"))
         界面.运行(Sub()
                     界面.对话框处理 = Function(f)
                                      界面.找控件(Of TextBox)(f).Text = "支票|汇款"
@@ -154,6 +170,7 @@ Public Class 打印单据Tests
                 End Sub)
         Assert.Equal({"支票", "汇款"}, 窗口.ComboBox1结账方式.Items.Cast(Of String))
         Assert.Equal("支票|汇款|", 查询表("select 结账方式 from 自定义").Rows(0)(0))
+        Assert.Equal("一号车|", 查询表("select 送货车 from 自定义").Rows(0)(0))
         Assert.Equal({"支票", "汇款"}, 打开单据().ComboBox1结账方式.Items.Cast(Of String))
     End Sub
 
@@ -214,6 +231,7 @@ Public Class 打印单据Tests
                                      Dim 行 = 表.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value.ToString = "型号")
                                      行.Cells(1).Value = "货号"
                                      行.Cells(2).Value = 2
+                                     表.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value.ToString = "名称").Cells(2).Value = 9
                                      f.DialogResult = DialogResult.OK
                                      Return True
                                  End Function
@@ -222,19 +240,25 @@ Public Class 打印单据Tests
         Assert.Equal("货号", 窗口.DataGridView1产品列表.Columns("型号").HeaderText)
         Dim 再开 As 打印单据 = 打开单据()
         Assert.Equal("货号", 再开.DataGridView1产品列表.Columns("型号").HeaderText)
-        Assert.True(再开.DataGridView1产品列表.Columns("型号").DisplayIndex < 9)
+        For Each 单据 As 打印单据 In {窗口, 再开}
+            Assert.Equal({2, 9}, {单据.DataGridView1产品列表.Columns("型号").DisplayIndex, 单据.DataGridView1产品列表.Columns("名称").DisplayIndex})
+            Assert.All(单据.DataGridView1产品列表.Columns.Cast(Of DataGridViewColumn), Sub(列) Assert.Equal(ReadIniValue("排序", 列.Name, "", IniPath), CStr(列.DisplayIndex)))
+        Next
     End Sub
 
     <Fact>
-    Public Sub 提示轮换_单号前缀存进配置_关闭()
+    Public Sub 提示轮换_单号前缀与计算公式存进配置_关闭()
         Dim 窗口 As 打印单据 = 打开单据()
         Dim 先前 As Boolean = 窗口.Label11提示.Visible
         界面.运行(Sub()
                     界面.引发(窗口, "Timer1提示_Tick", 窗口.Timer1提示, EventArgs.Empty)
                     窗口.TextBox1单号前缀.Text = "QZ"
+                    窗口.ComboBox1计算公式.SelectedIndex = 2
                 End Sub)
         Assert.NotEqual(先前, 窗口.Label11提示.Visible)
         Assert.Equal("QZ", ReadIniValue("公司", "单号前缀", "", IniPath))
+        Assert.Equal(2, 打开单据().ComboBox1计算公式.SelectedIndex)
+        WriteIniValue("计算方式", "计算公式", "0", IniPath)
         界面.运行(Sub() 界面.引发(窗口.Button1关闭程序, "OnClick", EventArgs.Empty))
         Assert.False(窗口.Visible)
     End Sub
