@@ -227,16 +227,17 @@ Partial Public Class Form1
 
     Private Sub Form1_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
         If 折叠按钮 Is Nothing Then Return
-        ShowInTaskbar = WindowState <> FormWindowState.Minimized
-        If ShowInTaskbar Then
+        If WindowState = FormWindowState.Minimized Then
+            Hide()
+        Else
             _inFullScreen = True
             左边分割()
         End If
     End Sub
 
     Private Sub NotifyIcon1_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles NotifyIcon1.MouseClick
+        Show()
         WindowState = FormWindowState.Normal
-        ShowInTaskbar = True
         Activate()
     End Sub
 

@@ -106,7 +106,7 @@ Public Class 部门管理
             ' Only this row is deleted. Rows below it stay in the table, but they drop out of the
             ' tree on the next reload.
             SQL执行("delete from bubenzhanghao where id=" & idss)
-            TreeView1部门列表.Nodes.Remove(TreeView1部门列表.SelectedNode)
+            TreeView1部门列表.SelectedNode.Remove()
             For i As Integer = 0 To ComboBox1所属部门.Items.Count - 1
                 Dim dt As Integer = CType(CType(ComboBox1所属部门.Items(i), 下拉项目).值, Integer)
                 If dt = ids(0) Then

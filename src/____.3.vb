@@ -165,6 +165,7 @@ Partial Class 产品管理
 
             Me.PictureBox1产品图片.Image = Nothing
             Me.PictureBox1产品图片.Tag = ""
+            Me.Button1确定添加.Tag = ""
         Catch ex As Exception
 
             错误处理(ex)

@@ -41,18 +41,24 @@ CREATE VIEW wms_ckd AS SELECT o.id AS id, o.编号 AS ddno, o.送货日期 AS ps
 -- 批量导入客户的业务员下拉框（客户名称 为业务员的名字，md 为其 ID）
 CREATE VIEW 客户表 AS SELECT ID AS md, 姓名 AS 客户名称 FROM 业务员;
 
--- 产品管理保存时写的属性列表（一行六列，以 "，" 连接）即 产品属性 中各属性以 "|" 连接的 内容
+-- 产品管理保存时写的属性列表（一行六列，以 "，" 连接）即 产品属性 中各属性以 "|" 连接的 内容；
+-- 保存时把送来的值中列表还没有的加到列表后面，不删去列表里已有的值（SQLite 的触发器里不能用 WITH，所以用 json_each 拆开）
 CREATE VIEW 产品属性表 AS SELECT (SELECT 内容 FROM 产品属性 WHERE 属性='产地') AS 产地, (SELECT 内容 FROM 产品属性 WHERE 属性='单位') AS 单位,
   (SELECT 内容 FROM 产品属性 WHERE 属性='供应商') AS 供应商, (SELECT 内容 FROM 产品属性 WHERE 属性='规格') AS 规格,
   (SELECT 内容 FROM 产品属性 WHERE 属性='色泽') AS 色泽, (SELECT 内容 FROM 产品属性 WHERE 属性='型号') AS 型号;
 CREATE TRIGGER 产品属性表_保存 INSTEAD OF UPDATE ON 产品属性表 BEGIN
-  DELETE FROM 产品属性 WHERE 属性 IN ('产地','单位','供应商','规格','色泽','型号');
-  INSERT INTO 产品属性(属性,内容) VALUES ('产地',replace(NEW.产地,'，','|')), ('单位',replace(NEW.单位,'，','|')), ('供应商',replace(NEW.供应商,'，','|')),
-    ('规格',replace(NEW.规格,'，','|')), ('色泽',replace(NEW.色泽,'，','|')), ('型号',replace(NEW.型号,'，','|'));
+  INSERT INTO 产品属性(属性,内容) SELECT 名, '' FROM (SELECT '产地' AS 名 UNION ALL SELECT '单位' UNION ALL SELECT '供应商' UNION ALL SELECT '规格' UNION ALL SELECT '色泽' UNION ALL SELECT '型号')
+    WHERE 名 NOT IN (SELECT 属性 FROM 产品属性);
+  UPDATE 产品属性 SET 内容 = 内容 || coalesce((SELECT CASE WHEN 内容 <> '' AND substr(内容, -1) <> '|' THEN '|' ELSE '' END || group_concat(值, '|') || '|'
+    FROM (SELECT DISTINCT trim(value) AS 值 FROM json_each('["' || replace(replace(replace(CASE 属性 WHEN '产地' THEN NEW.产地 WHEN '单位' THEN NEW.单位
+      WHEN '供应商' THEN NEW.供应商 WHEN '规格' THEN NEW.规格 WHEN '色泽' THEN NEW.色泽 ELSE NEW.型号 END, '\', '\\'), '"', '\"'), '，', '","') || '"]')
+      WHERE trim(value) <> '' AND instr('|' || 内容 || '|', '|' || trim(value) || '|') = 0)), '')
+    WHERE 属性 IN ('产地','单位','供应商','规格','色泽','型号');
 END;
 
 -- 批量导入产品的可选值：单位、包装规格（规格）、等级标准（型号）、工艺颜色（色泽）、生产地区（产地）、厂家品牌（供应商）
-CREATE VIEW 单位表 AS SELECT 产地 AS 生产地区, 单位 AS 单位名称, 供应商 AS 厂家品牌, 规格 AS 包装规格, 色泽 AS 工艺颜色, 型号 AS 等级标准 FROM 产品属性表;
+CREATE VIEW 单位表 AS SELECT ifnull(产地,'') AS 生产地区, ifnull(单位,'') AS 单位名称, ifnull(供应商,'') AS 厂家品牌, ifnull(规格,'') AS 包装规格,
+  ifnull(色泽,'') AS 工艺颜色, ifnull(型号,'') AS 等级标准 FROM 产品属性表;
 
 -- 公司资料（companydata 的一行）在各打印处的读法：打印单据（一般帐套）、修改模板（Kcxt）、Grid++Report 打印（SystemSetting）
 CREATE VIEW 一般帐套 AS SELECT 公司全称 AS FullName, 电话 AS MoveTel, 地址 AS Address, '' AS Note, 公司商标 AS 商标, 公司简称 AS 简称, 傅真 AS Tel,

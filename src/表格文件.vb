@@ -25,13 +25,13 @@ Public Module 表格文件
     End Function
 
     ''' <summary>
-    ''' 读出名为 表名 的工作表（找不到时读第一个），各格都是文字。第一行为标题时它给出列名，
+    ''' 读出名为 表名 的工作表（表名 为空或找不到时读第一个），各格都是文字。第一行为标题时它给出列名，
     ''' 否则列名是 F1、F2 …；空的或重复的标题也用 F 加列号。
     ''' </summary>
     Public Function 读取工作表(ByVal 文件 As String, ByVal 表名 As String, ByVal 第一行为标题 As Boolean) As DataTable
         Dim 表 As New DataTable(表名)
         Using 读者 As IExcelDataReader = 打开(文件)
-            Do While 读者.Name <> 表名 AndAlso 读者.NextResult()
+            Do While 表名 <> "" AndAlso 读者.Name <> 表名 AndAlso 读者.NextResult()
             Loop
             If 读者.Name <> 表名 Then 读者.Reset()
             Dim 是第一行 As Boolean = True

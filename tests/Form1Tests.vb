@@ -155,18 +155,29 @@ Public Class Form1Tests
         Assert.Empty(界面.消息)
     End Sub
 
+    ''' <summary>数 Load 的次数而不引发 Load 事件：主窗口的 Load 跑注册检查，托盘的测试从检查之后开始。</summary>
+    Private Class 数Load的主窗口
+        Inherits Form1
+        Public 次数 As Integer
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            次数 += 1
+        End Sub
+    End Class
+
     <Fact>
-    Public Sub 最小化时藏到托盘_点托盘图标恢复()
-        Dim 窗口 As Form1 = 新窗口()
+    Public Sub 最小化时藏到托盘_点托盘图标恢复_Load只运行一次()
+        ' Xvfb 没有窗口管理器，显示着的窗口最小化不了，所以以最小化的状态显示它。
+        Dim 窗口 As New 数Load的主窗口 With {.WindowState = FormWindowState.Minimized}
         界面.运行(Sub()
-                    窗口.WindowState = FormWindowState.Minimized
-                    界面.引发(窗口, "OnResize", EventArgs.Empty)
+                    窗口.初始化窗口()
+                    窗口.Show()
                 End Sub)
-        Assert.False(窗口.ShowInTaskbar)
+        Assert.False(窗口.Visible)
         界面.运行(Sub() 界面.引发(窗口.NotifyIcon1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+        Assert.True(窗口.Visible)
         Assert.Equal(FormWindowState.Normal, 窗口.WindowState)
-        Assert.True(窗口.ShowInTaskbar)
-        Assert.False(窗口.IsDisposed)
+        Assert.Equal(1, 窗口.次数)
+        界面.运行(Sub() 窗口.Close())
     End Sub
 
     <Fact>

@@ -35,7 +35,9 @@ Public Class 产品Tests
     End Sub
 
     <Fact>
-    Public Sub 添加产品_材质包装方式各归其列_属性列表存成竖线列表_双击修改()
+    Public Sub 添加产品_材质包装方式各归其列_属性列表只添不删_双击修改_重置后保存为新产品()
+        SQL执行("delete from 产品属性 where 属性='产地'")
+        SQL执行("insert into 产品属性(属性,内容) values('产地','温州|深圳')")
         Dim 图片 As String = Path.Combine(Path.GetTempPath(), "产品图.png")
         Call New Bitmap(4, 4).Save(图片)
         Dim 窗口 As 产品管理 = 打开产品管理()
@@ -55,7 +57,7 @@ Public Class 产品Tests
         Assert.Equal("GG", 行("拼音编码"))
         Assert.Equal("产品图.png", 行("产品图片"))
         Assert.True(File.Exists(Path.Combine(AppPath, "图片", "产品图.png")))
-        Assert.Equal("广州|", 查询表("select 内容 from 产品属性 where 属性='产地'").Rows(0)(0))
+        Assert.Equal("温州|深圳|广州|", 查询表("select 内容 from 产品属性 where 属性='产地'").Rows(0)(0))
         界面.运行(Sub()
                     选中产品(窗口, CInt(行("索引")))
                     界面.引发(窗口.DataGridView1产品列表, "OnCellDoubleClick", New DataGridViewCellEventArgs(6, 0))
@@ -69,7 +71,15 @@ Public Class 产品Tests
         Dim 改后 As DataRow = 查询表("select * from 产品表 where 索引=" & 行("索引")).Rows(0)
         Assert.Equal("铁", 改后("材质"))
         Assert.Equal("False", 改后("是否系列"))
+        界面.运行(Sub()
+                    选中产品(窗口, CInt(行("索引")))
+                    界面.引发(窗口.DataGridView1产品列表, "OnCellDoubleClick", New DataGridViewCellEventArgs(6, 0))
+                    界面.引发(窗口.Button1重置表单, "OnClick", EventArgs.Empty)
+                    窗口.TextBox1产品名称.Text = "铜管"
+                    界面.引发(窗口.Button1确定添加, "OnClick", EventArgs.Empty)
+                End Sub)
         Assert.Equal(1, 查询表("select * from 产品表 where 产品名称='钢管'").Rows.Count)
+        Assert.Equal(1, 查询表("select * from 产品表 where 产品名称='铜管'").Rows.Count)
     End Sub
 
     <Fact>
@@ -172,6 +182,7 @@ Public Class 产品Tests
     <Fact>
     Public Sub 批量导入产品_按列导入_跳过重复条码_完成后以OK关闭()
         插入返回id("INSERT INTO 产品表(产品名称,条码) VALUES('旧产品','690')")
+        SQL执行("delete from 产品属性")
         Dim 文件 As String = Path.Combine(Path.GetTempPath(), "导入产品.csv")
         File.WriteAllText(文件, "名称,计量,条码" & vbCrLf & "螺丝,个,691" & vbCrLf & "重复,盒,690" & vbCrLf, Text.Encoding.UTF8)
         Dim 窗口 As Form2_批量导入产品 = Nothing
@@ -193,6 +204,7 @@ Public Class 产品Tests
                 End Sub)
         Assert.Equal({"批量导入完成：导入 1 条，跳过重复 1 条。"}, 界面.消息)
         Assert.Equal(DialogResult.OK, 窗口.DialogResult)
+        Assert.Contains("-自动选择1-", 窗口.ComboBox供应商.Items.Cast(Of Object).Select(Function(项) 项.ToString))
         Dim 行 As DataRow = 查询表("select * from 产品表 where 产品名称='螺丝'").Rows(0)
         Assert.Equal("个", 行("单位"))
         Assert.Equal("LS", 行("拼音编码"))

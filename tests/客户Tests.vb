@@ -122,10 +122,16 @@ Public Class 客户Tests
     End Sub
 
     <Fact>
-    Public Sub 批量导入客户_读文件_按列导入_跳过重名_标题行设置存进配置()
+    Public Sub 批量导入客户_读文件_按列导入_跳过重名_标题行设置存进配置_再开时重新读取()
         插入返回id("INSERT INTO 客户资料表(客户名称) VALUES('已有客户')")
-        Dim 文件 As String = Path.Combine(Path.GetTempPath(), "导入客户.csv")
-        File.WriteAllText(文件, "名称,联系人,电话" & vbCrLf & "导入客户甲,甲,111" & vbCrLf & "已有客户,乙,222" & vbCrLf, Text.Encoding.UTF8)
+        Dim 文件 As String = Path.Combine(Path.GetTempPath(), "导入客户.xlsx")
+        Using 簿 As New ClosedXML.Excel.XLWorkbook()
+            Dim 表 As ClosedXML.Excel.IXLWorksheet = 簿.AddWorksheet("客户")
+            For Each 一行 In {"名称,联系人,电话", "导入客户甲,甲,111", "已有客户,乙,222"}.Select(Function(文字, 号) New With {文字, 号})
+                表.Cell(一行.号 + 1, 1).InsertData(一行.文字.Split(","c), True)
+            Next
+            簿.SaveAs(文件)
+        End Using
         Dim 窗口 As Form2_批量导入客户 = Nothing
         界面.运行(Sub()
                     窗口 = New Form2_批量导入客户
@@ -159,6 +165,11 @@ Public Class 客户Tests
         Assert.False(再开.CheckBox1第一行为标题.Checked)
         Assert.True(再开.CheckBox1批量导入判断_客户名称.Checked)
         Assert.Equal(文件, 再开.TextBox1EXCEL文件地址.Text)
+        界面.运行(Sub()
+                    界面.引发(再开.Button1重新读取, "OnClick", EventArgs.Empty)
+                    界面.等待(Function() 再开.DataGridView2批量导入.RowCount = 3)
+                End Sub)
+        Assert.Equal(3, 再开.DataGridView2批量导入.RowCount)
     End Sub
 
     <Fact>

@@ -74,6 +74,7 @@ Public Class 资料Tests
                 End Sub)
         Assert.Equal(0, 查询表("select * from bubenzhanghao where id=" & 一组("id")).Rows.Count)
         Assert.Equal({"删除成功"}, 界面.消息)
+        Assert.Empty(窗口.TreeView1部门列表.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "销售部").Nodes)
     End Sub
 
     <Fact>
