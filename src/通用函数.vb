@@ -110,12 +110,12 @@ Public Module 通用函数
         End Using
     End Function
 
-    ''' <summary>用密钥加密程序自己的文件内容（模板、注册文件），结果是 Base64 文本。</summary>
+    ''' <summary>用密钥加密程序自己的文件内容（模板、注册文件），结果是 Base64 文本；内容前加一个全零的块，解密时凭它认出密钥不对。</summary>
     Public Function EncryptText(ByVal 内容 As String, ByVal 密钥 As Byte()) As String
         Using aes As Aes = Aes.Create()
             aes.Key = 密钥
             aes.GenerateIV()
-            Dim 明文 As Byte() = Text.Encoding.UTF8.GetBytes(If(内容, ""))
+            Dim 明文 As Byte() = New Byte(15) {}.Concat(Text.Encoding.UTF8.GetBytes(If(内容, ""))).ToArray()
             Dim 密文 As Byte() = aes.CreateEncryptor().TransformFinalBlock(明文, 0, 明文.Length)
             Return Convert.ToBase64String(aes.IV.Concat(密文).ToArray())
         End Using
@@ -128,7 +128,9 @@ Public Module 通用函数
             Using aes As Aes = Aes.Create()
                 aes.Key = 密钥
                 aes.IV = 数据.Take(16).ToArray()
-                Return Text.Encoding.UTF8.GetString(aes.CreateDecryptor().TransformFinalBlock(数据, 16, 数据.Length - 16))
+                Dim 明文 As Byte() = aes.CreateDecryptor().TransformFinalBlock(数据, 16, 数据.Length - 16)
+                If 明文.Length < 16 OrElse 明文.Take(16).Any(Function(字节) 字节 <> 0) Then Return ""
+                Return Text.Encoding.UTF8.GetString(明文, 16, 明文.Length - 16)
             End Using
         Catch
             Return ""
