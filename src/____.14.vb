@@ -164,7 +164,9 @@ Partial Public Class 打印单据
                                 End If
                             Next
 
-                            ' If no row matched, nothing is selected.
+                            ' If no row matched, nothing is selected. Under Mono a bound combo set to -1
+                            ' from another row first lands on row 0, so the index is set twice.
+                            ComboBox1业务员.SelectedIndex = ComboBox1业务员.FindStringExact(获取的业务人员)
                             ComboBox1业务员.SelectedIndex = ComboBox1业务员.FindStringExact(获取的业务人员)
                         End If
                     Catch ex As Exception

@@ -71,6 +71,7 @@ Public Class 打印单据Tests
 
     <Fact>
     Public Sub 选客户_从列表选与输入id回车_业务员随客户_没有业务员的客户不选业务员()
+        插入返回id("INSERT INTO 业务员(姓名) VALUES('排在前面的业务员')")
         Dim 业务员 As Integer = 插入返回id("INSERT INTO 业务员(姓名) VALUES('随客户业务员')")
         Dim 客户 As Integer = 插入返回id("INSERT INTO 客户资料表(客户名称,联系人,业务员ID,自定义1) VALUES('选来的客户','赵六','" & 业务员 & "','甲')")
         Dim 窗口 As 打印单据 = 打开单据()
