@@ -166,8 +166,9 @@ Partial Public Class 打印单据
 
                             ' If no row matched, nothing is selected. Under Mono a bound combo set to -1
                             ' from another row first lands on row 0, so the index is set twice.
-                            ComboBox1业务员.SelectedIndex = ComboBox1业务员.FindStringExact(获取的业务人员)
-                            ComboBox1业务员.SelectedIndex = ComboBox1业务员.FindStringExact(获取的业务人员)
+                            Dim 业务员位置 As Integer = ComboBox1业务员.FindStringExact(获取的业务人员)
+                            ComboBox1业务员.SelectedIndex = 业务员位置
+                            ComboBox1业务员.SelectedIndex = 业务员位置
                         End If
                     Catch ex As Exception
                         错误处理(ex)

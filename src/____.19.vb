@@ -221,21 +221,16 @@ Partial Public Class 打印单据
 
 
                             If i3 < (Me.DataGridView1产品列表.RowCount - 1) AndAlso DataGridView1产品列表.Rows(i3 + 1).Cells("名称").Value.ToString.Trim() <> "" Then
-                                If i3 >= (Me.DataGridView1产品列表.RowCount - 1) Then
-                                Else
-
-                                    ' When there is a next row with a 名称, the block numbered i3+1 is
-                                    ' replaced by the clean row template tbc. For example, after
-                                    ' row 0 the block between "<!--获取表三的内容开始1-->" and
-                                    ' "<!--获取表三的内容结束1-->" becomes a fresh copy of the row markup.
-                                    Dim ms3sq As MatchCollection = 正则取中间文本集合("<!--获取表三的内容开始" & (i3 + 1) & "-->", "<!--获取表三的内容结束" & (i3 + 1) & "-->", 模板内文件内容)
-                                    If ms3sq.Count > 0 Then
-                                        For i2 As Integer = 0 To ms3sq.Count - 1
-                                            Dim delsd As String = ms3sq(i2).Value.ToString()
-                                            模板内文件内容 = 模板内文件内容.Replace("<!--获取表三的内容开始" & (i3 + 1) & "-->" & delsd & "<!--获取表三的内容结束" & (i3 + 1) & "-->", tbc)
-                                        Next
-                                    End If
-
+                                ' When there is a next row with a 名称, the block numbered i3+1 is
+                                ' replaced by the clean row template tbc. For example, after
+                                ' row 0 the block between "<!--获取表三的内容开始1-->" and
+                                ' "<!--获取表三的内容结束1-->" becomes a fresh copy of the row markup.
+                                Dim ms3sq As MatchCollection = 正则取中间文本集合("<!--获取表三的内容开始" & (i3 + 1) & "-->", "<!--获取表三的内容结束" & (i3 + 1) & "-->", 模板内文件内容)
+                                If ms3sq.Count > 0 Then
+                                    For i2 As Integer = 0 To ms3sq.Count - 1
+                                        Dim delsd As String = ms3sq(i2).Value.ToString()
+                                        模板内文件内容 = 模板内文件内容.Replace("<!--获取表三的内容开始" & (i3 + 1) & "-->" & delsd & "<!--获取表三的内容结束" & (i3 + 1) & "-->", tbc)
+                                    Next
                                 End If
                             End If
                         End If

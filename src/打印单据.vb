@@ -42,8 +42,10 @@ Partial Public Class 打印单据
     ''' 这一列可能排在该位置原有的那一列之后；那时把那一列移到这一列之后。
     ''' </summary>
     Sub 排列产品列()
-        For Each 列 As DataGridViewColumn In DataGridView1产品列表.Columns.Cast(Of DataGridViewColumn).Where(Function(c) ReadIniValue("排序", c.Name, "", IniPath) <> "").OrderBy(Function(c) CInt(ReadIniValue("排序", c.Name, "", IniPath))).ToList()
-            Dim 位置 As Integer = CInt(ReadIniValue("排序", 列.Name, "", IniPath))
+        Dim 排序 = DataGridView1产品列表.Columns.Cast(Of DataGridViewColumn).Select(Function(c) New With {.列 = c, .值 = ReadIniValue("排序", c.Name, "", IniPath)}).
+            Where(Function(p) p.值 <> "").OrderBy(Function(p) CInt(p.值)).ToList()
+        For Each 项 In 排序
+            Dim 列 As DataGridViewColumn = 项.列, 位置 As Integer = CInt(项.值)
             列.DisplayIndex = 位置
             If 列.DisplayIndex <> 位置 Then DataGridView1产品列表.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DisplayIndex = 位置).DisplayIndex = 位置 + 2
         Next
