@@ -228,17 +228,22 @@ Partial Public Class Form1
     Private Sub Form1_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
         If 折叠按钮 Is Nothing Then Return
         If WindowState = FormWindowState.Minimized Then
-            Hide()
+            If Not _从托盘恢复 Then Hide()
         Else
             _inFullScreen = True
             左边分割()
         End If
     End Sub
 
+    ''' <summary>托盘图标恢复窗口时为 True：Mono 的 Show() 在窗口还是最小化时引发 Resize，这时不再藏起。</summary>
+    Private _从托盘恢复 As Boolean
+
     Private Sub NotifyIcon1_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles NotifyIcon1.MouseClick
+        _从托盘恢复 = True
         Show()
         WindowState = FormWindowState.Normal
         Activate()
+        _从托盘恢复 = False
     End Sub
 
     ''' <summary>在 使用教程 窗口中打开一个网页。</summary>

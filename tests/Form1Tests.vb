@@ -164,16 +164,42 @@ Public Class Form1Tests
         End Sub
     End Class
 
+    ' libX11：测试替窗口管理器做最小化和恢复里它那一半（Xvfb 里没有窗口管理器）。
+    Private Declare Function XOpenDisplay Lib "libX11" (ByVal 名称 As IntPtr) As IntPtr
+    Private Declare Function XCloseDisplay Lib "libX11" (ByVal 显示 As IntPtr) As Integer
+    Private Declare Function XInternAtom Lib "libX11" (ByVal 显示 As IntPtr, ByVal 名称 As String, ByVal 仅已有 As Boolean) As IntPtr
+    Private Declare Function XQueryTree Lib "libX11" (ByVal 显示 As IntPtr, ByVal 窗口 As IntPtr, ByRef 根 As IntPtr, ByRef 父 As IntPtr, ByRef 子 As IntPtr, ByRef 个数 As Integer) As Integer
+    Private Declare Function XChangeProperty Lib "libX11" (ByVal 显示 As IntPtr, ByVal 窗口 As IntPtr, ByVal 属性 As IntPtr, ByVal 类型 As IntPtr, ByVal 格式 As Integer, ByVal 方式 As Integer, ByVal 数据() As IntPtr, ByVal 个数 As Integer) As Integer
+    Private Declare Function XUnmapWindow Lib "libX11" (ByVal 显示 As IntPtr, ByVal 窗口 As IntPtr) As Integer
+    Private Declare Function XSync Lib "libX11" (ByVal 显示 As IntPtr, ByVal 丢弃 As Boolean) As Integer
+
+    ''' <summary>像窗口管理器那样给窗体的顶层 X 窗口标上或去掉 _NET_WM_STATE_HIDDEN；标上时取消映射。</summary>
+    Private Shared Sub 窗口管理器标记隐藏(ByVal 窗体 As Form, ByVal 隐藏 As Boolean)
+        Dim 显示 As IntPtr = XOpenDisplay(IntPtr.Zero)
+        Dim 根, 顶层, 子 As IntPtr, 个数 As Integer
+        XQueryTree(显示, 窗体.Handle, 根, 顶层, 子, 个数)
+        Dim 状态() As IntPtr = If(隐藏, {XInternAtom(显示, "_NET_WM_STATE_HIDDEN", False)}, {})
+        XChangeProperty(显示, 顶层, XInternAtom(显示, "_NET_WM_STATE", False), New IntPtr(4), 32, 0, 状态, 状态.Length)
+        If 隐藏 Then XUnmapWindow(显示, 顶层)
+        XSync(显示, False)
+        XCloseDisplay(显示)
+    End Sub
+
     <Fact>
     Public Sub 最小化时藏到托盘_点托盘图标恢复_Load只运行一次()
-        ' Xvfb 没有窗口管理器，显示着的窗口最小化不了，所以以最小化的状态显示它。
-        Dim 窗口 As New 数Load的主窗口 With {.WindowState = FormWindowState.Minimized}
+        Dim 窗口 As New 数Load的主窗口
         界面.运行(Sub()
                     窗口.初始化窗口()
                     窗口.Show()
+                    窗口管理器标记隐藏(窗口, True)
+                    界面.等待(Function() Not 窗口.Visible)
                 End Sub)
         Assert.False(窗口.Visible)
-        界面.运行(Sub() 界面.引发(窗口.NotifyIcon1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+        界面.运行(Sub()
+                    界面.引发(窗口.NotifyIcon1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                    窗口管理器标记隐藏(窗口, False)
+                    界面.等待(Function() 窗口.WindowState = FormWindowState.Normal)
+                End Sub)
         Assert.True(窗口.Visible)
         Assert.Equal(FormWindowState.Normal, 窗口.WindowState)
         Assert.Equal(1, 窗口.次数)
