@@ -58,18 +58,21 @@ Partial Public Class Form2_批量导入产品
     End Sub
     Public Sub 导入数据1()
         Try
-            ' The path comes from the text box, which was set from the same dialog result.
-            EcxelToDataGridView(TextBox1EXCEL文件地址.Text, DataGridView2批量导入)
+            ' The path comes from the text box, which was set from the same dialog result. This
+            ' runs on a background thread, so the controls are read and changed on the UI thread.
+            EcxelToDataGridView(CStr(Invoke(New Func(Of String)(Function() TextBox1EXCEL文件地址.Text))), DataGridView2批量导入)
 
 
-            PictureBox1雷达效果.Visible = False
-            ' Column settings are read only when at least one row was loaded.
-            If DataGridView2批量导入.RowCount > 0 Then
-                Call 读取列记录()
-            End If
+            Invoke(New MethodInvoker(Sub()
+                                         PictureBox1雷达效果.Visible = False
+                                         ' Column settings are read only when at least one row was loaded.
+                                         If DataGridView2批量导入.RowCount > 0 Then
+                                             Call 读取列记录()
+                                         End If
 
-            Timer1.Interval = 800
-            Timer1.Enabled = True
+                                         Timer1.Interval = 800
+                                         Timer1.Enabled = True
+                                     End Sub))
 
 
             ' Order matters: 1 is moved to 2 before the 0 check runs, so each call advances the

@@ -18,17 +18,18 @@ Partial Public Class Form2_批量导入产品
             ' column names; with HDR=NO the driver names the columns F1, F2, and so on. IMEX=1
             ' reads mixed-type columns as text.
             Dim strConnection As String = "provider=Microsoft.Ace.OleDb.12.0;data source=" & filePath & ";Persist Security Info=False;Extended Properties='Excel 12.0;HDR=" & 标题 & ";IMEX=1'"
-            If filePath.Contains(".xls") Then
+            If filePath.ToLower.EndsWith(".xls") Then
                 strConnection = "provider=Microsoft.Jet.OleDb.4.0;data source=" & filePath & ";Persist Security Info=False;Extended Properties='Excel 8.0;HDR=" & 标题 & ";IMEX=1'"
             End If
             If filePath.ToLower.Contains(".csv") Then
                 ' The text driver takes the folder as its data source, and each file in it is a
                 ' table. That is why the CSV query at 65 selects the file name instead of a sheet.
-                strConnection = "provider=Microsoft.text.OleDb.4.0;data source=" & System.IO.Path.GetDirectoryName(filePath) & ";Persist Security Info=False;Extended Properties='text;HDR=" & 标题 & ";IMEX=1'"
+                strConnection = "provider=Microsoft.Jet.OleDb.4.0;data source=" & System.IO.Path.GetDirectoryName(filePath) & ";Persist Security Info=False;Extended Properties='text;HDR=" & 标题 & ";IMEX=1'"
             End If
             Threading.Thread.Sleep(1000)
 
-            Dim Sheet表名筛选后缀 As String = ComboBox1表名.Text.Trim
+            ' This runs on the load thread; the controls are read and filled on the UI thread.
+            Dim Sheet表名筛选后缀 As String = CStr(Invoke(New Func(Of String)(Function() ComboBox1表名.Text.Trim)))
             Dim dataset As New DataSet
             ' The sheet name gets "$" appended, and any "]" is removed so it cannot close the
             ' bracket early. For example, "Sheet1" becomes [Sheet1$].
@@ -42,164 +43,167 @@ Partial Public Class Form2_批量导入产品
             ' at 132.
             Me.Invoke(New 邦定数据委托(AddressOf 邦定数据), dataset.Tables(0))
 
-            Dim str空白 As String = ""
-            ComboBox产品名称.Items.Clear()
+            Invoke(New MethodInvoker(Sub()
+                                         Dim str空白 As String = ""
+                                         ComboBox产品名称.Items.Clear()
 
 
-            ComboBox产品名称.Items.Clear()
-            ComboBox拼音编码.Items.Clear()
-            ComboBox条码.Items.Clear()
-            ComboBox重量.Items.Clear()
+                                         ComboBox产品名称.Items.Clear()
+                                         ComboBox拼音编码.Items.Clear()
+                                         ComboBox条码.Items.Clear()
+                                         ComboBox重量.Items.Clear()
 
-            ComboBox单位.Items.Clear()
-            ComboBox包装方式.Items.Clear()
-            ComboBox规格.Items.Clear()
-            ComboBox型号.Items.Clear()
-            ComboBox产地.Items.Clear()
-            ComboBox供应商.Items.Clear()
-            ComboBox材质.Items.Clear()
-            ComboBox1产品图片地址.Items.Clear()
-            ComboBox色泽.Items.Clear()
+                                         ComboBox单位.Items.Clear()
+                                         ComboBox包装方式.Items.Clear()
+                                         ComboBox规格.Items.Clear()
+                                         ComboBox型号.Items.Clear()
+                                         ComboBox产地.Items.Clear()
+                                         ComboBox供应商.Items.Clear()
+                                         ComboBox材质.Items.Clear()
+                                         ComboBox1产品图片地址.Items.Clear()
+                                         ComboBox色泽.Items.Clear()
 
-            ComboBox成本价.Items.Clear()
-            ComboBox销售价1.Items.Clear()
-            ComboBox销售价2.Items.Clear()
+                                         ComboBox成本价.Items.Clear()
+                                         ComboBox销售价1.Items.Clear()
+                                         ComboBox销售价2.Items.Clear()
 
-            ComboBox自定义1.Items.Clear()
-            ComboBox自定义2.Items.Clear()
-            ComboBox自定义3.Items.Clear()
-            ComboBox自定义4.Items.Clear()
-            ComboBox自定义5.Items.Clear()
-            ComboBox自定义6.Items.Clear()
-
-
-            ' Every mapping box gets an empty first item, so index 0 always exists and means "not
-            ' mapped".
-            ComboBox产品名称.Items.Add(str空白)
-
-            ComboBox拼音编码.Items.Add(str空白)
-            ComboBox条码.Items.Add(str空白)
-            ComboBox重量.Items.Add(str空白)
-
-            ComboBox单位.Items.Add(str空白)
-            ComboBox包装方式.Items.Add(str空白)
-            ComboBox规格.Items.Add(str空白)
-            ComboBox型号.Items.Add(str空白)
-            ComboBox产地.Items.Add(str空白)
-            ComboBox供应商.Items.Add(str空白)
-            ComboBox材质.Items.Add(str空白)
-            ComboBox1产品图片地址.Items.Add(str空白)
-            ComboBox色泽.Items.Add(str空白)
-
-            ComboBox成本价.Items.Add(str空白)
-            ComboBox销售价1.Items.Add(str空白)
-            ComboBox销售价2.Items.Add(str空白)
-
-            ComboBox自定义1.Items.Add(str空白)
-            ComboBox自定义2.Items.Add(str空白)
-            ComboBox自定义3.Items.Add(str空白)
-            ComboBox自定义4.Items.Add(str空白)
-            ComboBox自定义5.Items.Add(str空白)
-            ComboBox自定义6.Items.Add(str空白)
-
-            Try
-
-                For i = 0 To DataGridView2批量导入.Columns.Count - 1
-                    ' Names are trimmed here, and the import button trims the grid's column names
-                    ' the same way so both still match.
-                    Dim ss As String = DataGridView2批量导入.Columns(i).Name.ToString.Trim
-                    If ss.Trim <> "" Then
-                        ComboBox产品名称.Items.Add(ss)
-
-                        ComboBox拼音编码.Items.Add(ss)
-                        ComboBox条码.Items.Add(ss)
-                        ComboBox重量.Items.Add(ss)
-
-                        ' The prefix is part of the item text. Whatever reads these selections
-                        ' must account for it.
-                        ComboBox单位.Items.Add("N:" & ss)
-                        ComboBox包装方式.Items.Add(ss)
-                        ComboBox规格.Items.Add("T:" & ss)
-                        ComboBox型号.Items.Add("D:" & ss)
-                        ComboBox产地.Items.Add("C:" & ss)
-                        ComboBox供应商.Items.Add("L2:" & ss)
-                        ComboBox材质.Items.Add(ss)
-
-                        ComboBox1产品图片地址.Items.Add(ss)
-                        ComboBox色泽.Items.Add("S:" & ss)
-
-                        ComboBox成本价.Items.Add(ss)
-                        ComboBox销售价1.Items.Add(ss)
-                        ComboBox销售价2.Items.Add(ss)
-
-                        ComboBox自定义1.Items.Add(ss)
-                        ComboBox自定义2.Items.Add(ss)
-                        ComboBox自定义3.Items.Add(ss)
-                        ComboBox自定义4.Items.Add(ss)
-                        ComboBox自定义5.Items.Add(ss)
-                        ComboBox自定义6.Items.Add(ss)
-
-                    End If
-
-                Next
-            Catch ex As Exception
-                WriteErrorLog(ex)
-            End Try
-            Dim dt单位 As DataTable = 查询表("select 单位名称 as 名称, 包装规格, 等级标准, 工艺颜色, 生产地区, 厂家品牌 from 单位表")
-            ' Stored lookup values come from the first row only. Each list is preceded by its
-            ' marker item.
-            If dt单位.Rows.Count > 0 Then
-                ComboBox单位.Items.Add("-自动选择0-")
-                读取数据库字段(dt单位.Rows(0)("名称"), ComboBox单位)
-
-                ComboBox规格.Items.Add("-自动选择1-")
-                读取数据库字段(dt单位.Rows(0)("包装规格"), ComboBox规格)
-
-                ComboBox型号.Items.Add("-自动选择1-")
-                读取数据库字段(dt单位.Rows(0)("等级标准"), ComboBox型号)
-
-                ComboBox色泽.Items.Add("-自动选择1-")
-                读取数据库字段(dt单位.Rows(0)("工艺颜色"), ComboBox色泽)
-
-                ComboBox产地.Items.Add("-自动选择1-")
-                读取数据库字段(dt单位.Rows(0)("生产地区"), ComboBox产地)
-
-                ComboBox供应商.Items.Add("-自动选择1-")
-                读取数据库字段(dt单位.Rows(0)("厂家品牌"), ComboBox供应商)
-
-            End If
-
-            ' Index 0 is the blank item added above, so each of these boxes starts unmapped after
-            ' a reload.
-            ComboBox产品名称.SelectedIndex = 0
-            ComboBox拼音编码.SelectedIndex = 0
-            ComboBox条码.SelectedIndex = 0
-            ComboBox重量.SelectedIndex = 0
-
-            ComboBox单位.SelectedIndex = 0
-            ComboBox包装方式.SelectedIndex = 0
-            ComboBox规格.SelectedIndex = 0
-            ComboBox型号.SelectedIndex = 0
-            ComboBox产地.SelectedIndex = 0
-            ComboBox材质.SelectedIndex = 0
-
-            ComboBox1产品图片地址.SelectedIndex = 0
-            ComboBox色泽.SelectedIndex = 0
-
-            ComboBox成本价.SelectedIndex = 0
-            ComboBox销售价1.SelectedIndex = 0
-            ComboBox销售价2.SelectedIndex = 0
+                                         ComboBox自定义1.Items.Clear()
+                                         ComboBox自定义2.Items.Clear()
+                                         ComboBox自定义3.Items.Clear()
+                                         ComboBox自定义4.Items.Clear()
+                                         ComboBox自定义5.Items.Clear()
+                                         ComboBox自定义6.Items.Clear()
 
 
-            ComboBox自定义1.SelectedIndex = 0
-            ComboBox自定义2.SelectedIndex = 0
-            ComboBox自定义3.SelectedIndex = 0
-            ComboBox自定义4.SelectedIndex = 0
-            ComboBox自定义5.SelectedIndex = 0
-            ComboBox自定义6.SelectedIndex = 0
+                                         ' Every mapping box gets an empty first item, so index 0 always exists and means "not
+                                         ' mapped".
+                                         ComboBox产品名称.Items.Add(str空白)
+
+                                         ComboBox拼音编码.Items.Add(str空白)
+                                         ComboBox条码.Items.Add(str空白)
+                                         ComboBox重量.Items.Add(str空白)
+
+                                         ComboBox单位.Items.Add(str空白)
+                                         ComboBox包装方式.Items.Add(str空白)
+                                         ComboBox规格.Items.Add(str空白)
+                                         ComboBox型号.Items.Add(str空白)
+                                         ComboBox产地.Items.Add(str空白)
+                                         ComboBox供应商.Items.Add(str空白)
+                                         ComboBox材质.Items.Add(str空白)
+                                         ComboBox1产品图片地址.Items.Add(str空白)
+                                         ComboBox色泽.Items.Add(str空白)
+
+                                         ComboBox成本价.Items.Add(str空白)
+                                         ComboBox销售价1.Items.Add(str空白)
+                                         ComboBox销售价2.Items.Add(str空白)
+
+                                         ComboBox自定义1.Items.Add(str空白)
+                                         ComboBox自定义2.Items.Add(str空白)
+                                         ComboBox自定义3.Items.Add(str空白)
+                                         ComboBox自定义4.Items.Add(str空白)
+                                         ComboBox自定义5.Items.Add(str空白)
+                                         ComboBox自定义6.Items.Add(str空白)
+
+                                         Try
+
+                                             For i = 0 To DataGridView2批量导入.Columns.Count - 1
+                                                 ' Names are trimmed here, and the import button trims the grid's column names
+                                                 ' the same way so both still match.
+                                                 Dim ss As String = DataGridView2批量导入.Columns(i).Name.ToString.Trim
+                                                 If ss.Trim <> "" Then
+                                                     ComboBox产品名称.Items.Add(ss)
+
+                                                     ComboBox拼音编码.Items.Add(ss)
+                                                     ComboBox条码.Items.Add(ss)
+                                                     ComboBox重量.Items.Add(ss)
+
+                                                     ' The prefix is part of the item text. Whatever reads these selections
+                                                     ' must account for it.
+                                                     ComboBox单位.Items.Add("N:" & ss)
+                                                     ComboBox包装方式.Items.Add(ss)
+                                                     ComboBox规格.Items.Add("T:" & ss)
+                                                     ComboBox型号.Items.Add("D:" & ss)
+                                                     ComboBox产地.Items.Add("C:" & ss)
+                                                     ComboBox供应商.Items.Add("L2:" & ss)
+                                                     ComboBox材质.Items.Add(ss)
+
+                                                     ComboBox1产品图片地址.Items.Add(ss)
+                                                     ComboBox色泽.Items.Add("S:" & ss)
+
+                                                     ComboBox成本价.Items.Add(ss)
+                                                     ComboBox销售价1.Items.Add(ss)
+                                                     ComboBox销售价2.Items.Add(ss)
+
+                                                     ComboBox自定义1.Items.Add(ss)
+                                                     ComboBox自定义2.Items.Add(ss)
+                                                     ComboBox自定义3.Items.Add(ss)
+                                                     ComboBox自定义4.Items.Add(ss)
+                                                     ComboBox自定义5.Items.Add(ss)
+                                                     ComboBox自定义6.Items.Add(ss)
+
+                                                 End If
+
+                                             Next
+                                         Catch ex As Exception
+                                             WriteErrorLog(ex)
+                                         End Try
+                                         Dim dt单位 As DataTable = 查询表("select 单位名称 as 名称, 包装规格, 等级标准, 工艺颜色, 生产地区, 厂家品牌 from 单位表")
+                                         ' Stored lookup values come from the first row only. Each list is preceded by its
+                                         ' marker item.
+                                         If dt单位.Rows.Count > 0 Then
+                                             ComboBox单位.Items.Add("-自动选择0-")
+                                             读取数据库字段(dt单位.Rows(0)("名称"), ComboBox单位)
+
+                                             ComboBox规格.Items.Add("-自动选择1-")
+                                             读取数据库字段(dt单位.Rows(0)("包装规格"), ComboBox规格)
+
+                                             ComboBox型号.Items.Add("-自动选择1-")
+                                             读取数据库字段(dt单位.Rows(0)("等级标准"), ComboBox型号)
+
+                                             ComboBox色泽.Items.Add("-自动选择1-")
+                                             读取数据库字段(dt单位.Rows(0)("工艺颜色"), ComboBox色泽)
+
+                                             ComboBox产地.Items.Add("-自动选择1-")
+                                             读取数据库字段(dt单位.Rows(0)("生产地区"), ComboBox产地)
+
+                                             ComboBox供应商.Items.Add("-自动选择1-")
+                                             读取数据库字段(dt单位.Rows(0)("厂家品牌"), ComboBox供应商)
+
+                                         End If
+
+                                         ' Index 0 is the blank item added above, so each of these boxes starts unmapped after
+                                         ' a reload.
+                                         ComboBox产品名称.SelectedIndex = 0
+                                         ComboBox拼音编码.SelectedIndex = 0
+                                         ComboBox条码.SelectedIndex = 0
+                                         ComboBox重量.SelectedIndex = 0
+
+                                         ComboBox单位.SelectedIndex = 0
+                                         ComboBox包装方式.SelectedIndex = 0
+                                         ComboBox规格.SelectedIndex = 0
+                                         ComboBox型号.SelectedIndex = 0
+                                         ComboBox产地.SelectedIndex = 0
+                                         ComboBox供应商.SelectedIndex = 0
+                                         ComboBox材质.SelectedIndex = 0
+
+                                         ComboBox1产品图片地址.SelectedIndex = 0
+                                         ComboBox色泽.SelectedIndex = 0
+
+                                         ComboBox成本价.SelectedIndex = 0
+                                         ComboBox销售价1.SelectedIndex = 0
+                                         ComboBox销售价2.SelectedIndex = 0
 
 
-            ComboBox1表名.Enabled = True
+                                         ComboBox自定义1.SelectedIndex = 0
+                                         ComboBox自定义2.SelectedIndex = 0
+                                         ComboBox自定义3.SelectedIndex = 0
+                                         ComboBox自定义4.SelectedIndex = 0
+                                         ComboBox自定义5.SelectedIndex = 0
+                                         ComboBox自定义6.SelectedIndex = 0
+
+
+                                         ComboBox1表名.Enabled = True
+                                     End Sub))
 
         Catch ex As Exception
             WriteErrorLog(ex)
@@ -260,9 +264,9 @@ Partial Public Class Form2_批量导入产品
                 ' As a background thread, it will not keep the process alive once the application
                 ' exits.
                 thread.IsBackground = True
+                是否停止批量导入 = False
                 thread.Start()
                 Button1确定开始批量导入.Text = "停止批量导入"
-                是否停止批量导入 = False
 
             Else
                 ' Stopping only sets 是否停止批量导入. The thread itself is not aborted here.

@@ -114,14 +114,17 @@ Partial Public Class Form2_批量导入客户
     ''' </summary>
     Public Sub 导入数据1()
         Try
-            EcxelToDataGridView(TextBox1EXCEL文件地址.Text, Me.DataGridView2批量导入) '将EXCEL加载到DataGridView控件中
-            Me.PictureBox1雷达效果.Visible = False
-            ' Column records are read only when the sheet produced at least one row.
-            If DataGridView2批量导入.RowCount > 0 Then
-                Call 读取列记录()
-            End If
-            Me.Timer1.Interval = 800
-            Me.Timer1.Enabled = True
+            ' The controls are read and changed on the UI thread.
+            EcxelToDataGridView(CStr(Invoke(New Func(Of String)(Function() TextBox1EXCEL文件地址.Text))), Me.DataGridView2批量导入) '将EXCEL加载到DataGridView控件中
+            Invoke(New MethodInvoker(Sub()
+                                         Me.PictureBox1雷达效果.Visible = False
+                                         ' Column records are read only when the sheet produced at least one row.
+                                         If DataGridView2批量导入.RowCount > 0 Then
+                                             Call 读取列记录()
+                                         End If
+                                         Me.Timer1.Interval = 800
+                                         Me.Timer1.Enabled = True
+                                     End Sub))
 
             ' Checking 1 before 0 moves the counter one step per call: 0 becomes 1, 1 becomes 2,
             ' and 2 stays 2.

@@ -14,7 +14,8 @@ Partial Public Class Form2_批量导入客户
             If filePath.Contains(".xlsx") = True Then strCon = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + filePath + ";Extended Properties=""Excel 8.0;" & 标题 & """"
             If filePath.ToLower.Contains(".dbf") = True Then strCon = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + System.IO.Path.GetDirectoryName(filePath) + ";Extended Properties=DBase III;" & 标题 & ""
             System.Threading.Thread.Sleep(1000)
-            Dim 表名 As String = ComboBox1表名.Text.Trim
+            ' This runs on the load thread; the controls are read and filled on the UI thread.
+            Dim 表名 As String = CStr(Invoke(New Func(Of String)(Function() ComboBox1表名.Text.Trim)))
             Dim ds As New DataSet
             ' Excel sheets are addressed with a trailing "$", so a sheet name of Sheet1 becomes
             ' [Sheet1$].
@@ -25,122 +26,124 @@ Partial Public Class Form2_批量导入客户
             ' The grid must be bound before the loop below, because the drop-downs are filled from
             ' the grid's column names, not from the DataSet.
             Invoke(New 邦定数据委托(AddressOf 邦定数据), New Object() {ds.Tables(0)})
-            Dim 空 As String = ""
-            ComboBox客户名称.Items.Clear()
-            ComboBox拼音编码.Items.Clear()
-            ComboBox联系人.Items.Clear()
-            ComboBox手机.Items.Clear()
-            ComboBox传真.Items.Clear()
-            ComboBox电话.Items.Clear()
-            ComboBoxQQ.Items.Clear()
-            ComboBoxEmail.Items.Clear()
-            ComboBox网站.Items.Clear()
-            ComboBox备注.Items.Clear()
-            ComboBox地址.Items.Clear()
-            ComboBox法人代表.Items.Clear()
+            Invoke(New MethodInvoker(Sub()
+                                         Dim 空 As String = ""
+                                         ComboBox客户名称.Items.Clear()
+                                         ComboBox拼音编码.Items.Clear()
+                                         ComboBox联系人.Items.Clear()
+                                         ComboBox手机.Items.Clear()
+                                         ComboBox传真.Items.Clear()
+                                         ComboBox电话.Items.Clear()
+                                         ComboBoxQQ.Items.Clear()
+                                         ComboBoxEmail.Items.Clear()
+                                         ComboBox网站.Items.Clear()
+                                         ComboBox备注.Items.Clear()
+                                         ComboBox地址.Items.Clear()
+                                         ComboBox法人代表.Items.Clear()
 
-            ComboBox银行帐号.Items.Clear()
-            ComboBox开户银行.Items.Clear()
-            ComboBox开户名称.Items.Clear()
-            ComboBox注册资金.Items.Clear()
+                                         ComboBox银行帐号.Items.Clear()
+                                         ComboBox开户银行.Items.Clear()
+                                         ComboBox开户名称.Items.Clear()
+                                         ComboBox注册资金.Items.Clear()
 
-            ComboBox自定义1.Items.Clear()
-            ComboBox自定义2.Items.Clear()
-            ComboBox自定义3.Items.Clear()
-            ComboBox自定义4.Items.Clear()
-            ComboBox自定义5.Items.Clear()
-            ComboBox自定义6.Items.Clear()
+                                         ComboBox自定义1.Items.Clear()
+                                         ComboBox自定义2.Items.Clear()
+                                         ComboBox自定义3.Items.Clear()
+                                         ComboBox自定义4.Items.Clear()
+                                         ComboBox自定义5.Items.Clear()
+                                         ComboBox自定义6.Items.Clear()
 
-            ' The blank first item means "no column mapped". The SelectedIndex = 0 lines below
-            ' depend on it: without it, an empty list would throw.
-            ComboBox客户名称.Items.Add(空)
-            ComboBox拼音编码.Items.Add(空)
-            ComboBox联系人.Items.Add(空)
-            ComboBox手机.Items.Add(空)
-            ComboBox传真.Items.Add(空)
-            ComboBox电话.Items.Add(空)
-            ComboBoxQQ.Items.Add(空)
-            ComboBoxEmail.Items.Add(空)
-            ComboBox网站.Items.Add(空)
-            ComboBox备注.Items.Add(空)
-            ComboBox地址.Items.Add(空)
-            ComboBox法人代表.Items.Add(空)
+                                         ' The blank first item means "no column mapped". The SelectedIndex = 0 lines below
+                                         ' depend on it: without it, an empty list would throw.
+                                         ComboBox客户名称.Items.Add(空)
+                                         ComboBox拼音编码.Items.Add(空)
+                                         ComboBox联系人.Items.Add(空)
+                                         ComboBox手机.Items.Add(空)
+                                         ComboBox传真.Items.Add(空)
+                                         ComboBox电话.Items.Add(空)
+                                         ComboBoxQQ.Items.Add(空)
+                                         ComboBoxEmail.Items.Add(空)
+                                         ComboBox网站.Items.Add(空)
+                                         ComboBox备注.Items.Add(空)
+                                         ComboBox地址.Items.Add(空)
+                                         ComboBox法人代表.Items.Add(空)
 
-            ComboBox银行帐号.Items.Add(空)
-            ComboBox开户银行.Items.Add(空)
-            ComboBox开户名称.Items.Add(空)
-            ComboBox注册资金.Items.Add(空)
+                                         ComboBox银行帐号.Items.Add(空)
+                                         ComboBox开户银行.Items.Add(空)
+                                         ComboBox开户名称.Items.Add(空)
+                                         ComboBox注册资金.Items.Add(空)
 
-            ComboBox自定义1.Items.Add(空)
-            ComboBox自定义2.Items.Add(空)
-            ComboBox自定义3.Items.Add(空)
-            ComboBox自定义4.Items.Add(空)
-            ComboBox自定义5.Items.Add(空)
-            ComboBox自定义6.Items.Add(空)
+                                         ComboBox自定义1.Items.Add(空)
+                                         ComboBox自定义2.Items.Add(空)
+                                         ComboBox自定义3.Items.Add(空)
+                                         ComboBox自定义4.Items.Add(空)
+                                         ComboBox自定义5.Items.Add(空)
+                                         ComboBox自定义6.Items.Add(空)
 
-            Try
-                For i = 0 To DataGridView2批量导入.Columns.Count - 1
-                    Dim ss As String = DataGridView2批量导入.Columns(i).Name.ToString.Trim() '取表头的标题
-                    ' Columns with blank names are not offered as choices.
-                    If ss.Trim <> "" Then
-                        ComboBox客户名称.Items.Add(ss)
-                        ComboBox拼音编码.Items.Add(ss)
-                        ComboBox联系人.Items.Add(ss)
-                        ComboBox手机.Items.Add(ss)
-                        ComboBox传真.Items.Add(ss)
-                        ComboBox电话.Items.Add(ss)
-                        ComboBoxQQ.Items.Add(ss)
-                        ComboBoxEmail.Items.Add(ss)
-                        ComboBox网站.Items.Add(ss)
-                        ComboBox备注.Items.Add(ss)
-                        ComboBox地址.Items.Add(ss)
-                        ComboBox法人代表.Items.Add(ss)
+                                         Try
+                                             For i = 0 To DataGridView2批量导入.Columns.Count - 1
+                                                 Dim ss As String = DataGridView2批量导入.Columns(i).Name.ToString.Trim() '取表头的标题
+                                                 ' Columns with blank names are not offered as choices.
+                                                 If ss.Trim <> "" Then
+                                                     ComboBox客户名称.Items.Add(ss)
+                                                     ComboBox拼音编码.Items.Add(ss)
+                                                     ComboBox联系人.Items.Add(ss)
+                                                     ComboBox手机.Items.Add(ss)
+                                                     ComboBox传真.Items.Add(ss)
+                                                     ComboBox电话.Items.Add(ss)
+                                                     ComboBoxQQ.Items.Add(ss)
+                                                     ComboBoxEmail.Items.Add(ss)
+                                                     ComboBox网站.Items.Add(ss)
+                                                     ComboBox备注.Items.Add(ss)
+                                                     ComboBox地址.Items.Add(ss)
+                                                     ComboBox法人代表.Items.Add(ss)
 
-                        ComboBox银行帐号.Items.Add(ss)
-                        ComboBox开户银行.Items.Add(ss)
-                        ComboBox开户名称.Items.Add(ss)
-                        ComboBox注册资金.Items.Add(ss)
+                                                     ComboBox银行帐号.Items.Add(ss)
+                                                     ComboBox开户银行.Items.Add(ss)
+                                                     ComboBox开户名称.Items.Add(ss)
+                                                     ComboBox注册资金.Items.Add(ss)
 
-                        ComboBox自定义1.Items.Add(ss)
-                        ComboBox自定义2.Items.Add(ss)
-                        ComboBox自定义3.Items.Add(ss)
-                        ComboBox自定义4.Items.Add(ss)
-                        ComboBox自定义5.Items.Add(ss)
-                        ComboBox自定义6.Items.Add(ss)
-                    End If
-                Next
-            Catch ex As Exception
-                错误处理(ex)
-            End Try
+                                                     ComboBox自定义1.Items.Add(ss)
+                                                     ComboBox自定义2.Items.Add(ss)
+                                                     ComboBox自定义3.Items.Add(ss)
+                                                     ComboBox自定义4.Items.Add(ss)
+                                                     ComboBox自定义5.Items.Add(ss)
+                                                     ComboBox自定义6.Items.Add(ss)
+                                                 End If
+                                             Next
+                                         Catch ex As Exception
+                                             错误处理(ex)
+                                         End Try
 
-            ' Every reload resets all field mappings to the blank entry.
-            Me.ComboBox客户名称.SelectedIndex = 0
-            Me.ComboBox拼音编码.SelectedIndex = 0
-            Me.ComboBox联系人.SelectedIndex = 0
-            Me.ComboBox手机.SelectedIndex = 0
-            Me.ComboBox传真.SelectedIndex = 0
-            Me.ComboBox电话.SelectedIndex = 0
-            Me.ComboBoxQQ.SelectedIndex = 0
-            Me.ComboBoxEmail.SelectedIndex = 0
-            Me.ComboBox网站.SelectedIndex = 0
-            Me.ComboBox备注.SelectedIndex = 0
-            Me.ComboBox地址.SelectedIndex = 0
-            Me.ComboBox法人代表.SelectedIndex = 0
-
-
-            Me.ComboBox银行帐号.SelectedIndex = 0
-            Me.ComboBox开户银行.SelectedIndex = 0
-            Me.ComboBox开户名称.SelectedIndex = 0
-            Me.ComboBox注册资金.SelectedIndex = 0
+                                         ' Every reload resets all field mappings to the blank entry.
+                                         Me.ComboBox客户名称.SelectedIndex = 0
+                                         Me.ComboBox拼音编码.SelectedIndex = 0
+                                         Me.ComboBox联系人.SelectedIndex = 0
+                                         Me.ComboBox手机.SelectedIndex = 0
+                                         Me.ComboBox传真.SelectedIndex = 0
+                                         Me.ComboBox电话.SelectedIndex = 0
+                                         Me.ComboBoxQQ.SelectedIndex = 0
+                                         Me.ComboBoxEmail.SelectedIndex = 0
+                                         Me.ComboBox网站.SelectedIndex = 0
+                                         Me.ComboBox备注.SelectedIndex = 0
+                                         Me.ComboBox地址.SelectedIndex = 0
+                                         Me.ComboBox法人代表.SelectedIndex = 0
 
 
-            Me.ComboBox自定义1.SelectedIndex = 0
-            Me.ComboBox自定义2.SelectedIndex = 0
-            Me.ComboBox自定义3.SelectedIndex = 0
-            Me.ComboBox自定义4.SelectedIndex = 0
-            Me.ComboBox自定义5.SelectedIndex = 0
-            Me.ComboBox自定义6.SelectedIndex = 0
-            ComboBox1表名.Enabled = True
+                                         Me.ComboBox银行帐号.SelectedIndex = 0
+                                         Me.ComboBox开户银行.SelectedIndex = 0
+                                         Me.ComboBox开户名称.SelectedIndex = 0
+                                         Me.ComboBox注册资金.SelectedIndex = 0
+
+
+                                         Me.ComboBox自定义1.SelectedIndex = 0
+                                         Me.ComboBox自定义2.SelectedIndex = 0
+                                         Me.ComboBox自定义3.SelectedIndex = 0
+                                         Me.ComboBox自定义4.SelectedIndex = 0
+                                         Me.ComboBox自定义5.SelectedIndex = 0
+                                         Me.ComboBox自定义6.SelectedIndex = 0
+                                         ComboBox1表名.Enabled = True
+                                     End Sub))
         Catch ex As Exception
             错误处理(ex)
         End Try
@@ -189,9 +192,9 @@ Partial Public Class Form2_批量导入客户
                 Dim t As New System.Threading.Thread(AddressOf 开始导出数据)
                 ' A background thread does not keep the process alive after the form closes.
                 t.IsBackground = True
+                程序已经停止 = False
                 t.Start()
                 Me.Button1确定开始批量导入.Text = "放弃批量导入客户"
-                程序已经停止 = False
             Else
                 ' Cancelling only restores the caption and sets the stop flag. No thread is
                 ' aborted here.

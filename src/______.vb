@@ -47,12 +47,12 @@ Public Class 添加产品分类
 
                 ' The category id is read from the save button's Tag, not from 分类id, so the caller
                 ' must set Tag before showing the dialog.
-                DLLFORPOST.pliok接口POST返回字符串("提交产品分类修改.php?分类名=" & TextBox1分类名称.Text.Trim & "&父id=" & CType(ComboBox1所属分类.SelectedItem, 下拉项目).值 & "&id=" & Button1确定保存.Tag)
+                DLLFORPOST.pliok接口POST返回字符串("提交产品分类修改.php?分类名=" & Uri.EscapeDataString(TextBox1分类名称.Text.Trim) & "&父id=" & CType(ComboBox1所属分类.SelectedItem, 下拉项目).值 & "&id=" & Button1确定保存.Tag)
 
                 提示信息("修改成功")
                 Me.Close()
             Else
-                DLLFORPOST.pliok接口POST返回字符串("添加产品分类.php?分类名=" & TextBox1分类名称.Text.Trim & "&父id=" & CType(ComboBox1所属分类.SelectedItem, 下拉项目).值)
+                DLLFORPOST.pliok接口POST返回字符串("添加产品分类.php?分类名=" & Uri.EscapeDataString(TextBox1分类名称.Text.Trim) & "&父id=" & CType(ComboBox1所属分类.SelectedItem, 下拉项目).值)
                 读取客户分类11()
                 TextBox1分类名称.Text = ""
                 提示信息("添加成功")

@@ -142,21 +142,21 @@ Public Class 产品Tests
                         对话框 = New 添加产品分类 With {.修改 = True, .父id = 0}
                         对话框.Button1确定保存.Tag = 五金("ID")
                         对话框.Show()
-                        对话框.TextBox1分类名称.Text = "五金工具"
+                        对话框.TextBox1分类名称.Text = "五金&工具"
                         界面.引发(对话框.Button1确定保存, "OnClick", EventArgs.Empty)
                     End Sub)
             Assert.Equal({"修改成功"}, 界面.消息)
-            Assert.Equal("五金工具", 查询表("select * from 分类 where ID=" & 五金("ID")).Rows(0)("ClassName"))
+            Assert.Equal("五金&工具", 查询表("select * from 分类 where ID=" & 五金("ID")).Rows(0)("ClassName"))
         Finally
             服务.停止()
         End Try
         Dim 窗口 As 产品管理 = 打开产品管理()
         界面.运行(Sub()
-                    窗口.TreeView1产品分类.Nodes.Add(New TreeNode("五金工具") With {.Tag = 查询表("select ID from 分类 where ClassName='五金工具'").Rows(0)(0).ToString})
+                    窗口.TreeView1产品分类.Nodes.Add(New TreeNode("五金&工具") With {.Tag = 查询表("select ID from 分类 where ClassName='五金&工具'").Rows(0)(0).ToString})
                     窗口.TreeView1产品分类.SelectedNode = 窗口.TreeView1产品分类.Nodes(0)
                     界面.引发(窗口.删除选中分类ToolStripMenuItem, "OnClick", EventArgs.Empty)
                 End Sub, DialogResult.Yes)
-        Assert.Equal(0, 查询表("select * from 分类 where ClassName='五金工具'").Rows.Count)
+        Assert.Equal(0, 查询表("select * from 分类 where ClassName='五金&工具'").Rows.Count)
     End Sub
 
     <Fact>
@@ -186,22 +186,27 @@ Public Class 产品Tests
         Dim 文件 As String = Path.Combine(Path.GetTempPath(), "导入产品.csv")
         File.WriteAllText(文件, "名称,计量,条码" & vbCrLf & "螺丝,个,691" & vbCrLf & "重复,盒,690" & vbCrLf, Text.Encoding.UTF8)
         Dim 窗口 As Form2_批量导入产品 = Nothing
-        界面.运行(Sub()
-                    窗口 = New Form2_批量导入产品
-                    窗口.Show()
-                    窗口.CheckBox1第一行为标题.Checked = True
-                    窗口.CheckBox1批量导入判断_条码.Checked = True
-                    窗口.TextBox1产品图片前缀.Text = "p_"
-                    界面.选择文件 = 文件
-                    界面.引发(窗口.Button1选择EXCEL文件, "OnClick", EventArgs.Empty)
-                    界面.等待(Function() 窗口.DataGridView2批量导入.RowCount = 2 AndAlso 窗口.ComboBox条码.Items.Count > 1)
-                    窗口.ComboBox产品名称.Text = "名称"
-                    窗口.ComboBox单位.Text = "N:计量"
-                    窗口.ComboBox条码.Text = "条码"
-                    窗口.ComboBox1产品图片地址.Text = "条码"
-                    界面.引发(窗口.Button1确定开始批量导入, "OnClick", EventArgs.Empty)
-                    界面.等待(Function() 窗口.DialogResult = DialogResult.OK)
-                End Sub)
+        Control.CheckForIllegalCrossThreadCalls = True
+        Try
+            界面.运行(Sub()
+                        窗口 = New Form2_批量导入产品
+                        窗口.Show()
+                        窗口.CheckBox1第一行为标题.Checked = True
+                        窗口.CheckBox1批量导入判断_条码.Checked = True
+                        窗口.TextBox1产品图片前缀.Text = "p_"
+                        界面.选择文件 = 文件
+                        界面.引发(窗口.Button1选择EXCEL文件, "OnClick", EventArgs.Empty)
+                        界面.等待(Function() 窗口.DataGridView2批量导入.RowCount = 2 AndAlso 窗口.ComboBox条码.Items.Count > 1)
+                        窗口.ComboBox产品名称.Text = "名称"
+                        窗口.ComboBox单位.Text = "N:计量"
+                        窗口.ComboBox条码.Text = "条码"
+                        窗口.ComboBox1产品图片地址.Text = "条码"
+                        界面.引发(窗口.Button1确定开始批量导入, "OnClick", EventArgs.Empty)
+                        界面.等待(Function() 窗口.DialogResult = DialogResult.OK)
+                    End Sub)
+        Finally
+            Control.CheckForIllegalCrossThreadCalls = False
+        End Try
         Assert.Equal({"批量导入完成：导入 1 条，跳过重复 1 条。"}, 界面.消息)
         Assert.Equal(DialogResult.OK, 窗口.DialogResult)
         Assert.Contains("-自动选择1-", 窗口.ComboBox供应商.Items.Cast(Of Object).Select(Function(项) 项.ToString))

@@ -133,20 +133,26 @@ Public Class 客户Tests
             簿.SaveAs(文件)
         End Using
         Dim 窗口 As Form2_批量导入客户 = Nothing
-        界面.运行(Sub()
-                    窗口 = New Form2_批量导入客户
-                    窗口.Show()
-                    窗口.CheckBox1第一行为标题.Checked = True
-                    界面.选择文件 = 文件
-                    界面.引发(窗口.Button1选择EXCEL文件, "OnClick", EventArgs.Empty)
-                    界面.等待(Function() 窗口.DataGridView2批量导入.RowCount = 2 AndAlso 窗口.ComboBox电话.Items.Count > 1)
-                    窗口.ComboBox客户名称.Text = "名称"
-                    窗口.ComboBox联系人.Text = "联系人"
-                    窗口.ComboBox电话.Text = "电话"
-                    窗口.CheckBox1批量导入判断_客户名称.Checked = True
-                    界面.引发(窗口.Button1确定开始批量导入, "OnClick", EventArgs.Empty)
-                    界面.等待(Function() 窗口.Button1确定开始批量导入.Text = "确定开始批量导入")
-                End Sub)
+        Control.CheckForIllegalCrossThreadCalls = True
+        Try
+            界面.运行(Sub()
+                        窗口 = New Form2_批量导入客户
+                        窗口.Show()
+                        窗口.CheckBox1第一行为标题.Checked = True
+                        界面.选择文件 = 文件
+                        界面.引发(窗口.Button1选择EXCEL文件, "OnClick", EventArgs.Empty)
+                        界面.等待(Function() 窗口.DataGridView2批量导入.RowCount = 2 AndAlso 窗口.ComboBox电话.Items.Count > 1 AndAlso Not 窗口.PictureBox1雷达效果.Visible)
+                        Assert.False(窗口.PictureBox1雷达效果.Visible)
+                        窗口.ComboBox客户名称.Text = "名称"
+                        窗口.ComboBox联系人.Text = "联系人"
+                        窗口.ComboBox电话.Text = "电话"
+                        窗口.CheckBox1批量导入判断_客户名称.Checked = True
+                        界面.引发(窗口.Button1确定开始批量导入, "OnClick", EventArgs.Empty)
+                        界面.等待(Function() 窗口.Button1确定开始批量导入.Text = "确定开始批量导入")
+                    End Sub)
+        Finally
+            Control.CheckForIllegalCrossThreadCalls = False
+        End Try
         Assert.Equal({"批量导入完成：导入 1 条，跳过重复 1 条。"}, 界面.消息)
         Dim 行 As DataRow = 查询表("select * from 客户资料表 where 客户名称='导入客户甲'").Rows(0)
         Assert.Equal("甲", 行("联系人"))
