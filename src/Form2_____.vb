@@ -131,8 +131,8 @@ Public Class Form2_打印单据
             End If
             ' Only templates that define this parameter receive 订单ID. Other templates are
             ' unaffected.
-            If report.ParameterByName("是否显示空白行") IsNot Nothing Then
-                report.ParameterByName("是否显示空白行").AsInteger = 订单ID
+            If report.ParameterByName("订单ID") IsNot Nothing Then
+                report.ParameterByName("订单ID").AsInteger = 订单ID
             End If
 
             ' Each control is optional, so a template may use any subset of these names. Phone,

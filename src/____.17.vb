@@ -119,11 +119,11 @@ Partial Public Class 打印单据
             End If
             模板类型 = "xls"
             If 打印模板.ToString.Trim.ToLower.Contains(".xls") Then
-                ' Lower-case the name, strip ".xls" and add it back, so the path always ends in
-                ' exactly ".xls"; for example "发货单.XLS" becomes "发货单.xls".
-                Dim ex As Boolean = System.IO.File.Exists(默认模板地址 + "\" + 打印模板.ToString.ToLower.Replace(".xls", "") + ".xls")
+                ' The name is lower-cased, so "发货单.XLS" becomes "发货单.xls" and "发货单.XLSX"
+                ' becomes "发货单.xlsx".
+                Dim ex As Boolean = System.IO.File.Exists(默认模板地址 + "\" + 打印模板.ToString.ToLower)
                 If ex Then
-                    RichTextBox1xls标签.Text = My.Computer.FileSystem.ReadAllText(默认模板地址 + "\" + 打印模板.ToString.ToLower.Replace(".xls", "") + ".xls")
+                    RichTextBox1xls标签.Text = My.Computer.FileSystem.ReadAllText(默认模板地址 + "\" + 打印模板.ToString.ToLower)
                     读取模板内容Excel()
                 Else
                     MsgBox("模板不存在")

@@ -20,20 +20,21 @@ Partial Public Class 打印单据
         ' The template is opened in a hidden Excel instance. Each "name=cell" line from the label
         ' list is then written into the first sheet, the product-name column is widened, the
         ' margins are set, and the sheet is printed. Any failure outside the per-line Try ends the
-        ' run without printing, and it is only logged.
+        ' run without printing, and it is only logged. Either way the workbook is then closed
+        ' and Excel quits.
+        Dim oExcel As Excel.Application = Nothing, objBook As Excel._Workbook = Nothing
         Try
             If TextBox2excel模板存放路径.Text <> "" Then
                 ' The workbook lies under the program folder, at the path the text box holds.
                 Dim 工作簿文件 As String = AppPath + 变量集.即时信息提示(120186) + TextBox2excel模板存放路径.Text
                 Dim oSheet As Excel.Worksheet
                 Dim nothing1 = System.Reflection.Missing.Value
-                Dim oExcel As New Excel.Application
+                oExcel = New Excel.Application
                 oExcel.Visible = False            '设置excel可见属性
                 ' With alerts off, Excel answers its own prompts with their default choice instead
                 ' of blocking the hidden instance.
                 oExcel.DisplayAlerts = False      '不显示对话框，保持VBA运行中对话框不显示，用默认值代替
                 Dim objBooks As Excel.Workbooks = oExcel.Workbooks
-                Dim objBook As Excel._Workbook = Nothing
                 ' Missing.Value fills every optional parameter of Workbooks.Open, so Excel uses
                 ' its own defaults for each one.
                 objBook = objBooks.Open(工作簿文件, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1, nothing1)
@@ -56,7 +57,7 @@ Partial Public Class 打印单据
                         Dim taglist(), 标签名称, 标签内容, 写入内容 As String
                         ' Only the text between the first and second "=" is used, so anything
                         ' after a second "=" is dropped. A line with no "=" throws on the next
-                        ' line. It is logged and skipped without stopping the loop.
+                        ' line. It is reported and skipped without stopping the loop.
                         taglist = strstr.Split("=")
                         标签内容 = taglist(1).Trim
                         标签名称 = taglist(0).Trim
@@ -209,10 +210,9 @@ Partial Public Class 打印单据
                                 Dim txttemp2 As String = txttemp.Replace(变量集.即时信息提示(120854), Now.Year).Replace(变量集.即时信息提示(120866), Now.Month).Replace(变量集.即时信息提示(120874), Now.Day).Replace(变量集.即时信息提示(120882), Now.Hour).Replace(变量集.即时信息提示(120890), Now.Minute).Replace(变量集.即时信息提示(120898), Now.Second)
                                 写入内容 = txttemp2
                             End If
-                            ' Assigning the DayOfWeek enum to a String variable gives its number,
-                            ' not its name, with Sunday as 0.
+                            ' The weekday is written as its name in the current culture.
                             If 标签名称 = 变量集.即时信息提示(120906) Then
-                                写入内容 = Now.DayOfWeek
+                                写入内容 = Now.ToString("dddd")
                             End If
                             If 标签名称 = 变量集.即时信息提示(120920) Then
                                 写入内容 = TextBox1送货地址.Text.Trim
@@ -334,7 +334,7 @@ Partial Public Class 打印单据
                                     '获取内容
                                     Dim get临时标签 As String = ""
                                     ' A product field line without "=" throws when its value is
-                                    ' read. The inner Catch then logs it, and the whole product
+                                    ' read. The inner Catch then reports it, and the whole product
                                     ' table is left unfilled.
                                     Dim get临时标签行列() As String = get标签内容.Split("=")
                                     get临时标签 = get临时标签行列(0).Trim
@@ -395,7 +395,7 @@ Partial Public Class 打印单据
                                 For i_i = 0 To DataGridView1产品列表.RowCount - 1
                                     ' Every product cell must hold a value. A cell whose Value is
                                     ' Nothing throws here, and the remaining product rows are
-                                    ' skipped and only logged. The column names are looked up by
+                                    ' skipped and reported. The column names are looked up by
                                     ' key, so they must match the grid's column names.
                                     Dim get品名行 As String = DataGridView1产品列表.Rows(i_i).Cells(变量集.即时信息提示(121628)).Value.ToString.Trim
                                     Dim get规格行 As String = DataGridView1产品列表.Rows(i_i).Cells(变量集.即时信息提示(121650)).Value.ToString.Trim
@@ -547,13 +547,12 @@ Partial Public Class 打印单据
                         End If
 xiajiahao:
                     Catch ex As Exception
-                        WriteErrorLog(ex)
+                        错误处理(ex)
                     End Try
                 Next
-                ' 经过行数 is only set when the product-table line is present. Without that line the
-                ' address stays empty, Range throws, and the outer Catch logs it. Nothing is
-                ' printed in that case.
-                Dim ss3 As Excel.Range = oSheet.Range(经过行数, 经过行数)
+                ' 经过行数 is only set when the product-table line is present. Without that line there
+                ' is no product-name column to widen, and the sheet is printed as filled.
+                Dim ss3 As Excel.Range = If(经过行数 <> "", oSheet.Range(经过行数, 经过行数), Nothing)
                 Dim 产品名称最小宽度 = 0
                 ' The minimum width text is converted implicitly. Non-numeric text throws, which
                 ' the outer Catch handles, and then no printing happens.
@@ -565,7 +564,7 @@ xiajiahao:
                 ' A minimum of 0 or an empty box exits at once.
                 Do
                     Try
-                        If ss3.Width < 产品名称最小宽度 Then
+                        If ss3 IsNot Nothing AndAlso ss3.Width < 产品名称最小宽度 Then
                             ss3.ColumnWidth += 2
                         Else
                             Exit Do
@@ -591,6 +590,9 @@ xiajiahao:
             End If
         Catch ex As Exception
             WriteErrorLog(ex)
+        Finally
+            If objBook IsNot Nothing Then objBook.Close(False)
+            If oExcel IsNot Nothing Then oExcel.Quit()
         End Try
     End Sub
 

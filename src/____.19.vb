@@ -62,11 +62,10 @@ Partial Public Class 打印单据
                 If Me.RichTextBox1自定义标签.Text.Trim <> "" Then
                     For gas As Integer = 0 To Me.RichTextBox1自定义标签.Lines.Length - 1
                         Dim gs As String = Me.RichTextBox1自定义标签.Lines(gas).ToString.Trim
-                        If gs.Trim <> "" Then
+                        If gs.Trim <> "" AndAlso gs.Contains("=") Then
                             ' Each line must be "name=value". For example, "重量=5kg" fills 【标签重量】
-                            ' with "5kg". A line without "=" throws on gs2(1), and the outer Catch
-                            ' ends the whole method. Text after a second "=" is dropped. A value
-                            ' of 【空】 blanks the label.
+                            ' with "5kg". A line without "=" is skipped. Text after a second "=" is
+                            ' dropped. A value of 【空】 blanks the label.
                             Dim gs2() As String = gs.Split("="c)
                             模板内文件内容 = 模板内文件内容.Replace("【标签" + gs2(0).ToString.Trim + "】", gs2(1).ToString.Trim.Replace("【空】", ""))
                         End If
@@ -93,17 +92,17 @@ Partial Public Class 打印单据
                     Next
                 End If
                 ' Every 【获取时间戳开始】 must be closed by 【获取时间戳结束】. The replace key includes the end
-                ' marker, so without it nothing is replaced, the start marker stays, and this loop
-                ' never ends.
+                ' marker, so a start marker without it is left in the page and ends this loop.
                 While (模板内文件内容.Contains("【获取时间戳开始】"))
                     Dim delsd As String = GetBetween("【获取时间戳开始】", "【获取时间戳结束】", 模板内文件内容)
+                    If Not 模板内文件内容.Contains("【获取时间戳开始】" & delsd & "【获取时间戳结束】") Then Exit While
                     ' Parts are not zero-padded: minute 5 gives "5", not "05". Replace is
                     ' case-sensitive, so "MM" (month) and "mm" (minute) are kept apart.
                     Dim delsd2 As String = delsd.Replace("yyyy", CStr(Now.Year)).Replace("MM", CStr(Now.Month)).Replace("dd", CStr(Now.Day)).Replace("HH", CStr(Now.Hour)).Replace("mm", CStr(Now.Minute)).Replace("ss", CStr(Now.Second))
                     模板内文件内容 = 模板内文件内容.Replace("【获取时间戳开始】" & delsd & "【获取时间戳结束】", delsd2)
                 End While
 
-                模板内文件内容 = 模板内文件内容.Replace("[星期］", Now.DayOfWeek & "")
+                模板内文件内容 = 模板内文件内容.Replace("[星期］", Now.ToString("dddd"))
                 ' Each captured text wrapped in 【获取要移除的标签开始】/【获取要移除的标签结束】 is removed from the
                 ' page.
                 Dim ms20 As MatchCollection = 正则取中间文本集合("<!--获取要移除的标签-->", "<!--", 模板内文件内容)
@@ -201,13 +200,13 @@ Partial Public Class 打印单据
                             模板内文件内容 = 模板内文件内容.Replace("<!--局域网-->", txuqiuid.Trim())
                             '*************************************表二
                             Dim ms2s As MatchCollection = 正则取中间文本集合("<!--获取表二的内容开始-->", "<!--获取表二的内容结束-->", 模板内文件内容)
-                            ' ttechu comes from the 品牌 cell. CSng throws if that text isn't
-                            ' numeric, which ends the row loop through the inner Catch.
+                            ' Each statistic block is filled from its own statistic cell; an empty
+                            ' or non-numeric statistic counts as 0.
                             If ms2s.Count > 0 Then
                                 For i2 As Integer = 0 To ms2s.Count - 1
                                     Dim delsd As String = ms2s(i2).Value.ToString()
 
-                                    模板内文件内容 = 模板内文件内容.Replace("【获取统计1开始】" & delsd & "【获取统计1结束】", 格式化金额(CSng(ttechu.Trim()), delsd))
+                                    模板内文件内容 = 模板内文件内容.Replace("【获取统计1开始】" & delsd & "【获取统计1结束】", 格式化金额(Val(txuqiuliang.Trim()), delsd))
                                 Next
                             End If
                             Dim ms3sq3 As MatchCollection = 正则取中间文本集合("【获取统计2开始】", "【获取统计2结束】", 模板内文件内容)
@@ -215,7 +214,7 @@ Partial Public Class 打印单据
                                 For i2 As Integer = 0 To ms3sq3.Count - 1
                                     Dim delsd As String = ms3sq3(i2).Value.ToString()
 
-                                    模板内文件内容 = 模板内文件内容.Replace("【获取统计2开始】" & delsd & "【获取统计2结束】", 生成验证码(CSng(ttechu.Trim()), delsd))
+                                    模板内文件内容 = 模板内文件内容.Replace("【获取统计2开始】" & delsd & "【获取统计2结束】", 生成验证码(Val(xuqiubeizhu.Trim()), delsd))
                                 Next
                             End If
 

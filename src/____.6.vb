@@ -82,9 +82,11 @@ Partial Public Class 修改模板
                     模板内容 = 模板内容.Replace(CrJPoMseeX, Za9doNm6p7)
 
                     ' Each pass takes the text between "#自定义时间" and the next "#" and replaces the
-                    ' whole token with the current time. The loop ends only once no token is left.
+                    ' whole token with the current time. The loop ends once no token is left, or at
+                    ' a token with no closing "#", which stays as it is.
                     Do While 模板内容.Contains("#自定义时间")
                         Dim 时间格式 As String = GetBetween("#自定义时间", "#", 模板内容)
+                        If Not 模板内容.Contains("#自定义时间" & 时间格式 & "#") Then Exit Do
                         Dim 时间文本 As String = 时间格式
 
                         时间文本 = 时间文本.Replace("$年", Now.Year)
@@ -96,7 +98,7 @@ Partial Public Class 修改模板
                         模板内容 = 模板内容.Replace("#自定义时间" & 时间格式 & "#", 时间文本)
                     Loop
 
-                    模板内容 = 模板内容.Replace(CQKFaNflBP, Now.DayOfWeek)
+                    模板内容 = 模板内容.Replace(CQKFaNflBP, Now.ToString("dddd"))
 
                     ' The preview gets the substituted text, and the editor gets the raw text.
                     WebBrowser1.DocumentText = 模板内容
@@ -135,6 +137,7 @@ Partial Public Class 修改模板
             预览内容 = 预览内容.Replace(CrJPoMseeX, Za9doNm6p7)
             Do While 预览内容.Contains("#自定义时间")
                 Dim 时间格式 As String = GetBetween("#自定义时间", "#", 预览内容)
+                If Not 预览内容.Contains("#自定义时间" & 时间格式 & "#") Then Exit Do
                 Dim 时间文本 As String = 时间格式
 
                 时间文本 = 时间文本.Replace("$年", Now.Year)
@@ -147,7 +150,7 @@ Partial Public Class 修改模板
                 预览内容 = 预览内容.Replace("#自定义时间" & 时间格式 & "#", 时间文本)
             Loop
 
-            预览内容 = 预览内容.Replace(CQKFaNflBP, Now.DayOfWeek)
+            预览内容 = 预览内容.Replace(CQKFaNflBP, Now.ToString("dddd"))
             WebBrowser1.DocumentText = 预览内容
         Catch ex As Exception
             错误处理(ex)

@@ -18,6 +18,10 @@ Namespace Microsoft.Office.Interop.Excel
         Public Property Visible As Boolean
         Public Property DisplayAlerts As Boolean
         Public ReadOnly Workbooks As New Workbooks
+
+        ''' <summary>结束 Excel；替身没有 Excel 进程，工作簿由各自的 Close 放开。</summary>
+        Public Sub Quit()
+        End Sub
     End Class
 
     Public Class Workbooks
@@ -34,6 +38,11 @@ Namespace Microsoft.Office.Interop.Excel
         Friend Sub New(ByVal 文件 As String)
             Me.文件 = 文件
             簿 = New XLWorkbook(文件)
+        End Sub
+
+        ''' <summary>关闭工作簿，放开它的内容，不存改动（PrintOut 已另存打印出的那一份）。</summary>
+        Public Sub Close(ByVal SaveChanges As Object)
+            簿.Dispose()
         End Sub
 
         ''' <summary>第 序号 个工作表（从 1 起）。</summary>

@@ -56,7 +56,7 @@ Public Class 打印Tests
 
     <Fact>
     Public Sub 没有模板时选模板_选中的记进配置_重选模板()
-        File.WriteAllText(Path.Combine(默认模板地址, "另一个.html"), EncryptText("<html>【单号】</html>", GetKey("YOUR_TEMPLATE_KEY")))
+        File.WriteAllText(Path.Combine(默认模板地址, "另一个.html"), EncryptText("<html>【单号】<!--获取表二的内容开始-->0.00<!--获取表二的内容结束-->【获取统计1开始】0.00【获取统计1结束】</html>", GetKey("YOUR_TEMPLATE_KEY")))
         Dim 窗口 As 打印单据 = 填好的单据("", "DY-002")
         界面.运行(Sub()
                     打印单据Tests.选中("另一个.html")
@@ -64,7 +64,7 @@ Public Class 打印Tests
                 End Sub)
         Assert.Equal({"选择模板"}, 界面.对话框)
         Assert.Equal("另一个.html", 窗口.TextBox1打印模板.Text)
-        Assert.Equal("<html>DY-002</html>", File.ReadAllText(Path.Combine(默认模板地址, "当前打印模板.html")))
+        Assert.Equal("<html>DY-002<!--获取表二的内容开始-->0.00<!--获取表二的内容结束-->0.00</html>", File.ReadAllText(Path.Combine(默认模板地址, "当前打印模板.html")))
         Assert.Equal("另一个.html", 打印单据Tests.打开单据().TextBox1打印模板.Text)
         界面.运行(Sub()
                     打印单据Tests.选中("默认发货单.html")
@@ -77,7 +77,7 @@ Public Class 打印Tests
     <Fact>
     Public Sub GridReport模板_显示单据与公司资料_打印写出报表_设计器读写报表文件()
         SQL执行("update companydata set 公司全称='报表公司', 电话='021-1', 傅真='021-2', 网站='bb.cn', mobile='139', 银行帐户='62', 公司商标='标志.png'")
-        File.WriteAllText(Path.Combine(默认模板地址, "送货.doc"), "文本 单号>" & vbCrLf & "文本 客户名称>" & vbCrLf & "文本 公司名称>" & vbCrLf & "文本 公司电话" & vbCrLf & "参数 是否显示空白行" & vbCrLf &
+        File.WriteAllText(Path.Combine(默认模板地址, "送货.doc"), "文本 单号>" & vbCrLf & "文本 客户名称>" & vbCrLf & "文本 公司名称>" & vbCrLf & "文本 公司电话" & vbCrLf & "参数 订单ID" & vbCrLf &
                           "文本 公司传真>" & vbCrLf & "文本 公司网址>" & vbCrLf & "文本 公司联系手机>" & vbCrLf & "文本 公司建行账号>" & vbCrLf & "图片 公司图片>")
         Dim 窗口 As 打印单据 = 填好的单据("送货.doc", "DY-003")
         Dim 预览 As String = "", 输出 As String() = {}
@@ -98,7 +98,7 @@ Public Class 打印Tests
         Assert.Contains("客户名称>=打印客户", 预览)
         Assert.Contains("公司名称>=报表公司", 预览)
         Assert.Contains("公司电话=021-1", 预览)
-        Assert.Contains("是否显示空白行=" & id, 预览)
+        Assert.Contains("订单ID=" & id, 预览)
         Assert.Contains("公司传真>=021-2" & vbCrLf & "公司网址>=bb.cn" & vbCrLf & "公司联系手机>=139" & vbCrLf & "公司建行账号>=62", 预览)
         Assert.Contains("公司图片>=" & AppPath & "\Temp\标志.png", 预览)
         Assert.Equal(AppPath & "\Temp\标志.png", 窗口.PictureBox1商标.ImageLocation)
@@ -117,7 +117,7 @@ Public Class 打印Tests
     End Sub
 
     <Fact>
-    Public Sub Excel模板_打开工作簿_隐藏的标签全被跳过_在找产品表单元格时停下未打印()
+    Public Sub Excel模板_打开工作簿_隐藏的标签全被跳过_没有产品表行也打印出一份()
         Dim 工作簿 As String = Path.Combine(AppPath, "Excel", "工作簿.xlsx")
         Directory.CreateDirectory(Path.GetDirectoryName(工作簿))
         Using 簿 As New ClosedXML.Excel.XLWorkbook()
@@ -127,6 +127,7 @@ Public Class 打印Tests
         File.WriteAllText(Path.Combine(默认模板地址, "表格.xls"), "单号=B2" & vbCrLf & "客户名称=B3")
         Dim 日志 As String = Path.Combine(AppPath, "错误日志.txt")
         Dim 先前 As Integer = If(File.Exists(日志), File.ReadAllLines(日志).Length, 0)
+        Dim 已有 As String() = If(Directory.Exists(打印输出), Directory.GetFiles(打印输出, "工作簿_*.xlsx"), {})
         Dim 窗口 As 打印单据 = 填好的单据("表格.xls", "DY-004")
         界面.运行(Sub()
                     窗口.TextBox2excel模板存放路径.Text = "\Excel\工作簿.xlsx"
@@ -134,8 +135,11 @@ Public Class 打印Tests
                 End Sub)
         Assert.Equal({"保存成功"}, 界面.消息)
         Assert.Equal({"单号=B2", "客户名称=B3"}, 窗口.RichTextBox1xls标签.Lines)
-        Assert.Contains("读取模板内容Excel", String.Join(vbLf, File.ReadAllLines(日志).Skip(先前)))
-        Assert.Empty(If(Directory.Exists(打印输出), Directory.GetFiles(打印输出, "工作簿_*.xlsx"), {}))
+        Assert.Empty(If(File.Exists(日志), File.ReadAllLines(日志).Skip(先前), {}))
+        Dim 打印出的 As String = Directory.GetFiles(打印输出, "工作簿_*.xlsx").Except(已有).Single()
+        Using 簿 As New ClosedXML.Excel.XLWorkbook(打印出的)
+            Assert.Equal("发货单", 簿.Worksheet(1).Cell("A1").GetString())
+        End Using
         Assert.Equal("\Excel\工作簿.xlsx", 窗口.TextBox2excel模板存放路径.Text)
     End Sub
 
