@@ -191,6 +191,8 @@ Partial Public Class Form1
             Else
                 '转换为整数
                 当前页 = CInt(Me.TextBox1跳转.Text.Trim())
+                ' A page before the first shows the first page.
+                If 当前页 < 1 Then 当前页 = 1
                 ' A page past the end is held at the last page without redrawing the grid.
                 If 当前页 > 总页数 Then
                     当前页 = 总页数
@@ -201,7 +203,7 @@ Partial Public Class Form1
                 显示数据表数据()
             End If
         Catch ex As Exception
-
+            错误处理(ex)
         End Try
     End Sub
 

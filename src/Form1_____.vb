@@ -33,7 +33,7 @@ Partial Public Class 产品管理
 
             End If
         Catch ex As Exception
-
+            错误处理(ex)
         End Try
     End Sub
 
@@ -57,7 +57,7 @@ Partial Public Class 产品管理
 
             End If
         Catch ex As Exception
-
+            错误处理(ex)
         End Try
     End Sub
 
@@ -81,7 +81,7 @@ Partial Public Class 产品管理
 
             End If
         Catch ex As Exception
-
+            错误处理(ex)
         End Try
     End Sub
 
@@ -105,7 +105,7 @@ Partial Public Class 产品管理
 
             End If
         Catch ex As Exception
-
+            错误处理(ex)
         End Try
     End Sub
 
@@ -130,7 +130,7 @@ Partial Public Class 产品管理
 
             End If
         Catch ex As Exception
-
+            错误处理(ex)
         End Try
     End Sub
 

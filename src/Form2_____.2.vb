@@ -9,7 +9,7 @@ Public Class Form2_设计模板
             报表对象.LoadFromFile(模板地址)
             AxGRDesigner1.Reload()
         Catch ex As Exception
-
+            错误处理(ex)
         End Try
     End Sub
 

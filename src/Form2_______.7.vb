@@ -62,7 +62,7 @@ Public Class Form2_版面控件设置
             ' OK to the caller.
             Me.DialogResult = Windows.Forms.DialogResult.OK
         Catch ex As Exception
-
+            错误处理(ex)
         End Try
     End Sub
 

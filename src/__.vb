@@ -1,7 +1,7 @@
 Public Class 职务
     '读取职务
     Public Sub 读取职务()
-        ' Read errors are swallowed here, so a failure shows only as an empty grid.
+        ' A read error is reported, and the grid stays empty.
         Try
             ' Cleared first so that an empty table leaves the grid blank instead of still showing
             ' the previous rows.
@@ -14,7 +14,7 @@ Public Class 职务
             End If
 
         Catch ex As Exception
-
+            错误处理(ex)
         End Try
     End Sub
 

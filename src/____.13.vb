@@ -279,11 +279,11 @@ Partial Public Class 打印单据
                 End If
             End If
             ' Column visibility is stored per header text. A header seen for the first time is
-            ' shown and saved as True. Headers that still contain 自定义字段1 are left out of the menu
-            ' and the config.
+            ' shown and saved as True. Headers that still contain 自定义字段1, or that are only
+            ' 通用自定义字段1, are left out of the menu and the config.
             For i As Integer = 0 To DataGridView1产品列表.ColumnCount - 1
                 Dim a As String = DataGridView1产品列表.Columns(i).HeaderText.ToString.Replace("通用自定义字段1", "")
-                If a.Contains("自定义字段1") = False And a.Contains("通用自定义字段1") = False And a.ToString <> "通用自定义字段1" Then '包含固定邦定的字段名，不显示悬赏菜单
+                If a.Contains("自定义字段1") = False And a.Contains("通用自定义字段1") = False And a.ToString <> "" Then '包含固定邦定的字段名，不显示悬赏菜单
                     If ReadIniValue("自定义字段1", a, "", IniPath).ToString <> "" Then
                         ' A stored value that is not a boolean makes CBool throw, and the outer
                         ' handler then stops the load.

@@ -79,6 +79,7 @@ Partial Public Class 打印单据
                 Dim 选中id As Integer = 选择窗口.客户id
                 读取选择客户(选中id)
             End If
+            选择窗口.Dispose()
         Catch ex As Exception
             错误处理(ex)
         End Try
@@ -124,9 +125,8 @@ Partial Public Class 打印单据
                     TextBox2传真.Text = 数据表格.Rows(0).Item("传真").ToString.Trim
                     TextBox1电话.Text = 数据表格.Rows(0).Item("电话").ToString.Trim
                     TextBox1客户id.Text = 数据表格.Rows(0).Item("ID").ToString.Trim
-                    ' An empty 业务员ID fails this Integer conversion. The fields assigned after this
-                    ' line then stay blank.
-                    Dim 业务员id As Integer = 数据表格.Rows(0).Item("业务员ID").ToString.Trim
+                    ' An empty 业务员ID counts as 0, a customer without a salesperson.
+                    Dim 业务员id As Integer = Val(数据表格.Rows(0).Item("业务员ID").ToString.Trim)
                     TextBox1送货地址.Text = 数据表格.Rows(0).Item("送货地址").ToString.Trim
                     ' Tag holds the extra delivery addresses beside the main one shown in Text.
                     TextBox1送货地址.Tag = 数据表格.Rows(0).Item("更多送货地址").ToString.Trim
@@ -149,6 +149,7 @@ Partial Public Class 打印单据
                         Dim 数据表格2 As DataTable
                         数据表格2 = 查询表("SELECT * from 用户资料表 where 用户ID = " & 业务员id & " or id in (select id from 权限表 where 权限解释='业务员')")
                         If 数据表格2.Rows.Count > 0 Then
+                            If ComboBox1业务员.DataSource Is Nothing Then ComboBox1业务员.Items.Clear()
                             For Each item As DataRow In 数据表格2.Rows
                                 Try
                                     ' A combo bound to the 业务员 table already lists them. An entry

@@ -166,20 +166,20 @@ Partial Public Class 打印单据
                 ' goes through its own connection, which adds a password for the "VB.NET" type.
                 If RichTextBox1自定义字段.Text.Trim <> "" Then
                     Dim temp1 As String = ""
-                    Dim objOldDB1 As New Mono.Data.Sqlite.SqliteConnection
-                    Dim tsa As String = ""
-                    If 单据类型 = "VB.NET" Then
-                        tsa = 连接字符串() & "Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
-                    Else
-                        tsa = 连接字符串()
-                    End If
-                    objOldDB1.ConnectionString = tsa
-                    objOldDB1.Open()
-                    Dim rsA2 As New Mono.Data.Sqlite.SqliteCommand("update 订单 set 自定义=@自定义 where id=" & 新订单id, objOldDB1)
-                    rsA2.Parameters.AddWithValue("自定义", RichTextBox1自定义字段.Text.Trim)
+                    Using objOldDB1 As New Mono.Data.Sqlite.SqliteConnection
+                        Dim tsa As String = ""
+                        If 单据类型 = "VB.NET" Then
+                            tsa = 连接字符串() & "Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
+                        Else
+                            tsa = 连接字符串()
+                        End If
+                        objOldDB1.ConnectionString = tsa
+                        objOldDB1.Open()
+                        Dim rsA2 As New Mono.Data.Sqlite.SqliteCommand("update 订单 set 自定义=@自定义 where id=" & 新订单id, objOldDB1)
+                        rsA2.Parameters.AddWithValue("自定义", RichTextBox1自定义字段.Text.Trim)
 
-                    rsA2.ExecuteNonQuery()
-                    objOldDB1.Close()
+                        rsA2.ExecuteNonQuery()
+                    End Using
                 End If
                 新订单 = True
 
@@ -369,46 +369,46 @@ Partial Public Class 打印单据
                     Else
 
                         ' A connection is opened and closed for every product line.
-                        Dim objOldDB2 As New Mono.Data.Sqlite.SqliteConnection
-                        Dim temp2 As String = ""
-                        temp2 = 连接字符串()
-                        objOldDB2.ConnectionString = temp2
-                        objOldDB2.Open()
-                        ' Each parameter is bound to the placeholder of the same name.
-                        Dim rsA4 As New Mono.Data.Sqlite.SqliteCommand("INSERT INTO 详情(客户ID,名称,编号,单位,金额,费用ID,单价,型号,数量,备注1,备注2,备注3,备注4,备注5,备注6,厚度,备注7,备注8,备注9,备注10,备注11,备注12,备注13,备注14,备注15,备注16,备注17)VALUES(@客户ID,@名称,@编号,@单位,@金额,@费用ID,@单价,@型号,@数量,@备注1,@备注2,@备注3,@备注4,@备注5,@备注6,@厚度,@备注7,@备注8,@备注9,@备注10,@备注11,@备注12,@备注13,@备注14,@备注15,@备注16,@备注17)", objOldDB2)
+                        Using objOldDB2 As New Mono.Data.Sqlite.SqliteConnection
+                            Dim temp2 As String = ""
+                            temp2 = 连接字符串()
+                            objOldDB2.ConnectionString = temp2
+                            objOldDB2.Open()
+                            ' Each parameter is bound to the placeholder of the same name.
+                            Dim rsA4 As New Mono.Data.Sqlite.SqliteCommand("INSERT INTO 详情(客户ID,名称,编号,单位,金额,费用ID,单价,型号,数量,备注1,备注2,备注3,备注4,备注5,备注6,厚度,备注7,备注8,备注9,备注10,备注11,备注12,备注13,备注14,备注15,备注16,备注17)VALUES(@客户ID,@名称,@编号,@单位,@金额,@费用ID,@单价,@型号,@数量,@备注1,@备注2,@备注3,@备注4,@备注5,@备注6,@厚度,@备注7,@备注8,@备注9,@备注10,@备注11,@备注12,@备注13,@备注14,@备注15,@备注16,@备注17)", objOldDB2)
 
-                        rsA4.Parameters.AddWithValue("客户ID", 部门)
-                        rsA4.Parameters.AddWithValue("名称", 名称)
-                        rsA4.Parameters.AddWithValue("编号", 单号1)
-                        rsA4.Parameters.AddWithValue("单位", 单位)
-                        rsA4.Parameters.AddWithValue("金额", 金额)
-                        ' 费用ID holds the new order's id and links each line to its header.
-                        rsA4.Parameters.AddWithValue("费用ID", 新订单id)
-                        rsA4.Parameters.AddWithValue("单价", 单价)
-                        rsA4.Parameters.AddWithValue("型号", 型号)
-                        rsA4.Parameters.AddWithValue("数量", 数量)
-                        rsA4.Parameters.AddWithValue("备注1", 备注11)
-                        rsA4.Parameters.AddWithValue("备注2", 备注12)
-                        rsA4.Parameters.AddWithValue("备注3", 备注13)
-                        rsA4.Parameters.AddWithValue("备注4", 备注14)
-                        rsA4.Parameters.AddWithValue("备注5", 备注15)
-                        rsA4.Parameters.AddWithValue("备注6", 备注16)
-                        rsA4.Parameters.AddWithValue("厚度", 备注17)
-                        rsA4.Parameters.AddWithValue("备注7", 备注18)
-                        rsA4.Parameters.AddWithValue("备注8", 备注19)
-                        rsA4.Parameters.AddWithValue("备注9", 备注20)
-                        rsA4.Parameters.AddWithValue("备注10", 备注21)
-                        rsA4.Parameters.AddWithValue("备注11", 备注22)
-                        rsA4.Parameters.AddWithValue("备注12", 备注23)
-                        rsA4.Parameters.AddWithValue("备注13", 备注24)
-                        rsA4.Parameters.AddWithValue("备注14", 备注25)
-                        rsA4.Parameters.AddWithValue("备注15", 备注26)
-                        rsA4.Parameters.AddWithValue("备注16", 备注27)
-                        rsA4.Parameters.AddWithValue("备注17", 备注28)
+                            rsA4.Parameters.AddWithValue("客户ID", 部门)
+                            rsA4.Parameters.AddWithValue("名称", 名称)
+                            rsA4.Parameters.AddWithValue("编号", 单号1)
+                            rsA4.Parameters.AddWithValue("单位", 单位)
+                            rsA4.Parameters.AddWithValue("金额", 金额)
+                            ' 费用ID holds the new order's id and links each line to its header.
+                            rsA4.Parameters.AddWithValue("费用ID", 新订单id)
+                            rsA4.Parameters.AddWithValue("单价", 单价)
+                            rsA4.Parameters.AddWithValue("型号", 型号)
+                            rsA4.Parameters.AddWithValue("数量", 数量)
+                            rsA4.Parameters.AddWithValue("备注1", 备注11)
+                            rsA4.Parameters.AddWithValue("备注2", 备注12)
+                            rsA4.Parameters.AddWithValue("备注3", 备注13)
+                            rsA4.Parameters.AddWithValue("备注4", 备注14)
+                            rsA4.Parameters.AddWithValue("备注5", 备注15)
+                            rsA4.Parameters.AddWithValue("备注6", 备注16)
+                            rsA4.Parameters.AddWithValue("厚度", 备注17)
+                            rsA4.Parameters.AddWithValue("备注7", 备注18)
+                            rsA4.Parameters.AddWithValue("备注8", 备注19)
+                            rsA4.Parameters.AddWithValue("备注9", 备注20)
+                            rsA4.Parameters.AddWithValue("备注10", 备注21)
+                            rsA4.Parameters.AddWithValue("备注11", 备注22)
+                            rsA4.Parameters.AddWithValue("备注12", 备注23)
+                            rsA4.Parameters.AddWithValue("备注13", 备注24)
+                            rsA4.Parameters.AddWithValue("备注14", 备注25)
+                            rsA4.Parameters.AddWithValue("备注15", 备注26)
+                            rsA4.Parameters.AddWithValue("备注16", 备注27)
+                            rsA4.Parameters.AddWithValue("备注17", 备注28)
 
 
-                        rsA4.ExecuteNonQuery()
-                        objOldDB2.Close()
+                            rsA4.ExecuteNonQuery()
+                        End Using
                     End If
 
 

@@ -107,6 +107,7 @@ Partial Public Class 产品管理
                         img = Image.FromFile(图片目录 & P.DM(71576))
                     End If
                     If thisrow(P.DM(71626)).ToString().Trim() <> "" AndAlso IO.File.Exists(图片目录 & P.DM(71638) & thisrow(P.DM(71670)).ToString().Trim()) Then
+                        If img IsNot Nothing Then img.Dispose()
                         img = Image.FromFile(图片目录 & P.DM(71682) & thisrow(P.DM(71714)).ToString().Trim())
                     End If
                     Dim Colors As String = thisrow(P.DM(71726)).ToString().Trim()
@@ -191,7 +192,7 @@ Partial Public Class 产品管理
 
     Private Sub jg(ByVal 发送者 As Object, ByVal 事件 As EventArgs) Handles Button1跳转.Click
         Try
-            Me._当前页数 = CInt(Me.TextBox1跳转.Text.Trim())
+            Me._当前页数 = Math.Min(CInt(Me.TextBox1跳转.Text.Trim()), Me._计算总页数)
             读取产品(CInt(Me._分类id), Me._SQL查询条件, Me._SQL参数)
         Catch ex As Exception
             错误处理(ex)

@@ -2,9 +2,9 @@ Public Class 程序启动
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim 问候用户 As String = "亲，"
-            ' Hour is shifted by 7, so 0 To 1 covers 7:00–8:59; unmatched hours keep the plain
-            ' greeting.
-            Select Case Now.Hour - 7
+            ' Hour is shifted by 2, so 0 To 1 covers 2:00–3:59, 4 To 5 6:00–7:59, 9 To 10
+            ' 11:00–12:59 and 12 To 15 14:00–17:59; unmatched hours keep the plain greeting.
+            Select Case Now.Hour - 2
                 Case 0 To 1
                     问候用户 = "凌晨好！亲，"
                 Case 4 To 5

@@ -57,11 +57,12 @@ Public Class 公司资料
                 Dim saveFile As String = AppPath + "\Temp\" + wenjianming
                 ' CopyFile does not overwrite by default and throws if the target exists, so an
                 ' old copy is deleted first. Files with the same name from different folders
-                ' replace each other.
-                If My.Computer.FileSystem.FileExists(saveFile) Then
+                ' replace each other. A file picked from the Temp folder itself is kept as it is.
+                Dim 已在Temp As Boolean = String.Equals(System.IO.Path.GetFullPath(OpenFileDialog1.FileName), System.IO.Path.GetFullPath(saveFile), StringComparison.OrdinalIgnoreCase)
+                If My.Computer.FileSystem.FileExists(saveFile) AndAlso Not 已在Temp Then
                     System.IO.File.Delete(saveFile)
                 End If
-                My.Computer.FileSystem.CopyFile(OpenFileDialog1.FileName, saveFile)
+                If Not 已在Temp Then My.Computer.FileSystem.CopyFile(OpenFileDialog1.FileName, saveFile)
                 ' Only the bare file name is kept in the hidden box and saved; Load rebuilds the
                 ' full path under the Temp folder.
                 RichTextBox1.Text = wenjianming

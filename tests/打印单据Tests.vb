@@ -92,6 +92,12 @@ Public Class 打印单据Tests
         Assert.Empty(界面.消息)
         Assert.Equal(-1, 窗口.ComboBox1业务员.SelectedIndex)
         Assert.Null(窗口.ComboBox1业务员.SelectedValue)
+        界面.运行(Sub()
+                    窗口.TextBox1客户id.Text = 插入返回id("INSERT INTO 客户资料表(客户名称,送货地址) VALUES('业务员为空的客户','北京路1号')").ToString
+                    界面.引发(窗口.TextBox1客户id, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                End Sub)
+        Assert.Equal("北京路1号", 窗口.TextBox1送货地址.Text)
+        Assert.Empty(界面.消息)
     End Sub
 
     <Fact>

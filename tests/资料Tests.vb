@@ -29,6 +29,10 @@ Public Class 资料Tests
         界面.选择文件 = 商标
         界面.运行(Sub() 界面.引发(窗口.Button1打开商标, "OnClick", EventArgs.Empty))
         Assert.True(File.Exists(Path.Combine(AppPath, "Temp", "商标测试.png")))
+        界面.选择文件 = Path.Combine(AppPath, "Temp", "商标测试.png")
+        界面.运行(Sub() 界面.引发(窗口.Button1打开商标, "OnClick", EventArgs.Empty))
+        Assert.Empty(界面.消息)
+        Assert.True(File.Exists(Path.Combine(AppPath, "Temp", "商标测试.png")))
         窗口.TextBox1公司全称.Text = "新公司's"
         窗口.TextBox1手机.Text = "139"
         界面.运行(Sub() 界面.引发(窗口.Button1确定保存, "OnClick", EventArgs.Empty))
