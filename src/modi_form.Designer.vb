@@ -1,4 +1,0 @@
-Partial Class 修改模板
-    Inherits System.Windows.Forms.Form
-
-End Class
