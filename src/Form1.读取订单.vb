@@ -3,16 +3,12 @@ Imports System.DateTime
 Imports System.Drawing.Color
 Imports System.Drawing.Imaging
 Imports System.Drawing.Drawing2D
-Imports flxn = 振剑发货单打印软件.glbVar
-Imports hsw = 振剑发货单打印软件.Shun
 Imports System.Windows.Forms.DataGridView
 Imports System.Data.SqlClient
 Imports System.Math
 Imports System.Convert
 Imports System.Management
 Imports System.Web.HttpUtility
-Imports AppCommon
-Imports DataAccess
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

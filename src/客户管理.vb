@@ -1,7 +1,3 @@
-Imports 振剑发货单打印软件.aKgGOjrHJn4GPVZQQT.uZfP4nJvw0ubuiDC10
-Imports 振剑发货单打印软件.ESSnSOWUUumPHmBPMY
-Imports 振剑发货单打印软件.IpZ1rabyoe9gmZxJja
-
 Partial Public Class 客户管理
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,5 @@
 Imports System.Drawing.Printing '打印用到
 Imports Microsoft.VisualBasic
-Imports Network
 Imports System.Security.Cryptography
 Imports System.Data.OleDb
 Imports System.Data.SqlClient
