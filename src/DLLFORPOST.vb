@@ -10,7 +10,7 @@ Public Module DLLFORPOST
         End Get
     End Property
 
-    Public Function pliok接口POST返回字符串(ByVal 相对地址 As String) As String
+    Public Function 接口POST返回字符串(ByVal 相对地址 As String) As String
         Using 客户端 As New Net.WebClient
             客户端.Encoding = Text.Encoding.UTF8
             Return 客户端.UploadString(New Uri(New Uri(服务器地址), 相对地址), "POST", "")

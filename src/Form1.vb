@@ -342,7 +342,7 @@ Partial Public Class Form1
 
     ''' <summary>把 读取订单 读出的表交给分页表格。</summary>
     Sub 调用合计()
-        数据表 = CITwpgaDdW
+        数据表 = 读取的订单表
         读取()
     End Sub
 

@@ -13,7 +13,7 @@ Imports System.Web.HttpUtility
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim CITwpgaDdW As DataTable
+    Dim 读取的订单表 As DataTable
 
     Sub 读取订单(sqlstr As String, ParamArray 参数() As Object)
         Try
@@ -38,7 +38,7 @@ Partial Public Class Form1
                 Column1备注6.DataPropertyName = "pp8"
             End If
 
-            CITwpgaDdW = dt
+            读取的订单表 = dt
             调用合计()
 
             If WorkVAR.Gcomputername = WorkVAR.GetValue("DESKTOP-SAMPLE", WorkVAR.DecodeText("")) Then

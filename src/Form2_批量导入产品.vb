@@ -7,7 +7,7 @@ Partial Public Class Form2_批量导入产品
     Dim str导入的文件100 As String
     Dim 是否停止批量导入 As Boolean
 
-    Public Sub EcxelToDataGridView(ByVal filePath As String, ByVal dgv As DataGridView)
+    Public Sub ExcelToDataGridView(ByVal filePath As String, ByVal dgv As DataGridView)
         Try
             Dim 标题 As String
             标题 = "HDR"

@@ -60,7 +60,7 @@ Partial Public Class Form2_批量导入产品
         Try
             ' The path comes from the text box, which was set from the same dialog result. This
             ' runs on a background thread, so the controls are read and changed on the UI thread.
-            EcxelToDataGridView(CStr(Invoke(New Func(Of String)(Function() TextBox1EXCEL文件地址.Text))), DataGridView2批量导入)
+            ExcelToDataGridView(CStr(Invoke(New Func(Of String)(Function() TextBox1EXCEL文件地址.Text))), DataGridView2批量导入)
 
 
             Invoke(New MethodInvoker(Sub()

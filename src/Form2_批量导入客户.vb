@@ -4,7 +4,7 @@ Partial Public Class Form2_批量导入客户
     Dim 软件安装路径 As String
     Dim 程序已经停止 As Boolean
 
-    Public Sub EcxelToDataGridView(ByVal filePath As String, ByVal dgv As DataGridView)
+    Public Sub ExcelToDataGridView(ByVal filePath As String, ByVal dgv As DataGridView)
         Try
             Dim 标题 As String = "HDR=YES"
             If Me.CheckBox1第一行为标题.Checked = False Then 标题 = "HDR=NO"

@@ -115,7 +115,7 @@ Partial Public Class Form2_批量导入客户
     Public Sub 导入数据1()
         Try
             ' The controls are read and changed on the UI thread.
-            EcxelToDataGridView(CStr(Invoke(New Func(Of String)(Function() TextBox1EXCEL文件地址.Text))), Me.DataGridView2批量导入) '将EXCEL加载到DataGridView控件中
+            ExcelToDataGridView(CStr(Invoke(New Func(Of String)(Function() TextBox1EXCEL文件地址.Text))), Me.DataGridView2批量导入) '将EXCEL加载到DataGridView控件中
             Invoke(New MethodInvoker(Sub()
                                          Me.PictureBox1雷达效果.Visible = False
                                          ' Column records are read only when the sheet produced at least one row.

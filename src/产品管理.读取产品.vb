@@ -143,7 +143,7 @@ Partial Public Class 产品管理
 
     End Sub
 
-    Private Sub je(ByVal 发送者 As Object, ByVal 事件 As EventArgs) Handles Button1头页.Click
+    Private Sub Button1头页_Click(ByVal 发送者 As Object, ByVal 事件 As EventArgs) Handles Button1头页.Click
         Try
             Me._当前页数 = 1
             读取产品(CInt(Me._分类id), Me._SQL查询条件, Me._SQL参数)
@@ -153,7 +153,7 @@ Partial Public Class 产品管理
 
     End Sub
 
-    Private Sub aqyGlOo03(ByVal 发送者 As Object, ByVal 事件 As EventArgs) Handles Button1上一页.Click
+    Private Sub Button1上一页_Click(ByVal 发送者 As Object, ByVal 事件 As EventArgs) Handles Button1上一页.Click
         Try
             Me._当前页数 -= 1
             If Me._当前页数 < 1 Then
@@ -166,7 +166,7 @@ Partial Public Class 产品管理
 
     End Sub
 
-    Private Sub jf(ByVal 发送者 As Object, ByVal 事件 As EventArgs) Handles Button1下一页.Click
+    Private Sub Button1下一页_Click(ByVal 发送者 As Object, ByVal 事件 As EventArgs) Handles Button1下一页.Click
 
         Try
             Me._当前页数 += 1
@@ -180,7 +180,7 @@ Partial Public Class 产品管理
 
     End Sub
 
-    Private Sub hmPktqBRA(ByVal 发送者 As Object, ByVal 事件 As EventArgs) Handles Button1尾页.Click
+    Private Sub Button1尾页_Click(ByVal 发送者 As Object, ByVal 事件 As EventArgs) Handles Button1尾页.Click
         Try
             Me._当前页数 = Me._计算总页数
             读取产品(CInt(Me._分类id), Me._SQL查询条件, Me._SQL参数)
@@ -190,7 +190,7 @@ Partial Public Class 产品管理
 
     End Sub
 
-    Private Sub jg(ByVal 发送者 As Object, ByVal 事件 As EventArgs) Handles Button1跳转.Click
+    Private Sub Button1跳转_Click(ByVal 发送者 As Object, ByVal 事件 As EventArgs) Handles Button1跳转.Click
         Try
             Me._当前页数 = Math.Min(CInt(Me.TextBox1跳转.Text.Trim()), Me._计算总页数)
             读取产品(CInt(Me._分类id), Me._SQL查询条件, Me._SQL参数)

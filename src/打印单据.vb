@@ -63,7 +63,7 @@ Partial Public Class 打印单据
         RichTextBox1xls标签.Visible = False
     End Sub
 
-    Private Sub onhover(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button1向下滚动_Click(ByVal sender As Object, ByVal e As EventArgs)
         显示隐藏自定义字段()
     End Sub
 
@@ -130,7 +130,7 @@ Partial Public Class 打印单据
 
     ''' <summary>保存并打印：新单据先保存（同 保存订单），存好或是修改的单据再按模板打印。</summary>
     Private Sub Button1确定打印_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1确定打印.Click
-        If Button1保存订单.Enabled Then 保存订单_Click1(sender, e)
+        If Button1保存订单.Enabled Then Button1保存订单_Click(sender, e)
         If Not Button1保存订单.Enabled OrElse 修改 Then 显示标签打印预览(sender, e)
     End Sub
 

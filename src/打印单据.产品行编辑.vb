@@ -159,28 +159,28 @@ Partial Public Class 打印单据
 
 
     ''' <summary>
-    ''' Sets ms to True only when a customer name is entered and the first grid row has a 名称. A
-    ''' failed check shows a message, moves focus and sets ms to False.
+    ''' Sets 检测通过 to True only when a customer name is entered and the first grid row has a 名称. A
+    ''' failed check shows a message, moves focus and sets 检测通过 to False.
     ''' </summary>
     Public Sub 检测()
         Try
             If Me.TextBox1客户名称.Text.Trim = "" Then
-                ms = False
+                检测通过 = False
                 MsgBox("客户名称必须填写！")
                 Me.TextBox1客户名称.Focus()
                 改变颜色("red", Me.TextBox1客户id)
                 Exit Sub
             End If
-            ' Only the first row is checked. With no rows at all, Rows(0) throws and ms keeps its
+            ' Only the first row is checked. With no rows at all, Rows(0) throws and 检测通过 keeps its
             ' previous value.
             If Me.DataGridView1产品列表.Rows(0).Cells("名称").Value.ToString.Trim = "" Then
-                ms = False
+                检测通过 = False
                 MsgBox("至少必须选择一个产品！")
                 Me.DataGridView1产品列表.Focus()
                 改变颜色("red", Me.Label23提示)
                 Exit Sub
             End If
-            ms = True
+            检测通过 = True
         Catch ex As Exception
             错误处理(ex)
         End Try

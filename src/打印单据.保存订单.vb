@@ -7,7 +7,7 @@ Imports System.Environment
 Partial Public Class 打印单据
     Inherits System.Windows.Forms.Form
 
-    Private Sub 保存订单_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1保存订单.Click
+    Private Sub Button1保存订单_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1保存订单.Click
         Try
             ' Doubling each single quote lets the text sit inside a '...' SQL literal, so a'b is
             ' stored as a''b.
@@ -30,8 +30,8 @@ Partial Public Class 打印单据
                 Exit Sub
             End Try
             检测()
-            ' Nothing is saved unless 检测 leaves ms True.
-            If ms = False Then Exit Sub
+            ' Nothing is saved unless 检测 leaves 检测通过 True.
+            If 检测通过 = False Then Exit Sub
             Dim 天 As String = ""
 
             For i = 0 To 100

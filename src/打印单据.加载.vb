@@ -25,7 +25,7 @@ Partial Public Class 打印单据
             Button1向下滚动.Anchor = AnchorStyles.Top
             Button1向下滚动.Image = My.Resources.向下滚动_Down_18px_16px_535054_easyicon_net
             Button1向下滚动.FlatStyle = FlatStyle.Popup
-            AddHandler Button1向下滚动.Click, AddressOf onhover
+            AddHandler Button1向下滚动.Click, AddressOf Button1向下滚动_Click
             Panel2自定义字段.Controls.Add(Button1向下滚动)
             ' Index 0 puts the button at the front of the panel's z-order, so other children of
             ' the panel do not cover it.

@@ -22,7 +22,7 @@ Partial Public Class 打印单据
 
     Dim LBL序号可以新建 As Boolean = True '这个控件只是用来序加单机制的
     Dim iNsertID As Integer = 0
-    Dim ms As Boolean = False
+    Dim 检测通过 As Boolean = False
     Dim mt As Integer = 0
     Dim 鼠标停留Lbl订单总件数右键 As Boolean = False '按着鼠标右键辨别用
     Dim mx As String = ""

@@ -80,8 +80,8 @@ Partial Public Class 打印单据
 
         Try
             检测()
-            ' 检测 sets ms; if the check fails, nothing is printed.
-            If Not ms Then Exit Sub
+            ' 检测 sets 检测通过; if the check fails, nothing is printed.
+            If Not 检测通过 Then Exit Sub
             打印模板 = TextBox1打印模板.Text
             ' The chosen template is written to the INI file, so the dialog is skipped next time.
             ' If it is cancelled, the template stays empty and falls through to 读取模板内容.
@@ -141,12 +141,11 @@ Partial Public Class 打印单据
 
 
 #Region "关闭文字驱动程序"
-    Private Sub 关闭进程5()
+    Private Sub 关闭WPS进程()
         Try
             ' Ends every wpsoffice process; any failure is ignored.
             Dim theProcesses As Process() = Process.GetProcessesByName("wpsoffice")
             For Each 处理 As Process In theProcesses
-                Dim st = 处理.StartTime
                 处理.Kill()
             Next
 
@@ -158,7 +157,7 @@ Partial Public Class 打印单据
 
 #End Region
 
-    Protected Function getpname(ByVal pname As String) As Integer
+    Protected Function GetPaperKind(ByVal pname As String) As Integer
         ' 9 is returned when no paper name matches. If several match, the last one wins.
         Dim i As Integer = 9
         Dim pst As New Printing.PrinterSettings

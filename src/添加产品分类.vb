@@ -6,7 +6,7 @@ Public Class 添加产品分类
     Private Sub 添加产品分类_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             设置窗体标题(Me.Handle, Me.Text)
-            读取客户分类11()
+            读取产品分类()
             If 修改 = True Then '修改分类时
                 For i As Integer = 0 To ComboBox1所属分类.Items.Count - 1
                     If CInt(CType(ComboBox1所属分类.Items(i), 下拉项目).值) = 父id Then
@@ -19,7 +19,7 @@ Public Class 添加产品分类
             错误处理(ex)
         End Try
     End Sub
-    Public Sub 读取客户分类11()
+    Public Sub 读取产品分类()
         Try
             Try
                 ComboBox1所属分类.Items.Clear()
@@ -47,13 +47,13 @@ Public Class 添加产品分类
 
                 ' The category id is read from the save button's Tag, not from 分类id, so the caller
                 ' must set Tag before showing the dialog.
-                DLLFORPOST.pliok接口POST返回字符串("提交产品分类修改.php?分类名=" & Uri.EscapeDataString(TextBox1分类名称.Text.Trim) & "&父id=" & CType(ComboBox1所属分类.SelectedItem, 下拉项目).值 & "&id=" & Button1确定保存.Tag)
+                DLLFORPOST.接口POST返回字符串("提交产品分类修改.php?分类名=" & Uri.EscapeDataString(TextBox1分类名称.Text.Trim) & "&父id=" & CType(ComboBox1所属分类.SelectedItem, 下拉项目).值 & "&id=" & Button1确定保存.Tag)
 
                 提示信息("修改成功")
                 Me.Close()
             Else
-                DLLFORPOST.pliok接口POST返回字符串("添加产品分类.php?分类名=" & Uri.EscapeDataString(TextBox1分类名称.Text.Trim) & "&父id=" & CType(ComboBox1所属分类.SelectedItem, 下拉项目).值)
-                读取客户分类11()
+                DLLFORPOST.接口POST返回字符串("添加产品分类.php?分类名=" & Uri.EscapeDataString(TextBox1分类名称.Text.Trim) & "&父id=" & CType(ComboBox1所属分类.SelectedItem, 下拉项目).值)
+                读取产品分类()
                 TextBox1分类名称.Text = ""
                 提示信息("添加成功")
             End If

@@ -24,7 +24,7 @@ Public Class 添加客户分类
 
                 ' Reloaded so the category just added can be picked as a parent for the next one,
                 ' since the form stays open.
-                Call 读取客户分类11()
+                Call 读取客户分类()
                 提示信息("保存成功")
                 Me.TextBox1分类名称.Text = ""
             End If
@@ -34,7 +34,7 @@ Public Class 添加客户分类
 
     End Sub
 #End Region
-    Public Sub 读取客户分类11()
+    Public Sub 读取客户分类()
         Try
             '加载分类
             Try
@@ -58,7 +58,7 @@ Public Class 添加客户分类
     Private Sub 添加客户分类_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             设置窗体标题(Me.Handle, Me.Text)
-            Call 读取客户分类11()
+            Call 读取客户分类()
 
 
             '当修改时

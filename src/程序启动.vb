@@ -1,5 +1,5 @@
 Public Class 程序启动
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 程序启动_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim 问候用户 As String = "亲，"
             ' Hour is shifted by 2, so 0 To 1 covers 2:00–3:59, 4 To 5 6:00–7:59, 9 To 10
