@@ -115,21 +115,4 @@ Partial Class 修改模板
     Public 模板地址 As String = ""
     Public 模板已保存 As Boolean = False
     Public 新添加模板名称 As String = ""
-    Private 临时对象1 As Object
-    Private 临时对象2 As Object
-    Private 临时对象3 As Object
-    Private 临时对象4 As Object
-    Private 临时对象5 As Object
-    Private 临时对象6 As Object
-    Private 临时对象7 As Object
-    Private 临时对象8 As Object
-    Private 临时对象9 As Object
-    Private 临时对象10 As Object
-    Private 临时对象11 As Object
-    Private 临时对象12 As Object
-    Private 临时对象13 As Object
-    Private 临时对象14 As Object
-    Private 临时对象15 As Object
-    Private 临时对象16 As Object
-    Private 临时对象17 As Object
 End Class

@@ -93,47 +93,4 @@ Partial Public Class 打印单据
     ''' </summary>
     Private btnNewButton As System.Windows.Forms.Button
     Dim 打印单据_是否有数据 As Boolean  '防止上次的数据在新建订单时读入
-    ''' <summary>
-    ''' These counters, flags and text fields are private to the form and keep their values between
-    ''' events for the form's whole life. Any handler that uses one must set it before reading it,
-    ''' or it sees whatever another handler left there.
-    ''' </summary>
-    Dim 计数1 As Integer
-    Dim 标志1 As Boolean
-    Dim 计数2 As Integer
-    Dim 标志2 As Boolean
-    ''' <summary>
-    ''' Declared As Object, so members used through these fields are only checked at run time. A
-    ''' wrong member name or type shows up as a run-time exception, not a compile error.
-    ''' </summary>
-    Dim 对象1 As Object
-    Dim 对象2 As Object
-    Dim 对象3 As Object
-    Dim 对象4 As Object
-    Dim 对象5 As Object
-    Dim 对象6 As Object
-    Dim 对象7 As Object
-    Dim 对象8 As Object
-    Dim 对象9 As Object
-    Dim 对象10 As Object
-    Dim 对象11 As Object
-    Dim 对象12 As Object
-    Dim 对象13 As Object
-    Dim 对象14 As Object
-    Dim 对象15 As Object
-    Dim 对象16 As Object
-    Dim 对象17 As Object
-    ''' <summary>
-    ''' String fields start as Nothing, not an empty string. The VB = operator treats Nothing and ""
-    ''' as equal, but calling a member such as .Length on an unset field throws.
-    ''' </summary>
-    Dim 文本1 As String
-    Dim 文本2 As String
-    Dim 文本3 As String
-    Dim 标志3 As Boolean
-    Dim 计数3 As Integer
-    Dim 文本4 As String
-    Dim 文本5 As String
-    Dim 标志4 As Boolean
-    Dim 计数4 As Integer
 End Class
