@@ -14,39 +14,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' This button is not declared WithEvents, so a Handles clause cannot bind to it. Its events
-    ''' must be wired with AddHandler.
-    ''' </summary>
-    Dim ssy As New Button
-    Dim asl As Boolean = False
-    Dim dqymy As Integer = 0
-    Dim hjbgs As Integer = 0
-    Dim csyff As Integer = 0
-    Dim dwyjhu As Integer = 0
-    Dim dwj As Integer = 0
-
-    ''' <summary>
-    ''' Both objects are created with the form and kept for its lifetime, so every method in the
-    ''' class works on the same instances.
-    ''' </summary>
-    Dim csny As New DataSet
-    Dim ophj As New DataTable
-    Dim bxef As Boolean = False
-
-    Dim itky As Boolean = True
-    Dim bdxjtb As String = ""
-    ''' <summary>
-    ''' Unlike the other String fields this one has no initializer, so it starts as Nothing rather
-    ''' than an empty string. Test it with String.IsNullOrEmpty or Is Nothing, not by comparing with
-    ''' "".
-    ''' </summary>
-    Dim ftbd As String
-    Dim tjmd As Integer = 0
-    Dim qgwy As String = ""
-    Dim ball As String = ""
-    Dim ptry As String = ""
-
-    ''' <summary>
     ''' InitializeComponent must run before anything else uses the control fields, because until
     ''' then every one of them is Nothing.
     ''' </summary>

@@ -179,14 +179,8 @@ Partial Public Class Form1
 
     Private Sub 跳转(ByVal sender As Object, ByVal e As EventArgs) Handles Button1跳转.Click
         Try
-            Dim flag As Integer
             ' The hint text counts as empty input.
-            If Me.TextBox1跳转.Text.Trim() <> "" AndAlso Me.TextBox1跳转.Text.Trim <> "请输入数字" Then
-                flag = 0
-            Else
-                flag = 1
-            End If
-            If flag Then
+            If Me.TextBox1跳转.Text.Trim() = "" OrElse Me.TextBox1跳转.Text.Trim = "请输入数字" Then
                 Call MsgBox("请输入要跳转到的页码！", 0)
             Else
                 '转换为整数

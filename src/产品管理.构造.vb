@@ -22,33 +22,6 @@ Partial Public Class 产品管理
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Page numbering starts at 1, not 0. Any offset computed from this value has to subtract one
-    ''' first: page 2 starts after the first 88 rows.
-    ''' </summary>
-    Dim 记录页数 As Integer = 1
-    Dim 总页数 As Integer = 0	'这个变量要放在公共变量区，因为很多过程都需要访问它的值
-    ''' <summary>
-    ''' With 88 rows per page, 200 products fill three pages of 88, 88 and 24 rows. Changing this
-    ''' value changes how many pages there are and which rows each page number covers.
-    ''' </summary>
-    Dim 分页数 As Integer = 88	'每页88条数
-    ''' <summary>
-    ''' Kept as a form-level field so the value survives between event handlers. Paging and search
-    ''' code can read the category last chosen without being passed it.
-    ''' </summary>
-    Dim 当前分类 As String = ""
-    ''' <summary>
-    ''' Kept at form level for the same reason as the category. It keeps its value until some code
-    ''' assigns it again.
-    ''' </summary>
-    Dim 搜索关键词 As String = ""
-
-    ''' <summary>
-    ''' The field initializers above run before this constructor body and before
-    ''' InitializeComponent, so they must not refer to any control. Every control field is still
-    ''' Nothing at that point.
-    ''' </summary>
     Public Sub New()
 
         '此调用是设计器所必需的。

@@ -1,9 +1,8 @@
 Partial Public Class 修改模板
     Inherits System.Windows.Forms.Form
 
-    Private kf As New Button
-    Private OuBdlpLilH As Boolean
-    Public kg As Boolean
+    Private 右边分割按钮 As New Button
+    Public 修改已有模板 As Boolean
     Private FcGdxihceu As Object
     Private kh As Object
     Private hsJdfsT9md As Object
@@ -29,27 +28,27 @@ Partial Public Class 修改模板
             ' Leaves 350 px to the right of the splitter. For example, a form 1200 px wide puts
             ' the splitter at 850.
             SplitContainer1.SplitterDistance = Me.Width - 350
-            kf.Visible = True
-            kf.Text = "≡"
-            kf.Tag = "收起"
+            右边分割按钮.Visible = True
+            右边分割按钮.Text = "≡"
+            右边分割按钮.Tag = "收起"
             ' Puts the 16×100 toggle button 12 px left of Panel2 and centres it vertically. With a
             ' Panel2 height of 600, the top is 600/2 − 50 = 250.
-            kf.Location = New Point(SplitContainer1.Panel2.Left - 12, SplitContainer1.Panel2.Height / 2 - 50)
-            kf.Size = New Size(16, 100)
-            kf.BackColor = Color.MidnightBlue
-            kf.ForeColor = Color.White
-            AddHandler kf.Click, AddressOf 左边分割
-            Panel2修改模板父.Controls.Add(kf)
+            右边分割按钮.Location = New Point(SplitContainer1.Panel2.Left - 12, SplitContainer1.Panel2.Height / 2 - 50)
+            右边分割按钮.Size = New Size(16, 100)
+            右边分割按钮.BackColor = Color.MidnightBlue
+            右边分割按钮.ForeColor = Color.White
+            AddHandler 右边分割按钮.Click, AddressOf 左边分割
+            Panel2修改模板父.Controls.Add(右边分割按钮)
             ' Index 0 brings the button to the front of the panel's z-order, so the split
             ' container does not cover it.
-            Panel2修改模板父.Controls.SetChildIndex(kf, 0)
+            Panel2修改模板父.Controls.SetChildIndex(右边分割按钮, 0)
             ' This is a shared setting, so it turns off cross-thread checks for every control in
             ' the process, not just this form.
             Control.CheckForIllegalCrossThreadCalls = False
 
-            ' When kg is True, an existing template is being edited. Its name is locked, so the
+            ' When 修改已有模板 is True, an existing template is being edited. Its name is locked, so the
             ' save writes back under the same name.
-            If kg = True Then
+            If 修改已有模板 = True Then
                 TextBox1模板名称.Text = 模板地址
                 TextBox1模板名称.Enabled = False
                 ' A blank 模板地址 leaves both the editor and the preview empty.
@@ -241,7 +240,7 @@ Partial Public Class 修改模板
             ' With append set to False, an existing file of the same name is overwritten.
             My.Computer.FileSystem.WriteAllText(默认模板地址 & "\" & filename, 模板内容, False)
             ' Only new templates record 新添加模板名称 and return DialogResult.OK.
-            If kg = False Then
+            If 修改已有模板 = False Then
                 ' The new name goes into the list of the template centre that is open.
                 For Each 模板中心 As 模板中心form In Application.OpenForms.OfType(Of 模板中心form)()
                     模板中心.ListBox1模板列表.Items.Add(filename)

@@ -1,13 +1,6 @@
 Partial Public Class 修改模板
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>收起、展开右边标签栏的按钮，就是 Load 放好的 kf。</summary>
-    Private ReadOnly Property 右边分割按钮 As System.Windows.Forms.Button
-        Get
-            Return kf
-        End Get
-    End Property
-
     ''' <summary>
     ''' When True, the next call to 左边分割 only repositions the button without resizing; every call
     ''' clears it again, so it suppresses one toggle only.

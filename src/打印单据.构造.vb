@@ -21,15 +21,12 @@ Partial Public Class 打印单据
     Dim 销售经理防止双击 As New Button
 
     Dim LBL序号可以新建 As Boolean = True '这个控件只是用来序加单机制的
-    Dim iNsertID As Integer = 0
     Dim 检测通过 As Boolean = False
     Dim mt As Integer = 0
     Dim 鼠标停留Lbl订单总件数右键 As Boolean = False '按着鼠标右键辨别用
-    Dim mx As String = ""
     Dim 文本缓存1 As String = ""
     Dim 文本缓存2 As String = ""
     Dim 新单添加警示信息 As Boolean = False '添加新物品时,如果上一个添加的控件还没有点击,是否给予警示
-    Dim KdanYou1 As Integer = 0 '在网络拼音中用到
 
     ''' <summary>
     ''' Field initializers run inside New before InitializeComponent, so these values are read once

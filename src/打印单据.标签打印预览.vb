@@ -5,7 +5,6 @@ Imports Microsoft.Office.Interop
 Partial Public Class 打印单据
     Inherits System.Windows.Forms.Form
 
-    Dim stno As Integer
     Dim 已检测 As Boolean
     Dim 公司名称
     Dim 公司电话

@@ -24,13 +24,13 @@ Public Class 模板中心form
     End Sub
 
     Private Sub Button1新建模板_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1新建模板.Click
-        Dim 编辑 As New 修改模板 With {.kg = False}
+        Dim 编辑 As New 修改模板 With {.修改已有模板 = False}
         If 编辑.ShowDialog() = DialogResult.OK Then ListBox1模板列表.SelectedItem = 编辑.新添加模板名称
     End Sub
 
     Private Sub Button1修改模板_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1修改模板.Click, ListBox1模板列表.DoubleClick
         If ListBox1模板列表.SelectedItem Is Nothing Then Return
-        Dim 编辑 As New 修改模板 With {.kg = True, .模板地址 = ListBox1模板列表.SelectedItem.ToString}
+        Dim 编辑 As New 修改模板 With {.修改已有模板 = True, .模板地址 = ListBox1模板列表.SelectedItem.ToString}
         编辑.ShowDialog()
     End Sub
 

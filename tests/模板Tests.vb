@@ -46,7 +46,7 @@ Public Class 模板Tests
         File.WriteAllText(Path.Combine(默认模板地址, "已有.txt"), EncryptText("<p>已有</p>", GetKey("9)7F2B02")))
         Dim 编辑 As 修改模板 = Nothing
         界面.运行(Sub()
-                    编辑 = New 修改模板 With {.kg = True, .模板地址 = "已有.txt"}
+                    编辑 = New 修改模板 With {.修改已有模板 = True, .模板地址 = "已有.txt"}
                     编辑.Show()
                 End Sub)
         Assert.Single(界面.消息)
@@ -71,7 +71,7 @@ Public Class 模板Tests
         File.WriteAllText(Path.Combine(默认模板地址, "再存.txt"), "")
         Dim 编辑 As 修改模板 = Nothing
         界面.运行(Sub()
-                    编辑 = New 修改模板 With {.kg = True, .模板地址 = "再存.txt"}
+                    编辑 = New 修改模板 With {.修改已有模板 = True, .模板地址 = "再存.txt"}
                     编辑.Show()
                     编辑.RichTextBox1.Text = "<b>改过</b>"
                     界面.引发(编辑.Button1保存模板, "OnClick", EventArgs.Empty)
