@@ -158,8 +158,8 @@ Partial Public Class 打印单据
     Private Sub 打印标签_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1重选模板.Click
         Dim f As New 选择模板
         If f.ShowDialog() = DialogResult.OK Then
-            TextBox1打印模板.Text = f.re
-            WriteIniValue(Section打印, Key打印, f.re, IniPath)
+            TextBox1打印模板.Text = f.模板名
+            WriteIniValue(Section打印, Key打印, f.模板名, IniPath)
         End If
     End Sub
 

@@ -88,7 +88,7 @@ Partial Public Class 打印单据
                 Dim f As New 选择模板
                 Dim result As DialogResult = f.ShowDialog()
                 If result = Windows.Forms.DialogResult.OK Then
-                    打印模板 = f.re
+                    打印模板 = f.模板名
 
                     WriteIniValue(Section打印, Key打印, 打印模板.Trim, IniPath)
                     TextBox1打印模板.Text = 打印模板

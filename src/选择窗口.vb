@@ -79,7 +79,7 @@ Public Class 选择产品
     End Property
 End Class
 
-''' <summary>选一个打印模板：列出模板文件夹中的文件；选中的文件名在 re。</summary>
+''' <summary>选一个打印模板：列出模板文件夹中的文件；选中的文件名在 模板名。</summary>
 Public Class 选择模板
     Inherits 选择窗口
 
@@ -95,7 +95,7 @@ Public Class 选择模板
              End Function
     End Sub
 
-    Public ReadOnly Property re As String
+    Public ReadOnly Property 模板名 As String
         Get
             Return 选中键
         End Get
