@@ -1,6 +1,3 @@
-Imports Microsoft.Office.Interop
-Imports System.Data.OleDb '内置Ole对象
-Imports System.Threading
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form2_批量导入产品
     Inherits System.Windows.Forms.Form

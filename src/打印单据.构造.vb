@@ -1,15 +1,3 @@
-Imports System.Drawing.Printing '打印用到
-Imports Microsoft.VisualBasic
-Imports System.Security.Cryptography
-Imports System.Data.OleDb
-Imports System.Data.SqlClient
-Imports System.Web.HttpUtility
-Imports System.Security.Cryptography.X509Certificates
-Imports Microsoft.Office.Interop
-Imports System.ComponentModel
-Imports System.Net.Mail
-
-
 Partial Public Class 打印单据
     Inherits System.Windows.Forms.Form
 

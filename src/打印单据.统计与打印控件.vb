@@ -1,6 +1,3 @@
-Imports System.Data.SqlClient
-Imports Microsoft.Office.Interop
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class 打印单据
     Inherits System.Windows.Forms.Form
